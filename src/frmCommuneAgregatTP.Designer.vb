@@ -1,0 +1,54 @@
+Partial Class frmCommuneAgregatTP
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents mocud2 As System.Windows.Forms.TextBox
+    Public WithEvents mocud1 As System.Windows.Forms.TextBox
+    Public WithEvents mocng2 As System.Windows.Forms.TextBox
+    Public WithEvents mocnh1 As System.Windows.Forms.TextBox
+    Public WithEvents mocnte As System.Windows.Forms.TextBox
+    Public WithEvents mocnf2 As System.Windows.Forms.TextBox
+    Public WithEvents mocnf1 As System.Windows.Forms.TextBox
+    Public WithEvents mocne1 As System.Windows.Forms.TextBox
+    Public WithEvents mocnd2 As System.Windows.Forms.TextBox
+    Public WithEvents mocnd1 As System.Windows.Forms.TextBox
+    Public WithEvents lbl_mntpsr As System.Windows.Forms.Label
+    Public WithEvents _Label1_19 As System.Windows.Forms.Label
+    Public WithEvents _Label1_17 As System.Windows.Forms.Label
+    Public WithEvents _Label1_16 As System.Windows.Forms.Label
+    Public WithEvents _Label1_11 As System.Windows.Forms.Label
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents _Label1_3 As System.Windows.Forms.Label
+    Public WithEvents _Label1_1 As System.Windows.Forms.Label
+    Public WithEvents _Label1_4 As System.Windows.Forms.Label
+    Public WithEvents _Label1_5 As System.Windows.Forms.Label
+    Public WithEvents _Label1_9 As System.Windows.Forms.Label
+    Public WithEvents _Label1_8 As System.Windows.Forms.Label
+    Public WithEvents _Label1_7 As System.Windows.Forms.Label
+    Public WithEvents _Label1_6 As System.Windows.Forms.Label
+    Public WithEvents _Label1_0 As System.Windows.Forms.Label
+    Public WithEvents _Label1_108 As System.Windows.Forms.Label
+    Public WithEvents _Label1_109 As System.Windows.Forms.Label
+    Public WithEvents frmDegrevCFE As System.Windows.Forms.Panel
+    Public WithEvents mntpsr As System.Windows.Forms.TextBox
+    Public WithEvents nbchf1 As System.Windows.Forms.TextBox
+    Public WithEvents nbchpa As System.Windows.Forms.TextBox
+    Public WithEvents bn10ae As System.Windows.Forms.TextBox
+    Public WithEvents cicuz As System.Windows.Forms.TextBox
+    Public WithEvents bx001d As System.Windows.Forms.TextBox
+    Public WithEvents citpcn As System.Windows.Forms.TextBox
+    Public WithEvents tbInfo As System.Windows.Forms.TabControl
+    Public WithEvents nrtp As System.Windows.Forms.TextBox
+    Public WithEvents libcom As System.Windows.Forms.TextBox
+    Public WithEvents _Label1_2 As System.Windows.Forms.Label
+    Public WithEvents _Label1_65 As System.Windows.Forms.Label
+    Public WithEvents _Label1_66 As System.Windows.Forms.Label
+    Public WithEvents _Label1_14 As System.Windows.Forms.Label
+    Public WithEvents lbl_cicuz As System.Windows.Forms.Label
+    Public WithEvents lbl_bx001d As System.Windows.Forms.Label
+    Public WithEvents lbl_citpcn As System.Windows.Forms.Label
+    Public WithEvents lblnumrol As System.Windows.Forms.Label
+    Public WithEvents lblTitre As System.Windows.Forms.Label
+    Public WithEvents Label1 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Surface As RectangleShapeArray
+    Public WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+End Class

@@ -1,0 +1,61 @@
+Partial Class frmCotisIFER
+    Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+    Public WithEvents _Label4_2 As System.Windows.Forms.Label
+    Public WithEvents _Label3_113 As System.Windows.Forms.Label
+    Public WithEvents _Label3_112 As System.Windows.Forms.Label
+    Public WithEvents _Label3_85 As System.Windows.Forms.Label
+    Public WithEvents _Label3_79 As System.Windows.Forms.Label
+    Public WithEvents _Label3_58 As System.Windows.Forms.Label
+    Public WithEvents _Label3_57 As System.Windows.Forms.Label
+    Public WithEvents _Label3_56 As System.Windows.Forms.Label
+    Public WithEvents _Label3_75 As System.Windows.Forms.Label
+    Public WithEvents _Label3_71 As System.Windows.Forms.Label
+    Public WithEvents _Label3_59 As System.Windows.Forms.Label
+    Public WithEvents _Label3_61 As System.Windows.Forms.Label
+    Public WithEvents _Label3_84 As System.Windows.Forms.Label
+    Public WithEvents _Label3_62 As System.Windows.Forms.Label
+    Public WithEvents _Label3_10 As System.Windows.Forms.Label
+    Public WithEvents _Label3_66 As System.Windows.Forms.Label
+    Public WithEvents _Label3_164 As System.Windows.Forms.Label
+    Public WithEvents _Label3_81 As System.Windows.Forms.Label
+    Public WithEvents _Label3_64 As System.Windows.Forms.Label
+    Public WithEvents _Label3_177 As System.Windows.Forms.Label
+    Public WithEvents _Label3_178 As System.Windows.Forms.Label
+    Public WithEvents frmIFERDEF As System.Windows.Forms.Panel
+    Public WithEvents tbInfo As System.Windows.Forms.TabControl
+    Public WithEvents mntpr3 As System.Windows.Forms.TextBox
+    Public WithEvents mntpr4_ As System.Windows.Forms.TextBox
+    Public WithEvents nbtpr3 As System.Windows.Forms.TextBox
+    Public WithEvents nbtpr4_ As System.Windows.Forms.TextBox
+    Public WithEvents bn10acp4 As System.Windows.Forms.TextBox
+    Public WithEvents mntpmr As System.Windows.Forms.TextBox
+    Public WithEvents nbtpsn As System.Windows.Forms.TextBox
+    Public WithEvents bn10ab As System.Windows.Forms.TextBox
+    Public WithEvents bn10aap2 As System.Windows.Forms.TextBox
+    Public WithEvents bn10aap3 As System.Windows.Forms.TextBox
+    Public WithEvents bn10aep4 As System.Windows.Forms.TextBox
+    Public WithEvents mntpva As System.Windows.Forms.TextBox
+    Public WithEvents _bn10b_0 As System.Windows.Forms.TextBox
+    Public WithEvents bn10a As System.Windows.Forms.TextBox
+    Public WithEvents mbbsav As System.Windows.Forms.TextBox
+    Public WithEvents mntpisomme As System.Windows.Forms.TextBox
+    Public WithEvents lib_mntpva As System.Windows.Forms.TextBox
+    Public WithEvents _Label3_160 As System.Windows.Forms.Label
+    Public WithEvents _Label3_159 As System.Windows.Forms.Label
+    Public WithEvents _Label3_157 As System.Windows.Forms.Label
+    Public WithEvents _Label3_156 As System.Windows.Forms.Label
+    Public WithEvents _Label7_13 As System.Windows.Forms.Label
+    Public WithEvents _Label7_12 As System.Windows.Forms.Label
+    Public WithEvents _Label7_11 As System.Windows.Forms.Label
+    Public WithEvents lib_ref_mntpva As System.Windows.Forms.Label
+    Public WithEvents lblTitre As System.Windows.Forms.Label
+    Public WithEvents Label3 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label4 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label5 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents Label7 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
+    Public WithEvents bn10b As Microsoft.VisualBasic.Compatibility.VB6.TextBoxArray
+    Public WithEvents Surface As RectangleShapeArray
+    Public WithEvents ShapeContainer2 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+#End Region 
+End Class

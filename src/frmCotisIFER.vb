@@ -1,0 +1,90 @@
+Option Strict Off
+Option Explicit On
+
+Imports VB = Microsoft.VisualBasic
+Imports System.Data.OleDb
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Friend Class frmCotisIFER
+    Inherits System.Windows.Forms.Form
+
+#Region "Code généré par le Concepteur Windows Form "
+    ''' <summary>
+    ''' The designer maintains everything from here to the end of this region and rewrites it
+    ''' whenever the form is edited in the designer. Hand-written members belong in the
+    ''' private-variables region below, where the designer leaves them alone. The designer places
+    ''' the form's non-visual components, such as the tooltip, in this container so they can be
+    ''' disposed together with the form.
+    ''' </summary>
+    Private components As System.ComponentModel.IContainer
+    ''' <summary>
+    ''' This field is declared Public, but the enclosing class is Friend, so it is still reachable
+    ''' only from within this assembly.
+    ''' </summary>
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents TabIFERDEF As System.Windows.Forms.TabPage
+    Friend WithEvents TabIFERGquaterB As System.Windows.Forms.TabPage
+    Friend WithEvents _Label3_14 As System.Windows.Forms.Label
+    Friend WithEvents TabIFERHA As System.Windows.Forms.TabPage
+    Friend WithEvents TabIFERA As System.Windows.Forms.TabPage
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents _Label7_126 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents _Surface_15 As Microsoft.VisualBasic.PowerPacks.RectangleShape
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents _Label3_171 As System.Windows.Forms.Label
+#End Region 
+
+#Region "Variables privées"
+
+    ''' <summary>
+    ''' This flag is declared outside the designer region, so the designer leaves it alone when it
+    ''' regenerates the form code. As an uninitialised Boolean field it starts as False for every
+    ''' new instance of the form, including one opened again after an earlier instance was closed.
+    ''' </summary>
+    Private redimFait As Boolean
+
+#End Region
+
+End Class
