@@ -411,7 +411,7 @@ PBID:
         ' The value is 11 times the day plus 23 times the year plus 7 times the month. For day 10
         ' and month 3 that is 110 + 21 + 23·year. It changes every day, so both sides must compute
         ' it on the same local date.
-        CryptageCleExecutionVisuAPPIA = 11 * Day(Today) + 23 * Year(Today) + 7 * Month(Today)
+        CryptageCleExecutionVisuAPPIA = 11 * DateAndTime.Day(Today) + 23 * Year(Today) + 7 * Month(Today)
     End Function
     ''' <summary>
     ''' Reads the LSCD and LSSA labels from the bconf row that matches the given codes with csper

@@ -142,6 +142,12 @@ L1:
 L0:
         ChercherEnregMemo = -1
     End Function
+    ''' <summary>
+    ''' Returns a copy of an array, as the VB6 assignment of one array to another did.
+    ''' </summary>
+    Public Function CopyArray(ByVal Source As Object) As Object
+        CopyArray = Compatibility.VB6.CopyArray(Source)
+    End Function
     Public Function ChercherDescription(ByRef Cenr As String, ByRef TypeENR As String) As Short
         Dim trouve As Boolean
         Dim i As Short

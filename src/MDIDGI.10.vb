@@ -3,28 +3,6 @@ Imports DAO
 Partial Friend Class MDIDGI
     Inherits System.Windows.Forms.Form
 
-    Public WithEvents lblInfo As System.Windows.Forms.Label
-    Public WithEvents entiteIRPage7 As ctlEntite
-    Public WithEvents entiteIRPage6 As ctlEntite
-    Public WithEvents entiteTPContribuable As ctlEntite
-    Public WithEvents entiteTPCommune As ctlEntite
-    Public WithEvents entiteTPCotis As ctlEntite
-    Public WithEvents entiteTPBases As ctlEntite
-    Public WithEvents entiteIRRedevable As ctlEntite
-    Public WithEvents entiteIRPage2 As ctlEntite
-    Public WithEvents entiteIRPage3 As ctlEntite
-    Public WithEvents entiteIRPage4 As ctlEntite
-    Public WithEvents entiteIRPage9 As ctlEntite
-    Public WithEvents entiteIRPage8 As ctlEntite
-    Public WithEvents entiteIRPage1 As ctlEntite
-    Public WithEvents entiteIRPage5 As ctlEntite
-    Public WithEvents entiteTPCotisIFER As ctlEntite
-    Public WithEvents entiteTPCotisIFERH As ctlEntite
-    Public WithEvents pctCacher As System.Windows.Forms.Panel
-
-    'Déclare la variable pour l'affectation du type de ctlEntite.
-    Public entite As ctlEntite
-    Public entiteNumEnreg As Integer
 
 
 #If Not Impression_ModeAvance Then

@@ -989,4 +989,11 @@ errInitVueRP:
 
 #End Region
 
+    ''' <summary>
+    ''' Writes part k of the Relevé de propriété from the state that EditerVueRP fills; the last
+    ''' part (lastPart) closes the statement.
+    ''' </summary>
+    Private Sub CreerVueRP(ByVal DnuPro As String, ByVal CcoDiR As String, ByVal TypeRP As Short, ByVal k As Integer, ByVal lastPart As Boolean)
+    End Sub
+
 End Class

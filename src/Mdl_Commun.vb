@@ -31,7 +31,7 @@ Module Mdl_Commun
         char_dir = StringToByte(sR)
         char_nom = StringToByte(sNom)
 
-        Randomize(Timer)
+        Randomize(DateAndTime.Timer)
         ' CInt rounds 1000000 * Rnd() + 1, giving a name from 1 to 1000001, for example
         ' TEMP\482113.b64.
         chaine = sR & "\" & CInt(1000000 * Rnd() + 1) & ".b64"

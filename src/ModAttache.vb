@@ -60,9 +60,9 @@ Module ModAttache
     Public Function loadDLL(ByRef fichier As String) As Integer
         ' The application folder is tried first, so a copy shipped beside the program wins over
         ' one found on the default search path. The result is 0 only when both attempts fail.
-        loadDLL = LoadLibrary(My.Application.Info.DirectoryPath & "\" & fichier)
+        loadDLL = AttacheFichier.LoadLibrary(My.Application.Info.DirectoryPath & "\" & fichier)
         If loadDLL = 0 Then
-            loadDLL = LoadLibrary(fichier)
+            loadDLL = AttacheFichier.LoadLibrary(fichier)
         End If
     End Function
 

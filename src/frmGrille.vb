@@ -9,6 +9,15 @@ Friend Class frmGrille
     ''' </summary>
     Private numLigneOld As Integer
 
+    ''' <summary>
+    ''' Index of each button of the CommandBar array: select the row, quit, export the list.
+    ''' </summary>
+    Private Enum EnumCommandBar
+        U_Select = 0
+        U_Quitter = 1
+        U_Export = 2
+    End Enum
+
     'permet le survol des lignes de la liste
     Private Const R2_BLACK As Short = 1 '   0   
     Private Const R2_COPYPEN As Short = 13 '  P   
@@ -84,7 +93,7 @@ Friend Class frmGrille
 
         PrintLine(CInt(i), "</TABLE></BODY></HTML>")
         FileClose(CInt(i))
-        Call HTML_OuvreDoc(directoryname, fullname)
+        Call HTML_OuvreDoc(directoryname, fullname, "")
         MDIDGI.lblInfo.Text = ""
         System.Windows.Forms.Cursor.Current = Cursors.Arrow
         ' Keeps the success path out of the error handler.

@@ -28,8 +28,8 @@ L0:
 		On Error Resume Next
 		
 		mem = MDIDGI.entiteTHDetail.memo
-    DORROREL_Util.ChargerForm(VarGeneral.ChercherDescription("P1", "TH"), _
-                         ChercherTbEntite("P1"), Me, mem)
+    DORROREL_Util.ChargerForm(DORROREL_Util.ChercherDescription("P1", "TH"), _
+                         ChercherTbEntite("P1"), Me, mem, Nothing)
 		
 		' Shares arrive as hundredths with no separator, so the last two digits become the
 		' decimals: "150" shows as "1,50".

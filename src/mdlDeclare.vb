@@ -321,5 +321,18 @@ Public Module mdlDeclare
     Public Const txtPolice As String = "MS Sans Serif"
     Public Const txtPoliceGras As Boolean = True
     Public Const txtTaillePolice As Short = 9
+
+    ''' <summary>
+    ''' Scope of the Relevé de propriété, as frmEditCAD passes it to EditerVueRP: whole account
+    ''' for the owner (DA) or for a third party (FA), current parcel alone (DPC), current local
+    ''' (BA), current parcel and its locals (FPC).
+    ''' </summary>
+    Public Enum enumSelectionEtat
+        DA = 0
+        FA = 1
+        DPC = 2
+        BA = 3
+        FPC = 4
+    End Enum
     
 End Module

@@ -1,0 +1,3 @@
+Friend Class FormConnexion
+    Inherits System.Windows.Forms.Form
+End Class

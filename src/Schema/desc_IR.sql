@@ -1,0 +1,10 @@
+-- Income tax (IR): description of the memo records, loaded into the admin database after admin.sql.
+-- Same layout as desc_CAD.sql (see its head and NBAT/10, the worked example): one row per
+-- (fic, codenr) in each of DescriptionTable, DescriptionFormat and DescriptionNature, with the
+-- same number of "$"-separated positions; position i names the control that field i fills.
+-- Code lists go to EquivalenceListe, service-only controls to NonVisible.
+--
+-- Records the IR entities and screens look up (fic/codenr, entity -> screen):
+--   IR/01 and IR/20 entiteIRRedevable -> frmIRRedevable (two pages; TypeFic "IR|BCONF")
+--   IR/31 .. IR/39 entiteIRPage1 .. entiteIRPage9 -> frmPage1IR .. frmPage9IR and frmPage1bIR ..
+--   BCONF: the tax office record read by ChargerBConf (Dorrorel_Util.10.vb).

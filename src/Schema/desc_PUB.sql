@@ -1,0 +1,8 @@
+-- Publicity of the tax (PUB): description of the memo records, loaded into the admin database after admin.sql.
+-- Same layout as desc_CAD.sql (see its head and NBAT/10, the worked example): one row per
+-- (fic, codenr) in each of DescriptionTable, DescriptionFormat and DescriptionNature, with the
+-- same number of "$"-separated positions; position i names the control that field i fills.
+-- Code lists go to EquivalenceListe, service-only controls to NonVisible.
+--
+-- Records the PUB entities and screens look up (fic/codenr, entity -> screen):
+--   PUB/P600 entitePUBRedevable -> frmPub (ColIdent nsco, ColAffiche NomRedevable)

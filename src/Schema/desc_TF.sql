@@ -1,0 +1,13 @@
+-- Property tax (TF): description of the memo records, loaded into the admin database after admin.sql.
+-- Same layout as desc_CAD.sql (see its head and NBAT/10, the worked example): one row per
+-- (fic, codenr) in each of DescriptionTable, DescriptionFormat and DescriptionNature, with the
+-- same number of "$"-separated positions; position i names the control that field i fills.
+-- Code lists go to EquivalenceListe, service-only controls to NonVisible.
+--
+-- Records the TF entities and screens look up (fic/codenr, entity -> screen):
+--   TF/C1 and TF/C2 entiteTFRedevable -> frmRedevableTF (two pages)
+--   TF/P1 entiteTFBati -> frmBatiTF (ColIdent ccoriv, ColAffiche libvoie{)
+--   TF/N1 entiteTFNonbati -> frmNonbatiTF      TF/A1 entiteTFCommune -> frmCommuneTF
+--   TF/A2 and TF/A3 entiteTFCommuneAgregat -> frmCommuneAgregatTF
+-- TF memo fields are written "name{value}" (e.g. numimm{0007}, btq{B}, libvoie{RUE X},
+-- ccoriv{0010}): the searches and ReqRedevableTF look for these marks, the screens show the value.

@@ -1,0 +1,13 @@
+-- Housing tax (TH): description of the memo records, loaded into the admin database after admin.sql.
+-- Same layout as desc_CAD.sql (see its head and NBAT/10, the worked example): one row per
+-- (fic, codenr) in each of DescriptionTable, DescriptionFormat and DescriptionNature, with the
+-- same number of "$"-separated positions; position i names the control that field i fills.
+-- Code lists go to EquivalenceListe, service-only controls to NonVisible.
+--
+-- Records the TH entities and screens look up (fic/codenr, entity -> screen):
+--   TH/C1 and TH/P1 entiteTHRedevable -> frmRedevableTH (two pages)
+--   TH/P1 and TH/P2 entiteTHDetail -> frmDetailTH   TH/P1 and TH/P5 entiteTHDetailTHLV -> frmDetailTHLV
+--   TH/P3 and TH/P4 entiteTHoccupants -> frmOccupantsTH (service)
+--   TH/A1 entiteTHCommune -> frmCommuneTH   TH/A3 entiteTHCommuneAgregat -> frmCommuneAgregatTH
+--   TH/A2 entiteTHAbattements -> frmAbattementsTH, entiteTHAbattementsReforme -> frmAbattementsTHReforme
+--   TH/(empty), TH/A4: read by the abatement and role sheet code (ChercherDescription("", "TH")).

@@ -1,0 +1,12 @@
+-- Business tax (TP, CFE/IFER): description of the memo records, loaded into the admin database after admin.sql.
+-- Same layout as desc_CAD.sql (see its head and NBAT/10, the worked example): one row per
+-- (fic, codenr) in each of DescriptionTable, DescriptionFormat and DescriptionNature, with the
+-- same number of "$"-separated positions; position i names the control that field i fills.
+-- Code lists go to EquivalenceListe, service-only controls to NonVisible.
+--
+-- Records the TP entities and screens look up (fic/codenr, entity -> screen):
+--   TP/C1 and TP/C2 entiteTPContribuable -> frmContribuableTP (two pages)
+--   TP/P1 and TP/P2 entiteTPBases -> frmBasesTP, entiteTPCotis -> frmCotisTP,
+--     entiteTPCotisIFER -> frmCotisIFER, entiteTPCotisIFERH -> frmCotisIFERH
+--   TP/A1 entiteTPCommune -> frmCommuneTP   TP/A1..A9 entiteTPCommuneAgregat -> frmCommuneAgregatTP
+--   TP/P3, TP/P4: read by the IFER screens and the role sheet.

@@ -1,0 +1,3 @@
+Friend Class frmBatiTF
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Friend Class frmCommuneTF
+    Inherits System.Windows.Forms.Form
+End Class

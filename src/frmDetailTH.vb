@@ -1,0 +1,3 @@
+Friend Class frmDetailTH
+    Inherits System.Windows.Forms.Form
+End Class

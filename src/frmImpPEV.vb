@@ -1,0 +1,3 @@
+Friend Class frmImpPEV
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Friend Class frmNonbatiTF
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Friend Class frmPage2IR
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Friend Class frmPage5IR
+    Inherits System.Windows.Forms.Form
+End Class

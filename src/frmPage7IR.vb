@@ -1,0 +1,3 @@
+Friend Class frmPage7IR
+    Inherits System.Windows.Forms.Form
+End Class

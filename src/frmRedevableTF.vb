@@ -1,0 +1,3 @@
+Friend Class frmRedevableTF
+    Inherits System.Windows.Forms.Form
+End Class
