@@ -10,10 +10,10 @@ Module Mdl_crypto
 	
 	Public Declare Function string_encrypt Lib "msjdt35.dll" Alias "h" (ByRef chaine As String, ByVal strLen As Short, ByRef pass As String, ByVal type_enc As Integer, ByRef salt As String, <MarshalAs(UnmanagedType.AsAny)> ByVal buf_resultat As Object) As Short
 	
-	Public Declare Function string_decrypt Lib "msjdt35.dll" Alias "i" (ByRef buf_aDechiffrer As Byte, ByRef pass As String, ByRef buf_resultat As String) As Short
+	Public Declare Function string_decrypt Lib "msjdt35.dll" Alias "i" (ByRef buf_aDechiffrer As Byte, ByVal pass As String, ByVal buf_resultat As String) As Short
 	
 	' idem mais chaine contient tout le buffer
-	Public Declare Function test_string_decrypt Lib "msjdt35.dll" Alias "j" (ByRef chaine As Byte, ByRef pass As String) As Short
+	Public Declare Function test_string_decrypt Lib "msjdt35.dll" Alias "j" (ByRef chaine As Byte, ByVal pass As String) As Short
 	
 	Public Declare Function path_file_decrypt Lib "msjdt35.dll" Alias "f" (ByRef InPath As String, ByRef InName As String, ByRef OutPath As String, ByRef OutName As String, ByRef pwd As String) As Short
 	
@@ -22,7 +22,7 @@ Module Mdl_crypto
 	' return 1 si le mot de passe est bon
 	Public Declare Function test_file_decrypt Lib "msjdt35.dll" Alias "g" (ByRef InPath As String, ByRef pwd As String) As Short
 	
-	Public Declare Function file_decrypt Lib "msjdt35.dll" Alias "d" (ByRef InPath As String, ByRef OutPath As String, ByRef pwd As String) As Short
+	Public Declare Function file_decrypt Lib "msjdt35.dll" Alias "d" (ByVal InPath As String, ByVal OutPath As String, ByVal pwd As String) As Short
 	
 	Public Declare Function file_crypt Lib "msjdt35.dll" Alias "c" (ByRef InPath As String, ByRef OutPath As String, ByRef pwd As String, ByVal type_enc As Short) As Short
 	
