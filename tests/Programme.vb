@@ -22,7 +22,7 @@ Friend Module Programme
 
     ''' <summary>Builds a sample folder for the type and returns the path of its command file.</summary>
     Public Function Echantillon(ByVal typeCD As String, Optional ByVal options As String = "") As String
-        Dim dossier As String = Path.Combine(Path.GetTempPath(), "zalmetra-test-" & typeCD & options.Replace(" ", "").Replace("-", "_"))
+        Dim dossier As String = Path.Combine(Path.GetTempPath(), "zalmetra-test-" & Path.GetFileName(racine) & "-" & typeCD & options.Replace(" ", "").Replace("-", "_"))
         Dim psi As New ProcessStartInfo("bash", """" & Path.Combine(racine, "stubs", "sample", "make-sample.sh") & """ " & typeCD & " " & options & " -d """ & dossier & """")
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
