@@ -1,12 +1,42 @@
+''' <summary>
+''' The start on a sample delivery (job 1) and the choice of a commune (job 2).
+''' </summary>
 Public Class StartTests
     <Fact>
     Public Sub Start_LoadsTheCommunesAndOpensTheFirst()
         Demarrer("CAD")
         SurIU(Sub()
-                  Assert.True(MDIDGI.ComboVille.Items.Count >= 2)
-                  Assert.Equal(MDIDGI.ComboVille.Items.Count, MDIDGI.ComboInsee.Items.Count)
                   Assert.Equal("CAD", TypeCD)
-                  Assert.NotNull(cnn)
+                  Assert.Equal({"SAINT-EXEMPLE", "VILLEBELLE"}, MDIDGI.ComboVille.Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+                  Assert.Equal(2, MDIDGI.ComboInsee.Items.Count)
+                  Assert.Equal("001", MDIDGI.ComboInsee.Text)
+                  Assert.Equal("BD99001", MDIDGI.DernCommune)
+                  Assert.False(MsJet_ExecReq(cnn, "Select * from Parcelle").EOF)
+                  Assert.Empty(Messages)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingTheOtherCommune_OpensItsDatabase()
+        Demarrer("CAD")
+        SurIU(Sub()
+                  Dim premiere As DAO.Database = cnn
+                  MDIDGI.ComboVille.SelectedIndex = 1
+                  Assert.Equal("BD99002", MDIDGI.DernCommune)
+                  Assert.Equal("002", MDIDGI.ComboInsee.Text)
+                  Assert.NotSame(premiere, cnn)
+                  Assert.Same(cnn, MDIDGI.Navigateur.BD)
+                  Assert.Empty(Messages)
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AMissingCommuneDatabase_GivesTheOpeningMessage()
+        Demarrer("CAD")
+        File.Delete(Path.Combine(Path.GetDirectoryName(CheminBd), "BD99002"))
+        SurIU(Sub()
+                  MDIDGI.ComboVille.SelectedIndex = 1
+                  Assert.Contains(Messages, Function(m) m.StartsWith("Erreur ouverture de la base"))
               End Sub)
     End Sub
 End Class
