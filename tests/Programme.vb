@@ -89,6 +89,8 @@ Friend Module Programme
                           Dim veille As New Windows.Forms.Timer With {.Interval = 100}
                           AddHandler veille.Tick, AddressOf Veiller
                           veille.Start()
+                          ' Mono's Send runs the body under the caller's culture.
+                          Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
                           Try
                               corps()
                               Application.DoEvents()
