@@ -1,3 +1,17 @@
+Option Strict Off
+Option Explicit On
 Friend Class frmNonbatiTF
-    Inherits System.Windows.Forms.Form
+	Inherits System.Windows.Forms.Form
+
+	Public redimFait As Boolean
+
+    Private Sub frmNonbatiTF_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        redimFait = False
+        MajCtrlTexte(Me, "TF", "N1", False, redimFait, False)
+    End Sub
+
+    Public Sub PostTraitement()
+        ' The rates are those of the article's commune (TF/A1 for its ifp).
+        ChargerTauxTF(Me)
+    End Sub
 End Class

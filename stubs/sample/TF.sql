@@ -1,15 +1,29 @@
 -- Sample delivery, property tax (TF): rows of the commune databases (layout and marks: see CAD.sql).
--- Minimal rows for the start and a first search; the memos hold only the record codes that the
--- entities look for, their fields come with the description rows of src/Schema/desc_TF.sql.
+-- One row per article (numtax > 0): its columns as the search criteria and ReqRedevableTF read them,
+-- its memo C1@C2 (the article, frmRedevableTF), then its N1 (non built parts, frmNonbatiTF) and P1
+-- records (built addresses, frmBatiTF), as described in src/Schema/desc_TF.sql. Per commune, the
+-- rates row (numtax 0, ifp, memo A1, frmCommuneTF) and the aggregate row (numtax NULL, serierole =
+-- ifp, memo A2@A3@A4, frmCommuneAgregatTF). Text fields name{value}; amounts in euros; rates with
+-- four implied decimals (251200 = 25,12 %). Two DURAND articles answer a search on the name DURAND.
 
 -- @db BD99001
-INSERT INTO TF (numtax, ifp, libcom, serierole, premzone, accesNom1, dnupro, ccdif, csect, memo) VALUES
- (0, '001', 'SAINT-EXEMPLE', NULL, NULL, NULL, NULL, NULL, NULL, pack('A1')),
- (NULL, NULL, NULL, '001', NULL, NULL, NULL, NULL, NULL, pack('A2@A3')),
- (1, '001', NULL, NULL, 'DURAND MARIE', 'DURAND', 'A00012', 1, 1, pack('C1@C2')),
- (2, '001', NULL, NULL, 'MARTIN PIERRE', 'MARTIN', 'A00020', 1, 1, pack('C1@C2'));
+INSERT INTO TF (numtax, ifp, libcom, serierole, premzone, premzone2, accesNom1, accesNom2, debmajic1, debmajic2, numSpi1, numSpi2, dnupro, ccdif, csect, numfact, HCNT, BOND, memo) VALUES
+ (0, '001', 'SAINT-EXEMPLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
+  pack('A1$ccodir{0}$251200$015000$032000$000000$002000$003500$452000$020000$050000$010000$004000$003000$120000$005000')),
+ (1, '001', NULL, NULL, 'DURAND MARIE', 'DURAND PAUL', 'DURAND', 'DURAND', '0123456', '0123457', '1234567890123', '1234567890124', 'A00012', 1, 1, '2399001000001', 'A', '1',
+  pack('C1$numrole{001}$premzone{DURAND MARIE}$deuxzone{}$troiszone{12 RUE DES LILAS}$quatzone{}$cinqzone{99001 SAINT-EXEMPLE}$sixzone{}$Transapl1{}$coddr{P}$coddem{}$debmajic1{0123456}$NumSpi1{1234567890123}$premzone2{DURAND PAUL}$deuxzone2{}$troiszone2{12 RUE DES LILAS}$quatzone2{}$cinqzone2{99001 SAINT-EXEMPLE}$sixzone2{}$Transapl2{}$coddr2{U}$coddem2{}$debmajic2{0123457}$NumSpi2{1234567890124}$dnupro{A00012}$ccpper{001}@C2$adrimpos{12 RUE DES LILAS}$1007$541$7$0$0$46$0$0$0$0$1594$0$numfact{2399001000001}@N1$800$800$800$800$800$800$0$800$800$0$0$0$0$0$0$362$16$40$8$3$2$0$96$4$10$0$0$0$0$0$0$0$0$0$0$120$541@P1$numimm{0012}$btq{}$libvoie{RUE DES LILAS}$ccoriv{0010}$codeom{P}$125000$1500$1500$1500$0$1500$1500$1500$1500$377$22$48$0$3$3$5$188$643$0$0$0$0$0$0$0$0@P1$numimm{0014}$btq{B}$libvoie{RUE DES LILAS}$ccoriv{0010}$codeom{RA}$100000$900$900$900$0$900$900$900$900$226$14$29$0$2$2$3$90$364$0$0$0$0$0$0$0$0')),
+ (2, '001', NULL, NULL, 'DURAND ROBERT', NULL, 'DURAND', NULL, '0123460', NULL, '1234567890130', NULL, 'A00015', 1, 1, '2399001000002', 'A', '1',
+  pack('C1$numrole{001}$premzone{DURAND ROBERT}$deuxzone{}$troiszone{3 AVENUE DU PORT}$quatzone{}$cinqzone{99001 SAINT-EXEMPLE}$sixzone{}$Transapl1{}$coddr{P}$coddem{}$debmajic1{0123460}$NumSpi1{1234567890130}$premzone2{}$deuxzone2{}$troiszone2{}$quatzone2{}$cinqzone2{}$sixzone2{}$Transapl2{}$coddr2{}$coddem2{}$debmajic2{}$NumSpi2{}$dnupro{A00015}$ccpper{001}@C2$adrimpos{3 AVENUE DU PORT}$900$0$4$0$0$27$0$0$0$0$927$0$numfact{2399001000002}@P1$numimm{0003}$btq{}$libvoie{AVENUE DU PORT}$ccoriv{0020}$codeom{P}$125000$2100$2100$2100$0$2100$2100$2100$2100$528$32$67$0$4$4$7$262$900$0$0$0$0$0$0$0$0')),
+ (3, '001', NULL, NULL, 'MARTIN PIERRE', NULL, 'MARTIN', NULL, '0123470', NULL, '1234567890140', NULL, 'A00020', 1, 1, '2399001000003', 'B', '1',
+  pack('C1$numrole{001}$premzone{MARTIN PIERRE}$deuxzone{}$troiszone{LIEU DIT LES PRES}$quatzone{}$cinqzone{99001 SAINT-EXEMPLE}$sixzone{}$Transapl1{}$coddr{P}$coddem{}$debmajic1{0123470}$NumSpi1{1234567890140}$premzone2{}$deuxzone2{}$troiszone2{}$quatzone2{}$cinqzone2{}$sixzone2{}$Transapl2{}$coddr2{}$coddem2{}$debmajic2{}$NumSpi2{}$dnupro{A00020}$ccpper{001}@C2$adrimpos{LIEU DIT LES PRES}$0$1114$5$0$0$33$0$0$0$0$1147$0$numfact{2399001000003}@N1$1200$1200$1200$1200$1200$1200$0$1200$1200$0$0$0$0$0$0$542$24$60$12$5$4$0$144$6$10$0$0$0$0$0$0$0$0$0$0$0$807@N1$450$450$450$450$450$450$0$450$450$0$0$0$0$0$0$203$9$22$4$2$1$0$54$2$10$0$0$0$0$0$0$0$0$0$0$60$307')),
+ (NULL, NULL, NULL, '001', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
+  pack('A2$serierole{001}$ccpper{001}$4500$1131$4500$68$4500$144$0$0$0$0$4500$9$4500$9$4500$15$0$0$3600$450$900$90$0$0$0$0$0$0$0$0$0$toptaxteomi{N}@A3$2450$1107$2450$49$2450$122$0$0$0$0$2450$7$2450$7$2450$10$2450$24$2450$294$2450$12$30$0$0$0$0$107$0$stotlissagec{}$0$stotlissages{}$0$stotlissagei{}$0$stotlissaged{}$0$stotlissagef{}$0$stotlissagegp{}$0$stotlissageg{}$0$stotlissageh{}$0$stotlissageom{}$0@A4$0$0$0$0$0$0$0$0$0$0$0$0$0'));
 
 -- @db BD99002
-INSERT INTO TF (numtax, ifp, libcom, serierole, premzone, accesNom1, dnupro, ccdif, csect, memo) VALUES
- (0, '002', 'VILLEBELLE', NULL, NULL, NULL, NULL, NULL, NULL, pack('A1')),
- (1, '002', NULL, NULL, 'BERNARD LUC', 'BERNARD', 'A00001', 1, 2, pack('C1@C2'));
+INSERT INTO TF (numtax, ifp, libcom, serierole, premzone, premzone2, accesNom1, accesNom2, debmajic1, debmajic2, numSpi1, numSpi2, dnupro, ccdif, csect, numfact, HCNT, BOND, memo) VALUES
+ (0, '002', 'VILLEBELLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
+  pack('A1$ccodir{0}$251200$015000$032000$000000$002000$003500$452000$020000$050000$010000$004000$003000$120000$005000')),
+ (1, '002', NULL, NULL, 'BERNARD LUC', NULL, 'BERNARD', NULL, '0200001', NULL, '2234567890123', NULL, 'A00001', 1, 2, '2399002000001', 'A', '1',
+  pack('C1$numrole{001}$premzone{BERNARD LUC}$deuxzone{}$troiszone{1 GRANDE RUE}$quatzone{}$cinqzone{99002 VILLEBELLE}$sixzone{}$Transapl1{}$coddr{P}$coddem{}$debmajic1{0200001}$NumSpi1{2234567890123}$premzone2{}$deuxzone2{}$troiszone2{}$quatzone2{}$cinqzone2{}$sixzone2{}$Transapl2{}$coddr2{}$coddem2{}$debmajic2{}$NumSpi2{}$dnupro{A00001}$ccpper{001}@C2$adrimpos{1 GRANDE RUE}$772$408$6$0$0$35$0$0$0$0$1215$0$numfact{2399002000001}@N1$600$600$600$600$600$600$0$600$600$0$0$0$0$0$0$271$12$30$6$2$2$0$72$3$10$0$0$0$0$0$0$0$0$0$0$0$408@P1$numimm{0001}$btq{}$libvoie{GRANDE RUE}$ccoriv{0005}$codeom{P}$125000$1800$1800$1800$0$1800$1800$1800$1800$452$27$58$0$4$4$6$225$772$0$0$0$0$0$0$0$0')),
+ (NULL, NULL, NULL, '002', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
+  pack('A2$serierole{002}$ccpper{001}$1800$452$1800$27$1800$58$0$0$0$0$1800$4$1800$4$1800$6$0$0$1800$225$0$0$0$0$0$0$0$0$0$0$0$toptaxteomi{N}@A3$600$271$600$12$600$30$0$0$0$0$600$2$600$2$600$2$600$6$600$72$600$3$10$0$0$0$0$35$0$stotlissagec{}$0$stotlissages{}$0$stotlissagei{}$0$stotlissaged{}$0$stotlissagef{}$0$stotlissagegp{}$0$stotlissageg{}$0$stotlissageh{}$0$stotlissageom{}$0@A4$0$0$0$0$0$0$0$0$0$0$0$0$0'));
