@@ -4,11 +4,8 @@
 ''' </summary>
 Public Class TfTests
 
-    ' The search panel as the user fills it: the debtor's name, then CommandBar(0). Under Mono,
-    ' SurIU's body runs with the culture of the test thread (the execution context flows through
-    ' Control.Invoke), not the UI thread's: the users' French settings are set here first.
+    ' The search panel as the user fills it: the debtor's name, then CommandBar(0).
     Private Shared Sub Chercher(ByVal nom As String)
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
         MDIDGI.CommandBar_Click(MDIDGI.CommandBar(1), EventArgs.Empty)
         MDIDGI.TFDebiteur.Text = nom
         MDIDGI.CommandBar_Click(MDIDGI.CommandBar(0), EventArgs.Empty)
