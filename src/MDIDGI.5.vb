@@ -157,7 +157,7 @@ Partial Friend Class MDIDGI
                 sDNUPLA = (FindControl(ActiveMdiChild, "dnupro").Text)
             End If
 
-            tbRech.TabPages("TabEntiteProp").Select()
+            tbRech.SelectedTab = tbRech.TabPages("TabEntiteProp")
             PropDNUPRO.Text = sDNUPLA
 
 
@@ -173,7 +173,7 @@ Partial Friend Class MDIDGI
                 sCCOSEC = ctlCCOSEC.Text
                 sDNUPLA = ctlDNUPLA.Text
 
-                tbRech.TabPages("TabEntiteParc").Select()
+                tbRech.SelectedTab = tbRech.TabPages("TabEntiteParc")
                 ParcCCOPRE.Text = sCCOPRE
                 ParcCCOSEC.Text = sCCOSEC
                 ParcDNUPLA.Text = sDNUPLA
@@ -196,7 +196,7 @@ Partial Friend Class MDIDGI
 
                 rsPDL = BD_AccesMsJet.MsJet_ExecReq(cnn, sRequete)
                 If Not rsPDL.EOF Then
-                    tbRech.TabPages("TabEntitePDL").Select()
+                    tbRech.SelectedTab = tbRech.TabPages("TabEntitePDL")
                     PDLCCOPRE.Text = LectEnreg.DORROREL_PrendreValeur(rsPDL.Fields("ccopre").Value)
                     PDLCCOSEC.Text = LectEnreg.DORROREL_PrendreValeur(rsPDL.Fields("ccosec").Value)
                     PDLDNUPLA.Text = LectEnreg.DORROREL_PrendreValeur(rsPDL.Fields("dnupla").Value)
@@ -217,7 +217,7 @@ Partial Friend Class MDIDGI
                 Dim sInvarl As String = Mid(ctlInvar.Text, 1, 3)
                 Dim sInvar As String = Mid(ctlInvar.Text, 4)
 
-                tbRech.TabPages("TabEntiteBati").Select()
+                tbRech.SelectedTab = tbRech.TabPages("TabEntiteBati")
                 BatiInseeInvar.Text = Replace(sInvarl, " ", "")
                 BatiInvar.Text = Replace(sInvar, " ", "")
             End If
@@ -320,7 +320,7 @@ RP:
         On Error Resume Next
         ViderChampRech()
 
-        tbRech.TabPages(TbHistoRech(idRech).CodeRech).Select()
+        tbRech.SelectedIndex = TbHistoRech(idRech).CodeRech
         ComboVille.SelectedIndex = TbHistoRech(idRech).CommuneRech
         lblRech.Text = (TbHistoRech(idRech).InfoRech)
 
@@ -401,6 +401,7 @@ RP:
         Dim tbinfo() As String
         Dim sNumCommune As String
         Dim sCodeCommune As String
+        Dim bChangement As Boolean
 
         If TypeCD <> "PUB" Then
             If ComboVille.SelectedIndex = -1 Then Exit Sub
@@ -430,6 +431,7 @@ RP:
                     ' DernCommune changes only after BD_ChangeConnection succeeds, so a failed
                     ' switch is tried again on the next selection.
                     DernCommune = sDBCourante
+                    bChangement = True
                     NumCommune = Strings.Right(tbinfo(1), 3)
                     ' The navigator must get the new connection before CommandBar(1) reloads the
                     ' entity controls, or they would read the previous commune's database.
@@ -444,9 +446,11 @@ RP:
             If TypeCD = "CAD" Then
                 ' Record lists from the previous commune are dropped before the street and code
                 ' tables are reloaded.
-                entiteBati.lstEnreg = Nothing
-                entiteParc.lstEnreg = Nothing
-                entiteVoie.lstEnreg = Nothing
+                If bChangement Then
+                    entiteBati.lstEnreg = Nothing
+                    entiteParc.lstEnreg = Nothing
+                    entiteVoie.lstEnreg = Nothing
+                End If
                 ChargeListeVoieCommuneCAD()
 
                 ChargeCodeRivoliCommuneCAD()

@@ -25,7 +25,7 @@ Partial Class MDIDGI
         entiteDep.TabIndex = 44
         entiteDep.Titre = "DépEnd Withance"
         entiteDep.TitreAffiche = False
-        entiteDep.Titrelst = "Nature|cconad|Surface réelle|dsvdep|localisation|asitet|Etat entretien|detent2"
+        entiteDep.Titrelst = "Nature|cconad|Surface réelle|dsudep|localisation|asitet|Etat entretien|detent2"
         entiteDep.TypeCD = "CAD"
         entiteDep.TypeFic = "BATI"
         entiteDep.Visible = False
@@ -151,7 +151,7 @@ Partial Class MDIDGI
         entiteImpSUF.TabIndex = 37
         entiteImpSUF.Titre = "Imposition"
         entiteImpSUF.TitreAffiche = True
-        entiteImpSUF.Titrelst = "Montant majoration|majposacom|Base Commune|bisufadcom|Base groupement|bisufadgrp|Base Département|bisufaddpt|Base Région|bisufadreg"
+        entiteImpSUF.Titrelst = "Montant majoration|majposacom|Base Commune|bisufadcom|Base groupement|bisufadgrp|Base Département|bisufaddep|Base Région|bisufadreg"
         entiteImpSUF.TypeCD = "CAD"
         entiteImpSUF.TypeFic = "NBAT"
         entiteImpSUF.Visible = False
@@ -613,7 +613,7 @@ Partial Class MDIDGI
         entiteExoSUF.TabIndex = 36
         entiteExoSUF.Titre = "Exonération"
         entiteExoSUF.TitreAffiche = True
-        entiteExoSUF.Titrelst = "Collectivité|ccoloc|Montant exonéré|vecexn|Revenu cadastral exonéré|recxnba|Exo temporaire|gnexts"
+        entiteExoSUF.Titrelst = "Collectivité|ccoloc|Montant exonéré|vecexn|Revenu cadastral exonéré|rcexnba|Exo temporaire|gnexts"
         entiteExoSUF.TypeCD = "CAD"
         entiteExoSUF.TypeFic = "NBAT"
         entiteExoSUF.Visible = False
