@@ -184,7 +184,7 @@ Partial Class frmImpPEV
 		Me._Label1_1.Name = "_Label1_1"
 		Me._Label1_1.Size = New System.Drawing.Size(627, 24)
 		Me._Label1_1.TabIndex = 11
-		Me._Label1_1.Text = "Valeur locative en valeur de l'année"
+		Me._Label1_1.Text = "VL de l'année"
 		'
 		'_Label1_2
 		'

@@ -171,6 +171,27 @@ Public Class CadTests
     End Sub
 
     <Fact>
+    Public Sub Grille_ExportWritesTheListToHtml()
+        Demarrer("CAD", "-s")
+        Dialogue = Sub(f As Form)
+                       DirectCast(f, frmGrille).CommandBar(2).PerformClick()
+                       f.Close()
+                   End Sub
+        Try
+            SurIU(Sub()
+                      File.Delete(ApicDec.GetTempPath & "FicheResultat.html")
+                      Chercher("TabEntiteParc", MDIDGI.ParcCCOSEC, "AB")
+                      Cliquer(MDIDGI.entiteParc.cmdEntite)
+                      Dim html As String = File.ReadAllText(ApicDec.GetTempPath & "FicheResultat.html")
+                      Assert.Contains("<TD>13</TD>", html)
+                      Assert.Contains("<TD>B001</TD>", html)
+                  End Sub)
+        Finally
+            Dialogue = Nothing
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub RechPlusCompte_SearchesTheOwner_AndTheResultsStay()
         Demarrer("CAD")
         SurIU(Sub()

@@ -43,8 +43,9 @@ Friend Module Programme
     Public Sub Demarrer(ByVal typeCD As String, Optional ByVal options As String = "")
         Dim commande As String = Echantillon(typeCD, options)
         SurIU(Sub()
+                  ' Disposed, not closed: closing MDIDGI ends the process (MDIDGI_FormClosed).
                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                      f.Close()
+                      f.Dispose()
                   Next
                   Form_Width = 0 : Form_Height = 0
                   DecrypterCommand(commande)
@@ -88,6 +89,8 @@ Friend Module Programme
                           Dim veille As New Windows.Forms.Timer With {.Interval = 100}
                           AddHandler veille.Tick, AddressOf Veiller
                           veille.Start()
+                          ' Mono's Send runs the body under the caller's culture.
+                          Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
                           Try
                               corps()
                               Application.DoEvents()
