@@ -74,19 +74,17 @@ Partial Module DORROREL_Util
         ilig = ilig + 1 : i = i + 1
         THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("")
         ilig = ilig + 1 : i = i + 1
-        ' Split with no delimiter cuts on spaces. Each list such as "nomcpt|nomprop1" therefore
-        ' stays one element that still contains its "|" separators.
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("nomcpt|nomprop1")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("nomcpt|nomprop1", "|")
         ilig = ilig + 1 : i = i + 1
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("nomsuitecpt|nomprop2")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("nomsuitecpt|nomprop2", "|")
         ilig = ilig + 1 : i = i + 1
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("compadrcpt|nomprop3")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("compadrcpt|nomprop3", "|")
         ilig = ilig + 1 : i = i + 1
         THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("numimmcpt")
         ilig = ilig + 1 : i = i + 1
         THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("libcomccpt")
         ilig = ilig + 1 : i = i + 1
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("codpostcpt|burdistri")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("codpostcpt|burdistri", "|")
 
 
         ilig = ilig + 1 : i = i + 1
@@ -99,15 +97,15 @@ Partial Module DORROREL_Util
 
         If Var_globales.BdService Then
             If j = True Then
-                THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("numSPI1|numSPI2")
+                THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("numSPI1|numSPI2", "|")
                 ilig = ilig + 1 : i = i + 1
             End If
         End If
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("ccodep|ccodir|ccocom|libcom|ifp")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("ccodep|ccodir|ccocom|libcom|ifp", "|")
         ilig = ilig + 1 : i = i + 1
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("numimm|btq|libvoie|ccoriv")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("numimm|btq|libvoie|ccoriv", "|")
         ilig = ilig + 1 : i = i + 1
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("ccdif|csect|ctresor")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("ccdif|csect|ctresor", "|")
         ilig = ilig + 1 : i = i + 1
         ' Without the service, the template line is replaced by an empty row. i still advances, so
         ' the following lines stay aligned with their fields.
@@ -115,15 +113,15 @@ Partial Module DORROREL_Util
         If Var_globales.BdService = False Then
             THRedev(ilig).txtLigne = "<TR></TR>" : THRedev(ilig).tbVal = Split("numrole")
         Else
-            THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("numfip|numfact|numrole")
+            THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("numfip|numfact|numrole", "|")
         End If
 
         ilig = ilig + 1 : i = i + 1
         ' numrole is listed again here. This row is always taken from the template, while the one
         ' above is emptied when there is no service.
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("anneetrait|numrole")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("anneetrait|numrole", "|")
         ilig = ilig + 1 : i = i + 1
-        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("codtax|totpers|ERA")
+        THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("codtax|totpers|ERA", "|")
         ilig = ilig + 1 : i = i + 1
         THRedev(ilig).TypeLigne = "1" : THRedev(ilig).txtLigne = sLib(i) : THRedev(ilig).tbVal = Split("")
 
@@ -138,10 +136,10 @@ Partial Module DORROREL_Util
             THDetail(ilig).TypeLigne = "1" : THDetail(ilig).txtLigne = sLib(i) : THDetail(ilig).tbVal = Split("")
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1" : THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("txcom|txsynd|txgrp|tauxtse|txgemapi")
+            THDetail(ilig).tbVal = Split("txcom|txsynd|txgrp|tauxtse|txgemapi", "|")
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1" : THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("basecom|basesynd|basegrp|basetse|basegemapi|cotistsegp")
+            THDetail(ilig).tbVal = Split("basecom|basesynd|basegrp|basetse|basegemapi|cotistsegp", "|")
             ilig = ilig + 1 : i = i + 1
             ' tbVal is not set for this line, so it keeps its ReDim default rather than an empty
             ' list.
@@ -150,56 +148,51 @@ Partial Module DORROREL_Util
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("agbcom|agbsynd|agbgrp|agbtse|agbgemapi")
+            THDetail(ilig).tbVal = Split("agbcom|agbsynd|agbgrp|agbtse|agbgemapi", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("apaccom|apacsynd|apacgrp|apactse|apacgemapi|vllocprincthpthe")
+            THDetail(ilig).tbVal = Split("apaccom|apacsynd|apacgrp|apactse|apacgemapi|vllocprincthpthe", "|")
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("asbcom|asbsynd|asbgrp|asbtse|asbgemapi")
+            THDetail(ilig).tbVal = Split("asbcom|asbsynd|asbgrp|asbtse|asbgemapi", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("ashcom|ashsynd|ashgrp|ashtse|ashgemapi|vldpt")
+            THDetail(ilig).tbVal = Split("ashcom|ashsynd|ashgrp|ashtse|ashgemapi|vldpt", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("vlcom|vlsynd|vlgrp|vltse|vlgemapi|esttsenouv")
+            THDetail(ilig).tbVal = Split("vlcom|vlsynd|vlgrp|vltse|vlgemapi|esttsenouv", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("vlcomad|vlsyndad|vlniad|vlgemapiad")
+            THDetail(ilig).tbVal = Split("vlcomad|vlsyndad|vlniad|vlgemapiad", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("vlcomad65|vlsyndad65|vlniad65|vlgemapiad65")
+            THDetail(ilig).tbVal = Split("vlcomad65|vlsyndad65|vlniad65|vlgemapiad65", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("totcotiscommajo|cotissynd|cotisgrp|cotistse|cotisgemapi")
+            THDetail(ilig).tbVal = Split("totcotiscommajo|cotissynd|cotisgrp|cotistse|cotisgemapi", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("cotiscomlissee|cotissyndlissee|cotisgrplissee|cotistselissee|cotisgemapilissee")
+            THDetail(ilig).tbVal = Split("cotiscomlissee|cotissyndlissee|cotisgrplissee|cotistselissee|cotisgemapilissee", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("mntmajo20ths|paslissage")
-
-            ilig = ilig + 1 : i = i + 1
-            THDetail(ilig).TypeLigne = "1"
-            THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("")
+            THDetail(ilig).tbVal = Split("mntmajo20ths|paslissage", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
@@ -209,12 +202,17 @@ Partial Module DORROREL_Util
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("totcotisbrute|mtpayer")
+            THDetail(ilig).tbVal = Split("")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("mtfrais|mntdegrev|mtinf12")
+            THDetail(ilig).tbVal = Split("totcotisbrute|mtpayer", "|")
+
+            ilig = ilig + 1 : i = i + 1
+            THDetail(ilig).TypeLigne = "1"
+            THDetail(ilig).txtLigne = sLib(i)
+            THDetail(ilig).tbVal = Split("mtfrais|mntdegrev|mtinf12", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
@@ -244,17 +242,17 @@ Partial Module DORROREL_Util
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("natloc1|natloc2|natloc3|natloc4")
+            THDetail(ilig).tbVal = Split("natloc1|natloc2|natloc3|natloc4", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("invarloc1|invarloc2|invarloc3|invarloc4")
+            THDetail(ilig).tbVal = Split("invarloc1|invarloc2|invarloc3|invarloc4", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("vlloc1|vlloc2|vlloc3|vlloc4")
+            THDetail(ilig).tbVal = Split("vlloc1|vlloc2|vlloc3|vlloc4", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
@@ -275,23 +273,23 @@ Partial Module DORROREL_Util
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("txcom|txsynd|txgrp|ttse|thtse|txgemapithlv|mtfrais")
+            THDetail(ilig).tbVal = Split("txcom|txsynd|txgrp|ttse|thtse|txgemapithlv|mtfrais", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("basecom|basesynd|basegrp|vltse|vltse2|vllocsec|TotPrelev")
+            THDetail(ilig).tbVal = Split("basecom|basesynd|basegrp|vltse|vltse2|vllocsec|TotPrelev", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("cotiscom|cotissynd|cotisgrp|cotistse|cotistsegp|cotisgemapi|totrecouv")
+            THDetail(ilig).tbVal = Split("cotiscom|cotissynd|cotisgrp|cotistse|cotistsegp|cotisgemapi|totrecouv", "|")
 
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
             THDetail(ilig).txtLigne = sLib(i)
-            THDetail(ilig).tbVal = Split("nblocthlv|esttsenouv|mtinf12")
+            THDetail(ilig).tbVal = Split("nblocthlv|esttsenouv|mtinf12", "|")
 
             ilig = ilig + 1 : i = i + 1
             THDetail(ilig).TypeLigne = "1"
@@ -315,7 +313,7 @@ Partial Module DORROREL_Util
             For f = 1 To 10
                 THDetail(ilig).TypeLigne = "1"
                 THDetail(ilig).txtLigne = sLib(i)
-                THDetail(ilig).tbVal = Split("invarocc" & f & "|natureocc" & f & "|valbruteocc" & f)
+                THDetail(ilig).tbVal = Split("invarocc" & f & "|natureocc" & f & "|valbruteocc" & f, "|")
 
                 ilig = ilig + 1 : i = i + 1
             Next

@@ -290,7 +290,16 @@ Partial Friend Class MDIDGI
                 MaEntite = entiteTHCommuneAgregat
 
             Case "frmAbattementsTH"
+                MonEcran = frmAbattementsTH
+                AutrePageCD = entiteTHAbattements.CodeEnreg
+                Compteur2 = DORROREL_Util.ChercherDescription(AutrePageCD, "TH")
+                MaEntite = entiteTHAbattements
+
             Case "frmAbattementsTHReforme"
+                MonEcran = frmAbattementsTHReforme
+                AutrePageCD = entiteTHAbattementsReforme.CodeEnreg
+                Compteur2 = DORROREL_Util.ChercherDescription(AutrePageCD, "TH")
+                MaEntite = entiteTHAbattementsReforme
 
             Case "frmContribuableTP"
                 MonEcran = frmContribuableTP

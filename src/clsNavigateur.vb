@@ -188,6 +188,11 @@ Friend Class clsNavigateur
                         Critere = MajCritere(TmpBuf, Arguments)
                         rsAbattementsTH = MsJet_ExecReq(mvarBD, Critere)
                     End If
+                    If mvarEntiteEntree <> "entiteTHAbattementsReforme" Then
+                        TmpBuf = (ReqAbattementsReformeTH)
+                        Critere = MajCritere(TmpBuf, Arguments)
+                        rsAbattementsReformeTH = MsJet_ExecReq(mvarBD, Critere)
+                    End If
                 Case "TP"
                     If mvarEntiteEntree <> "entiteTPContribuable" Then
                         TmpBuf = (ReqRedevableTP)
@@ -294,8 +299,10 @@ Err_Renamed:
                 RecupRecordset = rsCommuneIFPTH
 
             Case "entiteTHAbattements"
+                RecupRecordset = rsAbattementsTH
 
             Case "entiteTHAbattementsReforme"
+                RecupRecordset = rsAbattementsReformeTH
 
             Case "entiteTHCommuneAgregat"
                 RecupRecordset = rsCommuneAgregatTH
@@ -1008,6 +1015,10 @@ Err_Renamed:
                     mvarLstEntite(i) = "entiteTHCommune"
                     i = i + 1
                     mvarLstEntite(i) = "entiteTHCommuneAgregat"
+                    i = i + 1
+                    mvarLstEntite(i) = "entiteTHAbattements"
+                    i = i + 1
+                    mvarLstEntite(i) = "entiteTHAbattementsReforme"
 
                     ReDim Preserve mvarLstEntite(i + 1)
                     mvarNbEntite = i

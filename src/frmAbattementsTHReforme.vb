@@ -51,7 +51,6 @@ Friend Class frmAbattementsTHReforme
 		If typgrp.Text = "0" Then
 			typgrp.Text = ""
 		End If
-		Close()
 	End Sub
 	
 	''' <summary>

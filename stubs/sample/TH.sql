@@ -1,15 +1,22 @@
 -- Sample delivery, housing tax (TH): rows of the commune databases (layout and marks: see CAD.sql).
--- Minimal rows for the start and a first search; the memos hold only the record codes that the
--- entities look for, their fields come with the description rows of src/Schema/desc_TH.sql.
+-- Memos in the order of src/Schema/desc_TH.sql, every field present (empty ones as "$$").
+-- Per commune: the commune row (numtax 0: A1 commune of the IFP, A4 its vacant housing), the
+-- aggregate row (numtax NULL: A2 abatements, A3 aggregates, A4), then the articles:
+--   DURAND MARIE  housing tax, role code DT (total relief), occupants and capping (P3, P4)
+--   MARTIN PIERRE housing tax, capped, two locals and two names
+--   DURAND PAUL   vacant housing (THLV): C1@P1@P5; origin of the THLV "C" (commune)
+-- so that "DURAND" finds two articles, and "LILAS" two addresses.
 
 -- @db BD99001
-INSERT INTO TH (numtax, ifp, libcom, nomcpt, accesNom1, libvoie, numimm, ccoriv, ccdif, csect, memo) VALUES
- (0, '001', 'SAINT-EXEMPLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, pack('A1')),
- (NULL, '001', 'SAINT-EXEMPLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, pack('A2@A3')),
- (1, '001', NULL, 'DURAND MARIE', 'DURAND', 'RUE DES LILAS', '0012', '0010', 1, 1, pack('C1@P1')),
- (2, '001', NULL, 'MARTIN PIERRE', 'MARTIN', 'CHEMIN DU MOULIN', '0003', '0020', 1, 1, pack('C1@P1'));
+INSERT INTO TH (numtax, ifp, libcom, nomcpt, nomsuitecpt, accesNom1, accesNom2, libvoie, numimm, btq, ccoriv, ccdif, csect, invarloc1, invarloc2, numfact, numfip, numSpi1, codtax, codrol, memo) VALUES
+ (0, '001', 'SAINT-EXEMPLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, pack('A1$0$DDFIP EXEMPLE$G$1$12$CC DU PAYS EXEMPLE$001$20230831$20231115$$$$2150$$0850$0032$$$$0045$$3000$$10000$@A4$C$C$0032$$0045$$3200$688$$$$$3200$10$$$3200$14$36$$748')),
+ (NULL, '001', 'SAINT-EXEMPLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, pack('A2$4500$4500$$15$10$15$$$$$$$$10$10$15$$$15$10$15$$$$$$$$675$450$675$$$$$$450$450$675$$675$450$675$$$$$$675$450$675$$2100$$0820$0030$0040$660$440$660$$$$$$$$440$440$660$$$660$440$660$$$660$440$660$$@A3$5600$1204$$$5600$476$$$5600$18$$$$$5600$25$$17$$$870$870$0$$$$$$$$$$@A4$C$C$0032$$0045$$3200$688$$$$$3200$10$$$3200$14$36$$748')),
+ (1, '001', NULL, 'DURAND MARIE', NULL, 'DURAND MARIE', NULL, 'RUE DES LILAS', '0012', NULL, '0010', 1, 1, '0010123456X', NULL, '2300000101', '0001', '1234567890123', 'S', 'DT', pack('C1$DURAND MARIE$$$12 RUE DES LILAS$SAINT-EXEMPLE$99100$SAINT-EXEMPLE$DURAND MARIE$$$$12@P1$001$S$2$$DT$870$$$$$$862$8$$$$0$2150$$0850$0032$0045$2800$$2800$2800$2800$@P2$675$$450$675$675$900$$900$900$900$4500$$$$$$$$$$$$4500$$4500$4500$4500$$$$$$$$$$602$$238$9$13$$$$$$$$MA$$$$0010123456X$$$$4500$$$@P3$3$DT$$DURAND MARIE$R$2021$150$9800$DURAND ALAIN$C$2021$100$4200$$$$$$$$$$@P4$1$$138$138$$$$$870$$$0$0')),
+ (2, '001', NULL, 'MARTIN PIERRE', NULL, 'MARTIN PIERRE', 'MARTIN JEANNE', 'CHEMIN DU MOULIN', '0003', 'B', '0020', 1, 1, '0020123456Y', '0020123457Z', '2300000102', '0002', '1234567890124', 'S', NULL, pack('C1$MARTIN PIERRE$$$3 CHEMIN DU MOULIN$SAINT-EXEMPLE$99100$SAINT-EXEMPLE$MARTIN PIERRE$MARTIN JEANNE$$$12@P1$001$S$0$$$150$$$$$$1152$12$$$$1014$2150$$0850$0032$0045$2800$$2800$2800$2800$@P2$675$$450$675$675$$$$$$3475$$$$$$$$$$$$3475$$3475$3475$3475$$$$$$$$$$602$$238$9$13$$$$$$$$MA$DE$$$0020123456Y$0020123457Z$$$3200$275$$@P3$2$$$MARTIN PIERRE$R$2021$200$31500$$$$$$$$$$$$$$$@P4$$$$$$$$$1164$75$75$1014$150')),
+ (3, '001', NULL, 'DURAND PAUL', NULL, 'DURAND PAUL', NULL, 'RUE DES LILAS', '0014', NULL, '0010', 1, 1, '0010654321A', NULL, '2300000103', '0003', '1234567890125', 'V', NULL, pack('C1$DURAND PAUL$$$5 AVENUE DU PORT$PORT-EXEMPLE$99200$PORT-EXEMPLE$DURAND PAUL$$$$12@P1$001$V$$$$$$$$$$712$36$$$$748$$$$$$$$$$$@P5$3200$$1$$688$$$10$$14$748$0010654321A$AP$3200$$$$$$$$$$$$$$$$$$$$$$$$$$$'));
 
 -- @db BD99002
-INSERT INTO TH (numtax, ifp, libcom, nomcpt, accesNom1, libvoie, numimm, ccoriv, ccdif, csect, memo) VALUES
- (0, '002', 'VILLEBELLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, pack('A1')),
- (1, '002', NULL, 'BERNARD LUC', 'BERNARD', 'PLACE DE LA MAIRIE', '0001', '0005', 1, 2, pack('C1@P1'));
+INSERT INTO TH (numtax, ifp, libcom, nomcpt, nomsuitecpt, accesNom1, accesNom2, libvoie, numimm, btq, ccoriv, ccdif, csect, invarloc1, invarloc2, numfact, numfip, numSpi1, codtax, codrol, memo) VALUES
+ (0, '002', 'VILLEBELLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, pack('A1$0$DDFIP EXEMPLE$G$$$$001$20230831$20231115$$$$1875$$$0028$$$$$$2500$$10000$@A4$C$$$$$$$$$$$$$$$$$$$$')),
+ (NULL, '002', 'VILLEBELLE', NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, pack('A2$3900$$$15$10$15$$$$$$$$$$$$$$$$$$$$$$$585$390$585$$$$$$$$$$$$$$$$$$$$$$1800$$$$$$$$$$$$$$$$$$$$$$$$$$$$$@A3$2100$394$$$$$$$2100$6$$$$$$$$4$$$404$$$$$$$$$$$$@A4$C$$$$$$$$$$$$$$$$$$$$')),
+ (1, '002', NULL, 'BERNARD LUC', NULL, 'BERNARD LUC', NULL, 'PLACE DE LA MAIRIE', '0001', NULL, '0005', 1, 2, '0005111111B', NULL, '2300000201', '0001', '1234567890201', 'S', NULL, pack('C1$BERNARD LUC$$$1 PLACE DE LA MAIRIE$VILLEBELLE$99300$VILLEBELLE$BERNARD LUC$$$$31@P1$001$S$1$$$$$$$$$400$4$$$$404$1875$$$0028$$2100$$$2100$$@P2$585$$$$$390$$$$$$$$$$$$$$$$$3075$$$3075$$$$$$$$$$$394$$$6$$$$$$$$$AP$$$$0005111111B$$$$3075$$$'));
