@@ -87,4 +87,56 @@ Partial Friend Class frmCotisIFER
 
 #End Region
 
+    'Init des libelles
+    Private Sub frmCotisIFER_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        redimFait = False
+        'Limite des zones de saisie
+        MajCtrlTexte(Me, "TP", "P1", False, redimFait, False)
+        MajCtrlTexte(Me, "TP", "P2", False, redimFait, False)
+        MajCtrlTexte(Me, "TP", "P3", False, redimFait, False)
+        MajCtrlTexte(Me, "TP", "P4", False, redimFait, False)
+        MajCtrlTexte(Me, "TP", "C1", False, redimFait, False)
+        MajCtrlTexte(Me, "TP", "C2", False, redimFait, False)
+    End Sub
+
+    Public Sub PostTraitement()
+        On Error Resume Next
+        Dim Tableau() As TypeTbMemo
+        Dim Rang, i As Integer
+        ChargerTauxTP(Me)
+        Tableau = Microsoft.VisualBasic.Compatibility.VB6.CopyArray(MDIDGI.entiteTPCotisIFER.memo)
+        ChargerForm(ChercherDescription("C1", "TP"), 0, Me, Tableau, Nothing)
+        'Chargement des pages TP de pied : le dernier enregistrement P3, puis P4
+        For Each CodeP As String In New String() {"P3", "P4"}
+            Rang = -1
+            For i = 0 To UBound(Tableau)
+                If Tableau(i).CodeEnreg = CodeP Then Rang = i
+            Next i
+            If Rang >= 0 Then ChargerForm(ChercherDescription(CodeP, "TP"), Rang, Me, Tableau, Nothing)
+        Next
+        ' Panels and clearing run after the values are loaded, so fields the recipient must not
+        ' receive end up empty.
+        tbInfo_SelectedIndexChanged(tbInfo, New System.EventArgs())
+        GestionTPCFE(Me)
+    End Sub
+
+    Private Sub tbInfo_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tbInfo.SelectedIndexChanged
+        ' One panel per tab, shown alone; the pages' TabIndex follows their order in tbInfo.
+        frmIFERDEF.Visible = False
+        frmIFERGquaterB.Visible = False
+        frmIFERA.Visible = False
+        frmIFERquaterA.Visible = False
+        Select Case tbInfo.SelectedIndex
+            Case TabIFERDEF.TabIndex
+                frmIFERDEF.Visible = True
+            Case TabIFERGquaterB.TabIndex
+                frmIFERGquaterB.Visible = True
+            Case TabIFERHA.TabIndex
+                frmIFERA.Visible = True
+            Case TabIFERA.TabIndex
+                frmIFERquaterA.Visible = True
+        End Select
+        Call privGestionTPCFE()
+    End Sub
+
 End Class
