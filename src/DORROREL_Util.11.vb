@@ -32,14 +32,14 @@ Partial Module DORROREL_Util
                                     ' text is replaced before the later entries.
                                     frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Text = "" 'on efface la saisie de l'écran
                                 End If
-                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font = "Arial" 'pour voir si on rentre dans la boucle
-                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).FontSize = 8
-                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).FontBold = True
+                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font = VB6.FontChangeName(frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font, "Arial") 'pour voir si on rentre dans la boucle
+                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font = VB6.FontChangeSize(frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font, 8)
+                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font = VB6.FontChangeBold(frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font, True)
                             Else
                                 frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Text = sVal(j)
-                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font = "Arial" 'pour voir si on rentre dans la boucle
-                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).FontSize = 8
-                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).FontBold = False
+                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font = VB6.FontChangeName(frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font, "Arial") 'pour voir si on rentre dans la boucle
+                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font = VB6.FontChangeSize(frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font, 8)
+                                frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font = VB6.FontChangeBold(frm.Controls(Mid(frm.Controls(iCtrl).Name, 1, Len(frm.Controls(iCtrl).Name) - 2) & "C" & j + 1).Font, False)
                             End If
                         Next j
                     Else ' only one item

@@ -461,6 +461,7 @@ PBID:
                 Exit For
             End If
         Next i
+        rang = champtrouve
 
         ' recup du champtype dans bconf
         On Error Resume Next

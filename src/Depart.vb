@@ -709,7 +709,10 @@ err_:
                 MDIDGI.Navigateur.EntiteEntree = "entiteIRRedevable"
                 MDIDGI.UpdateCaption("VisuSolmeVan - IMPOT SUR LE REVENU ")
 
-                MDIDGI.tbRech.TabPages.Item("TabEntiteIRRedevable").Select()
+                MDIDGI.tbRech.SelectedIndex = MDIDGI.tbRech.TabPages.Item("TabEntiteIRRedevable").TabIndex
+                ' IRCommune (with its own label) takes the place of the commune combos.
+                MDIDGI.ComboVille.Visible = False
+                MDIDGI.ComboInsee.Visible = False
                 MDIDGI.CommandBar.Item(3).Visible = False 'ds Mode 1280 la barre est inutile
                 MDIDGI.CommandBar.Item(2).Left = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(MDIDGI.CommandBar.Item(2).Left) + 540)
                 'barre de boutons du cadre de recheerche+

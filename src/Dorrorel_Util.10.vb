@@ -57,9 +57,9 @@ Partial Module DORROREL_Util
         For i = 0 To UBound(TbMemo(NumVar).tbVal)
             Ctrl = Nothing
             Ctrl = FindControl(frm, TbNomChamps(indChampBConf).TbParam(i))
-            Titval = TbFormatChamps(NumVar).TbParam(i)
-            Tabcar = TbNatureChamps(NumVar).TbParam(i)
-            ChargerTypeCtrl(Ctrl, TbMemo(NumVar).tbVal(i), Tabcar, Titval, TbNomChamps(NumVar).CodeEnreg, TbNomChamps(NumVar).CodeFic)
+            Titval = TbFormatChamps(indChampBConf).TbParam(i)
+            Tabcar = TbNatureChamps(indChampBConf).TbParam(i)
+            ChargerTypeCtrl(Ctrl, TbMemo(NumVar).tbVal(i), Tabcar, Titval, TbNomChamps(indChampBConf).CodeEnreg, TbNomChamps(indChampBConf).CodeFic)
         Next i
         Exit Sub
 TrtErreur: 

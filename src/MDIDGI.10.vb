@@ -106,7 +106,8 @@ Partial Friend Class MDIDGI
                 MajEntiteDepuisGrille()
                 ' Cacher la feuille de recup pour soulager le CPU.
                 objFICHE.Hide()
-                ChargeEcran(objFICHE1bis.Name, numENR)
+                ' The second half reads the memo record the entity has just loaded, not record numENR.
+                ChargeEcran(objFICHE1bis.Name, curNumEnr)
                 'on insere un saut de page pour prochaine entite
                 If numENR > 1 Then PrintLine(IDFICIR, "<p style=""page-break-after:always"">&nbsp;</p>")
                 'général

@@ -463,7 +463,6 @@ Partial Class MDIDGI
 		Me.IRPrenom.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.IRPrenom.Size = New System.Drawing.Size(82, 22)
 		Me.IRPrenom.TabIndex = 180
-		Me.IRPrenom.Visible = False
 		Me.IRnsco.AcceptsReturn = True
 		Me.IRnsco.BackColor = System.Drawing.SystemColors.Window
 		Me.IRnsco.Cursor = System.Windows.Forms.Cursors.IBeam
@@ -474,7 +473,6 @@ Partial Class MDIDGI
 		Me.IRnsco.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.IRnsco.Size = New System.Drawing.Size(75, 22)
 		Me.IRnsco.TabIndex = 176
-		Me.IRnsco.Visible = False
 		Me.IRNumVoie.AcceptsReturn = True
 		Me.IRNumVoie.BackColor = System.Drawing.SystemColors.Window
 		Me.IRNumVoie.Cursor = System.Windows.Forms.Cursors.IBeam
@@ -496,7 +494,6 @@ Partial Class MDIDGI
 		Me.IRRedevable.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.IRRedevable.Size = New System.Drawing.Size(82, 22)
 		Me.IRRedevable.TabIndex = 163
-		Me.IRRedevable.Visible = False
 		Me.IRbtq.AcceptsReturn = True
 		Me.IRbtq.BackColor = System.Drawing.SystemColors.Window
 		Me.IRbtq.Cursor = System.Windows.Forms.Cursors.IBeam
@@ -537,7 +534,6 @@ Partial Class MDIDGI
 		Me.lbl_IRPrenom.Size = New System.Drawing.Size(43, 18)
 		Me.lbl_IRPrenom.TabIndex = 181
 		Me.lbl_IRPrenom.Text = "Prénom"
-		Me.lbl_IRPrenom.Visible = False
 		Me.lbl_IRCdi.BackColor = System.Drawing.Color.Transparent
 		Me.lbl_IRCdi.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lbl_IRCdi.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -548,7 +544,6 @@ Partial Class MDIDGI
 		Me.lbl_IRCdi.Size = New System.Drawing.Size(96, 18)
 		Me.lbl_IRCdi.TabIndex = 179
 		Me.lbl_IRCdi.Text = "SIP/CDI"
-		Me.lbl_IRCdi.Visible = False
 		Me.lbl_IRnsco.BackColor = System.Drawing.Color.Transparent
 		Me.lbl_IRnsco.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lbl_IRnsco.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -559,7 +554,6 @@ Partial Class MDIDGI
 		Me.lbl_IRnsco.Size = New System.Drawing.Size(73, 18)
 		Me.lbl_IRnsco.TabIndex = 177
 		Me.lbl_IRnsco.Text = "N° FIP"
-		Me.lbl_IRnsco.Visible = False
 		Me.lbl_IRLibVoie.BackColor = System.Drawing.Color.Transparent
 		Me.lbl_IRLibVoie.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lbl_IRLibVoie.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -570,7 +564,6 @@ Partial Class MDIDGI
 		Me.lbl_IRLibVoie.Size = New System.Drawing.Size(79, 15)
 		Me.lbl_IRLibVoie.TabIndex = 170
 		Me.lbl_IRLibVoie.Text = "Libellé voie"
-		Me.lbl_IRLibVoie.Visible = False
 		Me.lbl_IRNumVoie.BackColor = System.Drawing.Color.Transparent
 		Me.lbl_IRNumVoie.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lbl_IRNumVoie.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -592,7 +585,6 @@ Partial Class MDIDGI
 		Me.lbl_IRCommune.Size = New System.Drawing.Size(149, 15)
 		Me.lbl_IRCommune.TabIndex = 168
 		Me.lbl_IRCommune.Text = "Commune"
-		Me.lbl_IRCommune.Visible = False
 		Me.lbl_IRRedevable.BackColor = System.Drawing.Color.Transparent
 		Me.lbl_IRRedevable.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lbl_IRRedevable.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -603,7 +595,6 @@ Partial Class MDIDGI
 		Me.lbl_IRRedevable.Size = New System.Drawing.Size(43, 18)
 		Me.lbl_IRRedevable.TabIndex = 167
 		Me.lbl_IRRedevable.Text = "Nom"
-		Me.lbl_IRRedevable.Visible = False
 		Me.lbl_IRbtq.BackColor = System.Drawing.Color.Transparent
 		Me.lbl_IRbtq.Cursor = System.Windows.Forms.Cursors.Default
 		Me.lbl_IRbtq.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -657,7 +648,6 @@ Partial Class MDIDGI
 		Me.PUBLibVoie.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.PUBLibVoie.Size = New System.Drawing.Size(381, 24)
 		Me.PUBLibVoie.TabIndex = 222
-		Me.PUBLibVoie.Visible = False
 		Me.PUBprenom.AcceptsReturn = True
 		Me.PUBprenom.BackColor = System.Drawing.SystemColors.Window
 		Me.PUBprenom.Cursor = System.Windows.Forms.Cursors.IBeam
@@ -689,7 +679,6 @@ Partial Class MDIDGI
 		Me.PUBCodVoie.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.PUBCodVoie.Size = New System.Drawing.Size(98, 22)
 		Me.PUBCodVoie.TabIndex = 186
-		Me.PUBCodVoie.Visible = False
 		Me.PUBbtq.AcceptsReturn = True
 		Me.PUBbtq.BackColor = System.Drawing.SystemColors.Window
 		Me.PUBbtq.Cursor = System.Windows.Forms.Cursors.IBeam
@@ -700,7 +689,6 @@ Partial Class MDIDGI
 		Me.PUBbtq.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.PUBbtq.Size = New System.Drawing.Size(32, 22)
 		Me.PUBbtq.TabIndex = 185
-		Me.PUBbtq.Visible = False
 		Me.PUBRedevable.AcceptsReturn = True
 		Me.PUBRedevable.BackColor = System.Drawing.SystemColors.Window
 		Me.PUBRedevable.Cursor = System.Windows.Forms.Cursors.IBeam
@@ -721,7 +709,6 @@ Partial Class MDIDGI
 		Me.PUBNumVoie.RightToLeft = System.Windows.Forms.RightToLeft.No
 		Me.PUBNumVoie.Size = New System.Drawing.Size(44, 22)
 		Me.PUBNumVoie.TabIndex = 184
-		Me.PUBNumVoie.Visible = False
 		Me._Label2_50.BackColor = System.Drawing.Color.Transparent
 		Me._Label2_50.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Label2_50.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -743,7 +730,6 @@ Partial Class MDIDGI
 		Me.Label12.Size = New System.Drawing.Size(79, 15)
 		Me.Label12.TabIndex = 159
 		Me.Label12.Text = "Code Voie"
-		Me.Label12.Visible = False
 		Me.Label9.BackColor = System.Drawing.Color.Transparent
 		Me.Label9.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Label9.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -754,7 +740,6 @@ Partial Class MDIDGI
 		Me.Label9.Size = New System.Drawing.Size(46, 15)
 		Me.Label9.TabIndex = 158
 		Me.Label9.Text = "b,t,q"
-		Me.Label9.Visible = False
 		Me._Label2_39.BackColor = System.Drawing.Color.Transparent
 		Me._Label2_39.Cursor = System.Windows.Forms.Cursors.Default
 		Me._Label2_39.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -789,7 +774,6 @@ Partial Class MDIDGI
 		Me._Label2_36.TabIndex = 155
 		Me._Label2_36.Text = "N°"
 		Me._Label2_36.TextAlign = System.Drawing.ContentAlignment.TopCenter
-		Me._Label2_36.Visible = False
 		Me.Label8.BackColor = System.Drawing.Color.Transparent
 		Me.Label8.Cursor = System.Windows.Forms.Cursors.Default
 		Me.Label8.Font = New System.Drawing.Font("Comic Sans MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -800,7 +784,6 @@ Partial Class MDIDGI
 		Me.Label8.Size = New System.Drawing.Size(79, 15)
 		Me.Label8.TabIndex = 154
 		Me.Label8.Text = "Libellé voie"
-		Me.Label8.Visible = False
 		Me.frmRechentiteParc.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(254, Byte), Integer), CType(CType(215, Byte), Integer))
 		Me.frmRechentiteParc.Controls.Add(ParcDNUPLA)
 		Me.frmRechentiteParc.Controls.Add(ParcCCOPRE)

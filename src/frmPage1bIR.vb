@@ -22,6 +22,6 @@ Friend Class frmPage1bIR
 	
 	Private Sub PagePrecedente_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PagePrecedente.Click
 		' Goes back to the notice's first page.
-		MDIDGI.ChargeEcran("frmPage1IR", 1)
+		MDIDGI.ChargeEcran("frmPage1IR", MDIDGI.curNumEnr)
 	End Sub
 End Class

@@ -25,6 +25,6 @@ Friend Class frmPage2bIR
 	
 	Private Sub PagePrecedente_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PagePrecedente.Click
         ' Goes back to the start of the notice rather than closing this page.
-        MDIDGI.ChargeEcran("frmPage2IR", 2)
+        MDIDGI.ChargeEcran("frmPage2IR", MDIDGI.curNumEnr)
     End Sub
 End Class

@@ -20,7 +20,7 @@ Partial Friend Class frmPage3bIR
 
     Private Sub PagePrecedente_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PagePrecedente.Click
         ' The notice's start page is frmPage3IR, loaded through MDIDGI.
-        MDIDGI.ChargeEcran("frmPage3IR", 3)
+        MDIDGI.ChargeEcran("frmPage3IR", MDIDGI.curNumEnr)
     End Sub
 
 End Class

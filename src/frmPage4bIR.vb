@@ -25,7 +25,7 @@ Friend Class frmPage4bIR
 	Private Sub PagePrecedente_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PagePrecedente.Click
 
 		' Navigation goes through the MDI parent, not through this form.
-		MDIDGI.ChargeEcran("frmPage4IR", 4)
+		MDIDGI.ChargeEcran("frmPage4IR", MDIDGI.curNumEnr)
 
 	End Sub
 End Class

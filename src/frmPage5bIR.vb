@@ -30,6 +30,6 @@ Friend Class frmPage5bIR
 	''' </summary>
 	Private Sub PagePrecedente_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PagePrecedente.Click
 		' 16/03/2010 : Bouton pour revenir au debut de l'avis
-		MDIDGI.ChargeEcran("frmPage5IR", 5)
+		MDIDGI.ChargeEcran("frmPage5IR", MDIDGI.curNumEnr)
 	End Sub
 End Class

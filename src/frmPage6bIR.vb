@@ -20,7 +20,7 @@ Friend Class frmPage6bIR
 
     Private Sub PagePrecedente_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PagePrecedente.Click
 
-        MDIDGI.ChargeEcran("frmPage6IR", 6)
+        MDIDGI.ChargeEcran("frmPage6IR", MDIDGI.curNumEnr)
 
     End Sub
 

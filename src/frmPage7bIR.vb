@@ -20,7 +20,7 @@ Partial Friend Class frmPage7bIR
 
     ' Retour sur la page 7
     Private Sub PagePrecedente_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles PagePrecedente.Click
-        MDIDGI.ChargeEcran("frmPage7IR", 7)
+        MDIDGI.ChargeEcran("frmPage7IR", MDIDGI.curNumEnr)
     End Sub
 
 End Class

@@ -18,7 +18,7 @@ Friend Class frmPage8bIR
     End Sub
 
     Private Sub PagePrecedente_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PagePrecedente.Click
-        ' Navigation goes through MDIDGI, which loads frmPage8IR as screen 8.
-        MDIDGI.ChargeEcran("frmPage8IR", 8)
+        ' Navigation goes through MDIDGI, which loads frmPage8IR on the record this page shows.
+        MDIDGI.ChargeEcran("frmPage8IR", MDIDGI.curNumEnr)
     End Sub
 End Class

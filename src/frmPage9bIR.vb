@@ -39,7 +39,7 @@ Friend Class frmPage9bIR
 
     Private Sub PagePrecedente_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PagePrecedente.Click
 
-        MDIDGI.ChargeEcran("frmPage9IR", 9)
+        MDIDGI.ChargeEcran("frmPage9IR", MDIDGI.curNumEnr)
 
     End Sub
 End Class

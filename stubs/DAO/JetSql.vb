@@ -43,6 +43,8 @@ Namespace DAO
                         ' LEFT and RIGHT are join words to SQLite: those two calls take other names.
                         Dim nom As String = unites(unites.Count - 1)
                         If nom.ToUpperInvariant() = "LEFT" OrElse nom.ToUpperInvariant() = "RIGHT" Then nom = "jet" & nom
+                        ' Jet's UCase is SQLite's upper.
+                        If nom.ToUpperInvariant() = "UCASE" Then nom = "upper"
                         unites(unites.Count - 1) = nom & groupe
                     Else
                         unites.Add(groupe)
