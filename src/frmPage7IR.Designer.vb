@@ -468,1435 +468,1230 @@
 		'
 		Me.L1C1.Size = New System.Drawing.Size(347, 18)
 		Me.L1C1.Location = New System.Drawing.Point(2, 20)
-		Me.L1C1.TabIndex = 1
 		Me.L1C1.Name = "L1C1"
 		'
 		'L1C2
 		'
 		Me.L1C2.Size = New System.Drawing.Size(68, 18)
 		Me.L1C2.Location = New System.Drawing.Point(347, 20)
-		Me.L1C2.TabIndex = 2
 		Me.L1C2.Name = "L1C2"
 		'
 		'L1C3
 		'
 		Me.L1C3.Size = New System.Drawing.Size(68, 18)
 		Me.L1C3.Location = New System.Drawing.Point(415, 20)
-		Me.L1C3.TabIndex = 3
 		Me.L1C3.Name = "L1C3"
 		'
 		'L1C4
 		'
 		Me.L1C4.Size = New System.Drawing.Size(68, 18)
 		Me.L1C4.Location = New System.Drawing.Point(482, 20)
-		Me.L1C4.TabIndex = 4
 		Me.L1C4.Name = "L1C4"
 		'
 		'L1C5
 		'
 		Me.L1C5.Size = New System.Drawing.Size(68, 18)
 		Me.L1C5.Location = New System.Drawing.Point(549, 20)
-		Me.L1C5.TabIndex = 5
 		Me.L1C5.Name = "L1C5"
 		'
 		'L2C1
 		'
 		Me.L2C1.Size = New System.Drawing.Size(347, 18)
 		Me.L2C1.Location = New System.Drawing.Point(2, 38)
-		Me.L2C1.TabIndex = 6
 		Me.L2C1.Name = "L2C1"
 		'
 		'L2C2
 		'
 		Me.L2C2.Size = New System.Drawing.Size(68, 18)
 		Me.L2C2.Location = New System.Drawing.Point(347, 38)
-		Me.L2C2.TabIndex = 7
 		Me.L2C2.Name = "L2C2"
 		'
 		'L2C3
 		'
 		Me.L2C3.Size = New System.Drawing.Size(68, 18)
 		Me.L2C3.Location = New System.Drawing.Point(415, 38)
-		Me.L2C3.TabIndex = 8
 		Me.L2C3.Name = "L2C3"
 		'
 		'L2C4
 		'
 		Me.L2C4.Size = New System.Drawing.Size(68, 18)
 		Me.L2C4.Location = New System.Drawing.Point(482, 38)
-		Me.L2C4.TabIndex = 9
 		Me.L2C4.Name = "L2C4"
 		'
 		'L2C5
 		'
 		Me.L2C5.Size = New System.Drawing.Size(68, 18)
 		Me.L2C5.Location = New System.Drawing.Point(549, 38)
-		Me.L2C5.TabIndex = 10
 		Me.L2C5.Name = "L2C5"
 		'
 		'L3C1
 		'
 		Me.L3C1.Size = New System.Drawing.Size(347, 18)
 		Me.L3C1.Location = New System.Drawing.Point(2, 56)
-		Me.L3C1.TabIndex = 11
 		Me.L3C1.Name = "L3C1"
 		'
 		'L3C2
 		'
 		Me.L3C2.Size = New System.Drawing.Size(68, 18)
 		Me.L3C2.Location = New System.Drawing.Point(347, 56)
-		Me.L3C2.TabIndex = 12
 		Me.L3C2.Name = "L3C2"
 		'
 		'L3C3
 		'
 		Me.L3C3.Size = New System.Drawing.Size(68, 18)
 		Me.L3C3.Location = New System.Drawing.Point(415, 56)
-		Me.L3C3.TabIndex = 13
 		Me.L3C3.Name = "L3C3"
 		'
 		'L3C4
 		'
 		Me.L3C4.Size = New System.Drawing.Size(68, 18)
 		Me.L3C4.Location = New System.Drawing.Point(482, 56)
-		Me.L3C4.TabIndex = 14
 		Me.L3C4.Name = "L3C4"
 		'
 		'L3C5
 		'
 		Me.L3C5.Size = New System.Drawing.Size(68, 18)
 		Me.L3C5.Location = New System.Drawing.Point(549, 56)
-		Me.L3C5.TabIndex = 15
 		Me.L3C5.Name = "L3C5"
 		'
 		'L4C1
 		'
 		Me.L4C1.Size = New System.Drawing.Size(347, 18)
 		Me.L4C1.Location = New System.Drawing.Point(2, 74)
-		Me.L4C1.TabIndex = 16
 		Me.L4C1.Name = "L4C1"
 		'
 		'L4C2
 		'
 		Me.L4C2.Size = New System.Drawing.Size(68, 18)
 		Me.L4C2.Location = New System.Drawing.Point(347, 74)
-		Me.L4C2.TabIndex = 17
 		Me.L4C2.Name = "L4C2"
 		'
 		'L4C3
 		'
 		Me.L4C3.Size = New System.Drawing.Size(68, 18)
 		Me.L4C3.Location = New System.Drawing.Point(415, 74)
-		Me.L4C3.TabIndex = 18
 		Me.L4C3.Name = "L4C3"
 		'
 		'L4C4
 		'
 		Me.L4C4.Size = New System.Drawing.Size(68, 18)
 		Me.L4C4.Location = New System.Drawing.Point(482, 74)
-		Me.L4C4.TabIndex = 19
 		Me.L4C4.Name = "L4C4"
 		'
 		'L4C5
 		'
 		Me.L4C5.Size = New System.Drawing.Size(68, 18)
 		Me.L4C5.Location = New System.Drawing.Point(549, 74)
-		Me.L4C5.TabIndex = 20
 		Me.L4C5.Name = "L4C5"
 		'
 		'L5C1
 		'
 		Me.L5C1.Size = New System.Drawing.Size(347, 18)
 		Me.L5C1.Location = New System.Drawing.Point(2, 92)
-		Me.L5C1.TabIndex = 21
 		Me.L5C1.Name = "L5C1"
 		'
 		'L5C2
 		'
 		Me.L5C2.Size = New System.Drawing.Size(68, 18)
 		Me.L5C2.Location = New System.Drawing.Point(347, 92)
-		Me.L5C2.TabIndex = 22
 		Me.L5C2.Name = "L5C2"
 		'
 		'L5C3
 		'
 		Me.L5C3.Size = New System.Drawing.Size(68, 18)
 		Me.L5C3.Location = New System.Drawing.Point(415, 92)
-		Me.L5C3.TabIndex = 23
 		Me.L5C3.Name = "L5C3"
 		'
 		'L5C4
 		'
 		Me.L5C4.Size = New System.Drawing.Size(68, 18)
 		Me.L5C4.Location = New System.Drawing.Point(482, 92)
-		Me.L5C4.TabIndex = 24
 		Me.L5C4.Name = "L5C4"
 		'
 		'L5C5
 		'
 		Me.L5C5.Size = New System.Drawing.Size(68, 18)
 		Me.L5C5.Location = New System.Drawing.Point(549, 92)
-		Me.L5C5.TabIndex = 25
 		Me.L5C5.Name = "L5C5"
 		'
 		'L6C1
 		'
 		Me.L6C1.Size = New System.Drawing.Size(347, 18)
 		Me.L6C1.Location = New System.Drawing.Point(2, 110)
-		Me.L6C1.TabIndex = 26
 		Me.L6C1.Name = "L6C1"
 		'
 		'L6C2
 		'
 		Me.L6C2.Size = New System.Drawing.Size(68, 18)
 		Me.L6C2.Location = New System.Drawing.Point(347, 110)
-		Me.L6C2.TabIndex = 27
 		Me.L6C2.Name = "L6C2"
 		'
 		'L6C3
 		'
 		Me.L6C3.Size = New System.Drawing.Size(68, 18)
 		Me.L6C3.Location = New System.Drawing.Point(415, 110)
-		Me.L6C3.TabIndex = 28
 		Me.L6C3.Name = "L6C3"
 		'
 		'L6C4
 		'
 		Me.L6C4.Size = New System.Drawing.Size(68, 18)
 		Me.L6C4.Location = New System.Drawing.Point(482, 110)
-		Me.L6C4.TabIndex = 29
 		Me.L6C4.Name = "L6C4"
 		'
 		'L6C5
 		'
 		Me.L6C5.Size = New System.Drawing.Size(68, 18)
 		Me.L6C5.Location = New System.Drawing.Point(549, 110)
-		Me.L6C5.TabIndex = 30
 		Me.L6C5.Name = "L6C5"
 		'
 		'L7C1
 		'
 		Me.L7C1.Size = New System.Drawing.Size(347, 18)
 		Me.L7C1.Location = New System.Drawing.Point(2, 128)
-		Me.L7C1.TabIndex = 31
 		Me.L7C1.Name = "L7C1"
 		'
 		'L7C2
 		'
 		Me.L7C2.Size = New System.Drawing.Size(68, 18)
 		Me.L7C2.Location = New System.Drawing.Point(347, 128)
-		Me.L7C2.TabIndex = 32
 		Me.L7C2.Name = "L7C2"
 		'
 		'L7C3
 		'
 		Me.L7C3.Size = New System.Drawing.Size(68, 18)
 		Me.L7C3.Location = New System.Drawing.Point(415, 128)
-		Me.L7C3.TabIndex = 33
 		Me.L7C3.Name = "L7C3"
 		'
 		'L7C4
 		'
 		Me.L7C4.Size = New System.Drawing.Size(68, 18)
 		Me.L7C4.Location = New System.Drawing.Point(482, 128)
-		Me.L7C4.TabIndex = 34
 		Me.L7C4.Name = "L7C4"
 		'
 		'L7C5
 		'
 		Me.L7C5.Size = New System.Drawing.Size(68, 18)
 		Me.L7C5.Location = New System.Drawing.Point(549, 128)
-		Me.L7C5.TabIndex = 35
 		Me.L7C5.Name = "L7C5"
 		'
 		'L8C1
 		'
 		Me.L8C1.Size = New System.Drawing.Size(347, 18)
 		Me.L8C1.Location = New System.Drawing.Point(2, 146)
-		Me.L8C1.TabIndex = 36
 		Me.L8C1.Name = "L8C1"
 		'
 		'L8C2
 		'
 		Me.L8C2.Size = New System.Drawing.Size(68, 18)
 		Me.L8C2.Location = New System.Drawing.Point(347, 146)
-		Me.L8C2.TabIndex = 37
 		Me.L8C2.Name = "L8C2"
 		'
 		'L8C3
 		'
 		Me.L8C3.Size = New System.Drawing.Size(68, 18)
 		Me.L8C3.Location = New System.Drawing.Point(415, 146)
-		Me.L8C3.TabIndex = 38
 		Me.L8C3.Name = "L8C3"
 		'
 		'L8C4
 		'
 		Me.L8C4.Size = New System.Drawing.Size(68, 18)
 		Me.L8C4.Location = New System.Drawing.Point(482, 146)
-		Me.L8C4.TabIndex = 39
 		Me.L8C4.Name = "L8C4"
 		'
 		'L8C5
 		'
 		Me.L8C5.Size = New System.Drawing.Size(68, 18)
 		Me.L8C5.Location = New System.Drawing.Point(549, 146)
-		Me.L8C5.TabIndex = 40
 		Me.L8C5.Name = "L8C5"
 		'
 		'L9C1
 		'
 		Me.L9C1.Size = New System.Drawing.Size(347, 18)
 		Me.L9C1.Location = New System.Drawing.Point(2, 164)
-		Me.L9C1.TabIndex = 41
 		Me.L9C1.Name = "L9C1"
 		'
 		'L9C2
 		'
 		Me.L9C2.Size = New System.Drawing.Size(68, 18)
 		Me.L9C2.Location = New System.Drawing.Point(347, 164)
-		Me.L9C2.TabIndex = 42
 		Me.L9C2.Name = "L9C2"
 		'
 		'L9C3
 		'
 		Me.L9C3.Size = New System.Drawing.Size(68, 18)
 		Me.L9C3.Location = New System.Drawing.Point(415, 164)
-		Me.L9C3.TabIndex = 43
 		Me.L9C3.Name = "L9C3"
 		'
 		'L9C4
 		'
 		Me.L9C4.Size = New System.Drawing.Size(68, 18)
 		Me.L9C4.Location = New System.Drawing.Point(482, 164)
-		Me.L9C4.TabIndex = 44
 		Me.L9C4.Name = "L9C4"
 		'
 		'L9C5
 		'
 		Me.L9C5.Size = New System.Drawing.Size(68, 18)
 		Me.L9C5.Location = New System.Drawing.Point(549, 164)
-		Me.L9C5.TabIndex = 45
 		Me.L9C5.Name = "L9C5"
 		'
 		'L10C1
 		'
 		Me.L10C1.Size = New System.Drawing.Size(347, 18)
 		Me.L10C1.Location = New System.Drawing.Point(2, 182)
-		Me.L10C1.TabIndex = 46
 		Me.L10C1.Name = "L10C1"
 		'
 		'L10C2
 		'
 		Me.L10C2.Size = New System.Drawing.Size(68, 18)
 		Me.L10C2.Location = New System.Drawing.Point(347, 182)
-		Me.L10C2.TabIndex = 47
 		Me.L10C2.Name = "L10C2"
 		'
 		'L10C3
 		'
 		Me.L10C3.Size = New System.Drawing.Size(68, 18)
 		Me.L10C3.Location = New System.Drawing.Point(415, 182)
-		Me.L10C3.TabIndex = 48
 		Me.L10C3.Name = "L10C3"
 		'
 		'L10C4
 		'
 		Me.L10C4.Size = New System.Drawing.Size(68, 18)
 		Me.L10C4.Location = New System.Drawing.Point(482, 182)
-		Me.L10C4.TabIndex = 49
 		Me.L10C4.Name = "L10C4"
 		'
 		'L10C5
 		'
 		Me.L10C5.Size = New System.Drawing.Size(68, 18)
 		Me.L10C5.Location = New System.Drawing.Point(549, 182)
-		Me.L10C5.TabIndex = 50
 		Me.L10C5.Name = "L10C5"
 		'
 		'L11C1
 		'
 		Me.L11C1.Size = New System.Drawing.Size(347, 18)
 		Me.L11C1.Location = New System.Drawing.Point(2, 200)
-		Me.L11C1.TabIndex = 51
 		Me.L11C1.Name = "L11C1"
 		'
 		'L11C2
 		'
 		Me.L11C2.Size = New System.Drawing.Size(68, 18)
 		Me.L11C2.Location = New System.Drawing.Point(347, 200)
-		Me.L11C2.TabIndex = 52
 		Me.L11C2.Name = "L11C2"
 		'
 		'L11C3
 		'
 		Me.L11C3.Size = New System.Drawing.Size(68, 18)
 		Me.L11C3.Location = New System.Drawing.Point(415, 200)
-		Me.L11C3.TabIndex = 53
 		Me.L11C3.Name = "L11C3"
 		'
 		'L11C4
 		'
 		Me.L11C4.Size = New System.Drawing.Size(68, 18)
 		Me.L11C4.Location = New System.Drawing.Point(482, 200)
-		Me.L11C4.TabIndex = 54
 		Me.L11C4.Name = "L11C4"
 		'
 		'L11C5
 		'
 		Me.L11C5.Size = New System.Drawing.Size(68, 18)
 		Me.L11C5.Location = New System.Drawing.Point(549, 200)
-		Me.L11C5.TabIndex = 55
 		Me.L11C5.Name = "L11C5"
 		'
 		'L12C1
 		'
 		Me.L12C1.Size = New System.Drawing.Size(347, 18)
 		Me.L12C1.Location = New System.Drawing.Point(2, 218)
-		Me.L12C1.TabIndex = 56
 		Me.L12C1.Name = "L12C1"
 		'
 		'L12C2
 		'
 		Me.L12C2.Size = New System.Drawing.Size(68, 18)
 		Me.L12C2.Location = New System.Drawing.Point(347, 218)
-		Me.L12C2.TabIndex = 57
 		Me.L12C2.Name = "L12C2"
 		'
 		'L12C3
 		'
 		Me.L12C3.Size = New System.Drawing.Size(68, 18)
 		Me.L12C3.Location = New System.Drawing.Point(415, 218)
-		Me.L12C3.TabIndex = 58
 		Me.L12C3.Name = "L12C3"
 		'
 		'L12C4
 		'
 		Me.L12C4.Size = New System.Drawing.Size(68, 18)
 		Me.L12C4.Location = New System.Drawing.Point(482, 218)
-		Me.L12C4.TabIndex = 59
 		Me.L12C4.Name = "L12C4"
 		'
 		'L12C5
 		'
 		Me.L12C5.Size = New System.Drawing.Size(68, 18)
 		Me.L12C5.Location = New System.Drawing.Point(549, 218)
-		Me.L12C5.TabIndex = 60
 		Me.L12C5.Name = "L12C5"
 		'
 		'L13C1
 		'
 		Me.L13C1.Size = New System.Drawing.Size(347, 18)
 		Me.L13C1.Location = New System.Drawing.Point(2, 236)
-		Me.L13C1.TabIndex = 61
 		Me.L13C1.Name = "L13C1"
 		'
 		'L13C2
 		'
 		Me.L13C2.Size = New System.Drawing.Size(68, 18)
 		Me.L13C2.Location = New System.Drawing.Point(347, 236)
-		Me.L13C2.TabIndex = 62
 		Me.L13C2.Name = "L13C2"
 		'
 		'L13C3
 		'
 		Me.L13C3.Size = New System.Drawing.Size(68, 18)
 		Me.L13C3.Location = New System.Drawing.Point(415, 236)
-		Me.L13C3.TabIndex = 63
 		Me.L13C3.Name = "L13C3"
 		'
 		'L13C4
 		'
 		Me.L13C4.Size = New System.Drawing.Size(68, 18)
 		Me.L13C4.Location = New System.Drawing.Point(482, 236)
-		Me.L13C4.TabIndex = 64
 		Me.L13C4.Name = "L13C4"
 		'
 		'L13C5
 		'
 		Me.L13C5.Size = New System.Drawing.Size(68, 18)
 		Me.L13C5.Location = New System.Drawing.Point(549, 236)
-		Me.L13C5.TabIndex = 65
 		Me.L13C5.Name = "L13C5"
 		'
 		'L14C1
 		'
 		Me.L14C1.Size = New System.Drawing.Size(347, 18)
 		Me.L14C1.Location = New System.Drawing.Point(2, 254)
-		Me.L14C1.TabIndex = 66
 		Me.L14C1.Name = "L14C1"
 		'
 		'L14C2
 		'
 		Me.L14C2.Size = New System.Drawing.Size(68, 18)
 		Me.L14C2.Location = New System.Drawing.Point(347, 254)
-		Me.L14C2.TabIndex = 67
 		Me.L14C2.Name = "L14C2"
 		'
 		'L14C3
 		'
 		Me.L14C3.Size = New System.Drawing.Size(68, 18)
 		Me.L14C3.Location = New System.Drawing.Point(415, 254)
-		Me.L14C3.TabIndex = 68
 		Me.L14C3.Name = "L14C3"
 		'
 		'L14C4
 		'
 		Me.L14C4.Size = New System.Drawing.Size(68, 18)
 		Me.L14C4.Location = New System.Drawing.Point(482, 254)
-		Me.L14C4.TabIndex = 69
 		Me.L14C4.Name = "L14C4"
 		'
 		'L14C5
 		'
 		Me.L14C5.Size = New System.Drawing.Size(68, 18)
 		Me.L14C5.Location = New System.Drawing.Point(549, 254)
-		Me.L14C5.TabIndex = 70
 		Me.L14C5.Name = "L14C5"
 		'
 		'L15C1
 		'
 		Me.L15C1.Size = New System.Drawing.Size(347, 18)
 		Me.L15C1.Location = New System.Drawing.Point(2, 272)
-		Me.L15C1.TabIndex = 71
 		Me.L15C1.Name = "L15C1"
 		'
 		'L15C2
 		'
 		Me.L15C2.Size = New System.Drawing.Size(68, 18)
 		Me.L15C2.Location = New System.Drawing.Point(347, 272)
-		Me.L15C2.TabIndex = 72
 		Me.L15C2.Name = "L15C2"
 		'
 		'L15C3
 		'
 		Me.L15C3.Size = New System.Drawing.Size(68, 18)
 		Me.L15C3.Location = New System.Drawing.Point(415, 272)
-		Me.L15C3.TabIndex = 73
 		Me.L15C3.Name = "L15C3"
 		'
 		'L15C4
 		'
 		Me.L15C4.Size = New System.Drawing.Size(68, 18)
 		Me.L15C4.Location = New System.Drawing.Point(482, 272)
-		Me.L15C4.TabIndex = 74
 		Me.L15C4.Name = "L15C4"
 		'
 		'L15C5
 		'
 		Me.L15C5.Size = New System.Drawing.Size(68, 18)
 		Me.L15C5.Location = New System.Drawing.Point(549, 272)
-		Me.L15C5.TabIndex = 75
 		Me.L15C5.Name = "L15C5"
 		'
 		'L16C1
 		'
 		Me.L16C1.Size = New System.Drawing.Size(347, 18)
 		Me.L16C1.Location = New System.Drawing.Point(2, 290)
-		Me.L16C1.TabIndex = 76
 		Me.L16C1.Name = "L16C1"
 		'
 		'L16C2
 		'
 		Me.L16C2.Size = New System.Drawing.Size(68, 18)
 		Me.L16C2.Location = New System.Drawing.Point(347, 290)
-		Me.L16C2.TabIndex = 77
 		Me.L16C2.Name = "L16C2"
 		'
 		'L16C3
 		'
 		Me.L16C3.Size = New System.Drawing.Size(68, 18)
 		Me.L16C3.Location = New System.Drawing.Point(415, 290)
-		Me.L16C3.TabIndex = 78
 		Me.L16C3.Name = "L16C3"
 		'
 		'L16C4
 		'
 		Me.L16C4.Size = New System.Drawing.Size(68, 18)
 		Me.L16C4.Location = New System.Drawing.Point(482, 290)
-		Me.L16C4.TabIndex = 79
 		Me.L16C4.Name = "L16C4"
 		'
 		'L16C5
 		'
 		Me.L16C5.Size = New System.Drawing.Size(68, 18)
 		Me.L16C5.Location = New System.Drawing.Point(549, 290)
-		Me.L16C5.TabIndex = 80
 		Me.L16C5.Name = "L16C5"
 		'
 		'L17C1
 		'
 		Me.L17C1.Size = New System.Drawing.Size(347, 18)
 		Me.L17C1.Location = New System.Drawing.Point(2, 308)
-		Me.L17C1.TabIndex = 81
 		Me.L17C1.Name = "L17C1"
 		'
 		'L17C2
 		'
 		Me.L17C2.Size = New System.Drawing.Size(68, 18)
 		Me.L17C2.Location = New System.Drawing.Point(347, 308)
-		Me.L17C2.TabIndex = 82
 		Me.L17C2.Name = "L17C2"
 		'
 		'L17C3
 		'
 		Me.L17C3.Size = New System.Drawing.Size(68, 18)
 		Me.L17C3.Location = New System.Drawing.Point(415, 308)
-		Me.L17C3.TabIndex = 83
 		Me.L17C3.Name = "L17C3"
 		'
 		'L17C4
 		'
 		Me.L17C4.Size = New System.Drawing.Size(68, 18)
 		Me.L17C4.Location = New System.Drawing.Point(482, 308)
-		Me.L17C4.TabIndex = 84
 		Me.L17C4.Name = "L17C4"
 		'
 		'L17C5
 		'
 		Me.L17C5.Size = New System.Drawing.Size(68, 18)
 		Me.L17C5.Location = New System.Drawing.Point(549, 308)
-		Me.L17C5.TabIndex = 85
 		Me.L17C5.Name = "L17C5"
 		'
 		'L18C1
 		'
 		Me.L18C1.Size = New System.Drawing.Size(347, 18)
 		Me.L18C1.Location = New System.Drawing.Point(2, 326)
-		Me.L18C1.TabIndex = 86
 		Me.L18C1.Name = "L18C1"
 		'
 		'L18C2
 		'
 		Me.L18C2.Size = New System.Drawing.Size(68, 18)
 		Me.L18C2.Location = New System.Drawing.Point(347, 326)
-		Me.L18C2.TabIndex = 87
 		Me.L18C2.Name = "L18C2"
 		'
 		'L18C3
 		'
 		Me.L18C3.Size = New System.Drawing.Size(68, 18)
 		Me.L18C3.Location = New System.Drawing.Point(415, 326)
-		Me.L18C3.TabIndex = 88
 		Me.L18C3.Name = "L18C3"
 		'
 		'L18C4
 		'
 		Me.L18C4.Size = New System.Drawing.Size(68, 18)
 		Me.L18C4.Location = New System.Drawing.Point(482, 326)
-		Me.L18C4.TabIndex = 89
 		Me.L18C4.Name = "L18C4"
 		'
 		'L18C5
 		'
 		Me.L18C5.Size = New System.Drawing.Size(68, 18)
 		Me.L18C5.Location = New System.Drawing.Point(549, 326)
-		Me.L18C5.TabIndex = 90
 		Me.L18C5.Name = "L18C5"
 		'
 		'L19C1
 		'
 		Me.L19C1.Size = New System.Drawing.Size(347, 18)
 		Me.L19C1.Location = New System.Drawing.Point(2, 344)
-		Me.L19C1.TabIndex = 91
 		Me.L19C1.Name = "L19C1"
 		'
 		'L19C2
 		'
 		Me.L19C2.Size = New System.Drawing.Size(68, 18)
 		Me.L19C2.Location = New System.Drawing.Point(347, 344)
-		Me.L19C2.TabIndex = 92
 		Me.L19C2.Name = "L19C2"
 		'
 		'L19C3
 		'
 		Me.L19C3.Size = New System.Drawing.Size(68, 18)
 		Me.L19C3.Location = New System.Drawing.Point(415, 344)
-		Me.L19C3.TabIndex = 93
 		Me.L19C3.Name = "L19C3"
 		'
 		'L19C4
 		'
 		Me.L19C4.Size = New System.Drawing.Size(68, 18)
 		Me.L19C4.Location = New System.Drawing.Point(482, 344)
-		Me.L19C4.TabIndex = 94
 		Me.L19C4.Name = "L19C4"
 		'
 		'L19C5
 		'
 		Me.L19C5.Size = New System.Drawing.Size(68, 18)
 		Me.L19C5.Location = New System.Drawing.Point(549, 344)
-		Me.L19C5.TabIndex = 95
 		Me.L19C5.Name = "L19C5"
 		'
 		'L20C1
 		'
 		Me.L20C1.Size = New System.Drawing.Size(347, 18)
 		Me.L20C1.Location = New System.Drawing.Point(2, 362)
-		Me.L20C1.TabIndex = 96
 		Me.L20C1.Name = "L20C1"
 		'
 		'L20C2
 		'
 		Me.L20C2.Size = New System.Drawing.Size(68, 18)
 		Me.L20C2.Location = New System.Drawing.Point(347, 362)
-		Me.L20C2.TabIndex = 97
 		Me.L20C2.Name = "L20C2"
 		'
 		'L20C3
 		'
 		Me.L20C3.Size = New System.Drawing.Size(68, 18)
 		Me.L20C3.Location = New System.Drawing.Point(415, 362)
-		Me.L20C3.TabIndex = 98
 		Me.L20C3.Name = "L20C3"
 		'
 		'L20C4
 		'
 		Me.L20C4.Size = New System.Drawing.Size(68, 18)
 		Me.L20C4.Location = New System.Drawing.Point(482, 362)
-		Me.L20C4.TabIndex = 99
 		Me.L20C4.Name = "L20C4"
 		'
 		'L20C5
 		'
 		Me.L20C5.Size = New System.Drawing.Size(68, 18)
 		Me.L20C5.Location = New System.Drawing.Point(549, 362)
-		Me.L20C5.TabIndex = 100
 		Me.L20C5.Name = "L20C5"
 		'
 		'L21C1
 		'
 		Me.L21C1.Size = New System.Drawing.Size(347, 18)
 		Me.L21C1.Location = New System.Drawing.Point(2, 380)
-		Me.L21C1.TabIndex = 101
 		Me.L21C1.Name = "L21C1"
 		'
 		'L21C2
 		'
 		Me.L21C2.Size = New System.Drawing.Size(68, 18)
 		Me.L21C2.Location = New System.Drawing.Point(347, 380)
-		Me.L21C2.TabIndex = 102
 		Me.L21C2.Name = "L21C2"
 		'
 		'L21C3
 		'
 		Me.L21C3.Size = New System.Drawing.Size(68, 18)
 		Me.L21C3.Location = New System.Drawing.Point(415, 380)
-		Me.L21C3.TabIndex = 103
 		Me.L21C3.Name = "L21C3"
 		'
 		'L21C4
 		'
 		Me.L21C4.Size = New System.Drawing.Size(68, 18)
 		Me.L21C4.Location = New System.Drawing.Point(482, 380)
-		Me.L21C4.TabIndex = 104
 		Me.L21C4.Name = "L21C4"
 		'
 		'L21C5
 		'
 		Me.L21C5.Size = New System.Drawing.Size(68, 18)
 		Me.L21C5.Location = New System.Drawing.Point(549, 380)
-		Me.L21C5.TabIndex = 105
 		Me.L21C5.Name = "L21C5"
 		'
 		'L22C1
 		'
 		Me.L22C1.Size = New System.Drawing.Size(347, 18)
 		Me.L22C1.Location = New System.Drawing.Point(2, 398)
-		Me.L22C1.TabIndex = 106
 		Me.L22C1.Name = "L22C1"
 		'
 		'L22C2
 		'
 		Me.L22C2.Size = New System.Drawing.Size(68, 18)
 		Me.L22C2.Location = New System.Drawing.Point(347, 398)
-		Me.L22C2.TabIndex = 107
 		Me.L22C2.Name = "L22C2"
 		'
 		'L22C3
 		'
 		Me.L22C3.Size = New System.Drawing.Size(68, 18)
 		Me.L22C3.Location = New System.Drawing.Point(415, 398)
-		Me.L22C3.TabIndex = 108
 		Me.L22C3.Name = "L22C3"
 		'
 		'L22C4
 		'
 		Me.L22C4.Size = New System.Drawing.Size(68, 18)
 		Me.L22C4.Location = New System.Drawing.Point(482, 398)
-		Me.L22C4.TabIndex = 109
 		Me.L22C4.Name = "L22C4"
 		'
 		'L22C5
 		'
 		Me.L22C5.Size = New System.Drawing.Size(68, 18)
 		Me.L22C5.Location = New System.Drawing.Point(549, 398)
-		Me.L22C5.TabIndex = 110
 		Me.L22C5.Name = "L22C5"
 		'
 		'L23C1
 		'
 		Me.L23C1.Size = New System.Drawing.Size(347, 18)
 		Me.L23C1.Location = New System.Drawing.Point(2, 416)
-		Me.L23C1.TabIndex = 111
 		Me.L23C1.Name = "L23C1"
 		'
 		'L23C2
 		'
 		Me.L23C2.Size = New System.Drawing.Size(68, 18)
 		Me.L23C2.Location = New System.Drawing.Point(347, 416)
-		Me.L23C2.TabIndex = 112
 		Me.L23C2.Name = "L23C2"
 		'
 		'L23C3
 		'
 		Me.L23C3.Size = New System.Drawing.Size(68, 18)
 		Me.L23C3.Location = New System.Drawing.Point(415, 416)
-		Me.L23C3.TabIndex = 113
 		Me.L23C3.Name = "L23C3"
 		'
 		'L23C4
 		'
 		Me.L23C4.Size = New System.Drawing.Size(68, 18)
 		Me.L23C4.Location = New System.Drawing.Point(482, 416)
-		Me.L23C4.TabIndex = 114
 		Me.L23C4.Name = "L23C4"
 		'
 		'L23C5
 		'
 		Me.L23C5.Size = New System.Drawing.Size(68, 18)
 		Me.L23C5.Location = New System.Drawing.Point(549, 416)
-		Me.L23C5.TabIndex = 115
 		Me.L23C5.Name = "L23C5"
 		'
 		'L24C1
 		'
 		Me.L24C1.Size = New System.Drawing.Size(347, 18)
 		Me.L24C1.Location = New System.Drawing.Point(2, 434)
-		Me.L24C1.TabIndex = 116
 		Me.L24C1.Name = "L24C1"
 		'
 		'L24C2
 		'
 		Me.L24C2.Size = New System.Drawing.Size(68, 18)
 		Me.L24C2.Location = New System.Drawing.Point(347, 434)
-		Me.L24C2.TabIndex = 117
 		Me.L24C2.Name = "L24C2"
 		'
 		'L24C3
 		'
 		Me.L24C3.Size = New System.Drawing.Size(68, 18)
 		Me.L24C3.Location = New System.Drawing.Point(415, 434)
-		Me.L24C3.TabIndex = 118
 		Me.L24C3.Name = "L24C3"
 		'
 		'L24C4
 		'
 		Me.L24C4.Size = New System.Drawing.Size(68, 18)
 		Me.L24C4.Location = New System.Drawing.Point(482, 434)
-		Me.L24C4.TabIndex = 119
 		Me.L24C4.Name = "L24C4"
 		'
 		'L24C5
 		'
 		Me.L24C5.Size = New System.Drawing.Size(68, 18)
 		Me.L24C5.Location = New System.Drawing.Point(549, 434)
-		Me.L24C5.TabIndex = 120
 		Me.L24C5.Name = "L24C5"
 		'
 		'L25C1
 		'
 		Me.L25C1.Size = New System.Drawing.Size(347, 18)
 		Me.L25C1.Location = New System.Drawing.Point(2, 452)
-		Me.L25C1.TabIndex = 121
 		Me.L25C1.Name = "L25C1"
 		'
 		'L25C2
 		'
 		Me.L25C2.Size = New System.Drawing.Size(68, 18)
 		Me.L25C2.Location = New System.Drawing.Point(347, 452)
-		Me.L25C2.TabIndex = 122
 		Me.L25C2.Name = "L25C2"
 		'
 		'L25C3
 		'
 		Me.L25C3.Size = New System.Drawing.Size(68, 18)
 		Me.L25C3.Location = New System.Drawing.Point(415, 452)
-		Me.L25C3.TabIndex = 123
 		Me.L25C3.Name = "L25C3"
 		'
 		'L25C4
 		'
 		Me.L25C4.Size = New System.Drawing.Size(68, 18)
 		Me.L25C4.Location = New System.Drawing.Point(482, 452)
-		Me.L25C4.TabIndex = 124
 		Me.L25C4.Name = "L25C4"
 		'
 		'L25C5
 		'
 		Me.L25C5.Size = New System.Drawing.Size(68, 18)
 		Me.L25C5.Location = New System.Drawing.Point(549, 452)
-		Me.L25C5.TabIndex = 125
 		Me.L25C5.Name = "L25C5"
 		'
 		'L26C1
 		'
 		Me.L26C1.Size = New System.Drawing.Size(347, 18)
 		Me.L26C1.Location = New System.Drawing.Point(2, 470)
-		Me.L26C1.TabIndex = 126
 		Me.L26C1.Name = "L26C1"
 		'
 		'L26C2
 		'
 		Me.L26C2.Size = New System.Drawing.Size(68, 18)
 		Me.L26C2.Location = New System.Drawing.Point(347, 470)
-		Me.L26C2.TabIndex = 127
 		Me.L26C2.Name = "L26C2"
 		'
 		'L26C3
 		'
 		Me.L26C3.Size = New System.Drawing.Size(68, 18)
 		Me.L26C3.Location = New System.Drawing.Point(415, 470)
-		Me.L26C3.TabIndex = 128
 		Me.L26C3.Name = "L26C3"
 		'
 		'L26C4
 		'
 		Me.L26C4.Size = New System.Drawing.Size(68, 18)
 		Me.L26C4.Location = New System.Drawing.Point(482, 470)
-		Me.L26C4.TabIndex = 129
 		Me.L26C4.Name = "L26C4"
 		'
 		'L26C5
 		'
 		Me.L26C5.Size = New System.Drawing.Size(68, 18)
 		Me.L26C5.Location = New System.Drawing.Point(549, 470)
-		Me.L26C5.TabIndex = 130
 		Me.L26C5.Name = "L26C5"
 		'
 		'L27C1
 		'
 		Me.L27C1.Size = New System.Drawing.Size(347, 18)
 		Me.L27C1.Location = New System.Drawing.Point(2, 488)
-		Me.L27C1.TabIndex = 131
 		Me.L27C1.Name = "L27C1"
 		'
 		'L27C2
 		'
 		Me.L27C2.Size = New System.Drawing.Size(68, 18)
 		Me.L27C2.Location = New System.Drawing.Point(347, 488)
-		Me.L27C2.TabIndex = 132
 		Me.L27C2.Name = "L27C2"
 		'
 		'L27C3
 		'
 		Me.L27C3.Size = New System.Drawing.Size(68, 18)
 		Me.L27C3.Location = New System.Drawing.Point(415, 488)
-		Me.L27C3.TabIndex = 133
 		Me.L27C3.Name = "L27C3"
 		'
 		'L27C4
 		'
 		Me.L27C4.Size = New System.Drawing.Size(68, 18)
 		Me.L27C4.Location = New System.Drawing.Point(482, 488)
-		Me.L27C4.TabIndex = 134
 		Me.L27C4.Name = "L27C4"
 		'
 		'L27C5
 		'
 		Me.L27C5.Size = New System.Drawing.Size(68, 18)
 		Me.L27C5.Location = New System.Drawing.Point(549, 488)
-		Me.L27C5.TabIndex = 135
 		Me.L27C5.Name = "L27C5"
 		'
 		'L28C1
 		'
 		Me.L28C1.Size = New System.Drawing.Size(347, 18)
 		Me.L28C1.Location = New System.Drawing.Point(2, 506)
-		Me.L28C1.TabIndex = 136
 		Me.L28C1.Name = "L28C1"
 		'
 		'L28C2
 		'
 		Me.L28C2.Size = New System.Drawing.Size(68, 18)
 		Me.L28C2.Location = New System.Drawing.Point(347, 506)
-		Me.L28C2.TabIndex = 137
 		Me.L28C2.Name = "L28C2"
 		'
 		'L28C3
 		'
 		Me.L28C3.Size = New System.Drawing.Size(68, 18)
 		Me.L28C3.Location = New System.Drawing.Point(415, 506)
-		Me.L28C3.TabIndex = 138
 		Me.L28C3.Name = "L28C3"
 		'
 		'L28C4
 		'
 		Me.L28C4.Size = New System.Drawing.Size(68, 18)
 		Me.L28C4.Location = New System.Drawing.Point(482, 506)
-		Me.L28C4.TabIndex = 139
 		Me.L28C4.Name = "L28C4"
 		'
 		'L28C5
 		'
 		Me.L28C5.Size = New System.Drawing.Size(68, 18)
 		Me.L28C5.Location = New System.Drawing.Point(549, 506)
-		Me.L28C5.TabIndex = 140
 		Me.L28C5.Name = "L28C5"
 		'
 		'L29C1
 		'
 		Me.L29C1.Size = New System.Drawing.Size(347, 18)
 		Me.L29C1.Location = New System.Drawing.Point(2, 524)
-		Me.L29C1.TabIndex = 141
 		Me.L29C1.Name = "L29C1"
 		'
 		'L29C2
 		'
 		Me.L29C2.Size = New System.Drawing.Size(68, 18)
 		Me.L29C2.Location = New System.Drawing.Point(347, 524)
-		Me.L29C2.TabIndex = 142
 		Me.L29C2.Name = "L29C2"
 		'
 		'L29C3
 		'
 		Me.L29C3.Size = New System.Drawing.Size(68, 18)
 		Me.L29C3.Location = New System.Drawing.Point(415, 524)
-		Me.L29C3.TabIndex = 143
 		Me.L29C3.Name = "L29C3"
 		'
 		'L29C4
 		'
 		Me.L29C4.Size = New System.Drawing.Size(68, 18)
 		Me.L29C4.Location = New System.Drawing.Point(482, 524)
-		Me.L29C4.TabIndex = 144
 		Me.L29C4.Name = "L29C4"
 		'
 		'L29C5
 		'
 		Me.L29C5.Size = New System.Drawing.Size(68, 18)
 		Me.L29C5.Location = New System.Drawing.Point(549, 524)
-		Me.L29C5.TabIndex = 145
 		Me.L29C5.Name = "L29C5"
 		'
 		'L30C1
 		'
 		Me.L30C1.Size = New System.Drawing.Size(347, 18)
 		Me.L30C1.Location = New System.Drawing.Point(2, 542)
-		Me.L30C1.TabIndex = 146
 		Me.L30C1.Name = "L30C1"
 		'
 		'L30C2
 		'
 		Me.L30C2.Size = New System.Drawing.Size(68, 18)
 		Me.L30C2.Location = New System.Drawing.Point(347, 542)
-		Me.L30C2.TabIndex = 147
 		Me.L30C2.Name = "L30C2"
 		'
 		'L30C3
 		'
 		Me.L30C3.Size = New System.Drawing.Size(68, 18)
 		Me.L30C3.Location = New System.Drawing.Point(415, 542)
-		Me.L30C3.TabIndex = 148
 		Me.L30C3.Name = "L30C3"
 		'
 		'L30C4
 		'
 		Me.L30C4.Size = New System.Drawing.Size(68, 18)
 		Me.L30C4.Location = New System.Drawing.Point(482, 542)
-		Me.L30C4.TabIndex = 149
 		Me.L30C4.Name = "L30C4"
 		'
 		'L30C5
 		'
 		Me.L30C5.Size = New System.Drawing.Size(68, 18)
 		Me.L30C5.Location = New System.Drawing.Point(549, 542)
-		Me.L30C5.TabIndex = 150
 		Me.L30C5.Name = "L30C5"
 		'
 		'L31C1
 		'
 		Me.L31C1.Size = New System.Drawing.Size(347, 18)
 		Me.L31C1.Location = New System.Drawing.Point(2, 560)
-		Me.L31C1.TabIndex = 151
 		Me.L31C1.Name = "L31C1"
 		'
 		'L31C2
 		'
 		Me.L31C2.Size = New System.Drawing.Size(68, 18)
 		Me.L31C2.Location = New System.Drawing.Point(347, 560)
-		Me.L31C2.TabIndex = 152
 		Me.L31C2.Name = "L31C2"
 		'
 		'L31C3
 		'
 		Me.L31C3.Size = New System.Drawing.Size(68, 18)
 		Me.L31C3.Location = New System.Drawing.Point(415, 560)
-		Me.L31C3.TabIndex = 153
 		Me.L31C3.Name = "L31C3"
 		'
 		'L31C4
 		'
 		Me.L31C4.Size = New System.Drawing.Size(68, 18)
 		Me.L31C4.Location = New System.Drawing.Point(482, 560)
-		Me.L31C4.TabIndex = 154
 		Me.L31C4.Name = "L31C4"
 		'
 		'L31C5
 		'
 		Me.L31C5.Size = New System.Drawing.Size(68, 18)
 		Me.L31C5.Location = New System.Drawing.Point(549, 560)
-		Me.L31C5.TabIndex = 155
 		Me.L31C5.Name = "L31C5"
 		'
 		'L32C1
 		'
 		Me.L32C1.Size = New System.Drawing.Size(347, 18)
 		Me.L32C1.Location = New System.Drawing.Point(2, 578)
-		Me.L32C1.TabIndex = 156
 		Me.L32C1.Name = "L32C1"
 		'
 		'L32C2
 		'
 		Me.L32C2.Size = New System.Drawing.Size(68, 18)
 		Me.L32C2.Location = New System.Drawing.Point(347, 578)
-		Me.L32C2.TabIndex = 157
 		Me.L32C2.Name = "L32C2"
 		'
 		'L32C3
 		'
 		Me.L32C3.Size = New System.Drawing.Size(68, 18)
 		Me.L32C3.Location = New System.Drawing.Point(415, 578)
-		Me.L32C3.TabIndex = 158
 		Me.L32C3.Name = "L32C3"
 		'
 		'L32C4
 		'
 		Me.L32C4.Size = New System.Drawing.Size(68, 18)
 		Me.L32C4.Location = New System.Drawing.Point(482, 578)
-		Me.L32C4.TabIndex = 159
 		Me.L32C4.Name = "L32C4"
 		'
 		'L32C5
 		'
 		Me.L32C5.Size = New System.Drawing.Size(68, 18)
 		Me.L32C5.Location = New System.Drawing.Point(549, 578)
-		Me.L32C5.TabIndex = 160
 		Me.L32C5.Name = "L32C5"
 		'
 		'L33C1
 		'
 		Me.L33C1.Size = New System.Drawing.Size(347, 18)
 		Me.L33C1.Location = New System.Drawing.Point(2, 596)
-		Me.L33C1.TabIndex = 161
 		Me.L33C1.Name = "L33C1"
 		'
 		'L33C2
 		'
 		Me.L33C2.Size = New System.Drawing.Size(68, 18)
 		Me.L33C2.Location = New System.Drawing.Point(347, 596)
-		Me.L33C2.TabIndex = 162
 		Me.L33C2.Name = "L33C2"
 		'
 		'L33C3
 		'
 		Me.L33C3.Size = New System.Drawing.Size(68, 18)
 		Me.L33C3.Location = New System.Drawing.Point(415, 596)
-		Me.L33C3.TabIndex = 163
 		Me.L33C3.Name = "L33C3"
 		'
 		'L33C4
 		'
 		Me.L33C4.Size = New System.Drawing.Size(68, 18)
 		Me.L33C4.Location = New System.Drawing.Point(482, 596)
-		Me.L33C4.TabIndex = 164
 		Me.L33C4.Name = "L33C4"
 		'
 		'L33C5
 		'
 		Me.L33C5.Size = New System.Drawing.Size(68, 18)
 		Me.L33C5.Location = New System.Drawing.Point(549, 596)
-		Me.L33C5.TabIndex = 165
 		Me.L33C5.Name = "L33C5"
 		'
 		'L34C1
 		'
 		Me.L34C1.Size = New System.Drawing.Size(347, 18)
 		Me.L34C1.Location = New System.Drawing.Point(2, 614)
-		Me.L34C1.TabIndex = 166
 		Me.L34C1.Name = "L34C1"
 		'
 		'L34C2
 		'
 		Me.L34C2.Size = New System.Drawing.Size(68, 18)
 		Me.L34C2.Location = New System.Drawing.Point(347, 614)
-		Me.L34C2.TabIndex = 167
 		Me.L34C2.Name = "L34C2"
 		'
 		'L34C3
 		'
 		Me.L34C3.Size = New System.Drawing.Size(68, 18)
 		Me.L34C3.Location = New System.Drawing.Point(415, 614)
-		Me.L34C3.TabIndex = 168
 		Me.L34C3.Name = "L34C3"
 		'
 		'L34C4
 		'
 		Me.L34C4.Size = New System.Drawing.Size(68, 18)
 		Me.L34C4.Location = New System.Drawing.Point(482, 614)
-		Me.L34C4.TabIndex = 169
 		Me.L34C4.Name = "L34C4"
 		'
 		'L34C5
 		'
 		Me.L34C5.Size = New System.Drawing.Size(68, 18)
 		Me.L34C5.Location = New System.Drawing.Point(549, 614)
-		Me.L34C5.TabIndex = 170
 		Me.L34C5.Name = "L34C5"
 		'
 		'L35C1
 		'
 		Me.L35C1.Size = New System.Drawing.Size(347, 18)
 		Me.L35C1.Location = New System.Drawing.Point(2, 632)
-		Me.L35C1.TabIndex = 171
 		Me.L35C1.Name = "L35C1"
 		'
 		'L35C2
 		'
 		Me.L35C2.Size = New System.Drawing.Size(68, 18)
 		Me.L35C2.Location = New System.Drawing.Point(347, 632)
-		Me.L35C2.TabIndex = 172
 		Me.L35C2.Name = "L35C2"
 		'
 		'L35C3
 		'
 		Me.L35C3.Size = New System.Drawing.Size(68, 18)
 		Me.L35C3.Location = New System.Drawing.Point(415, 632)
-		Me.L35C3.TabIndex = 173
 		Me.L35C3.Name = "L35C3"
 		'
 		'L35C4
 		'
 		Me.L35C4.Size = New System.Drawing.Size(68, 18)
 		Me.L35C4.Location = New System.Drawing.Point(482, 632)
-		Me.L35C4.TabIndex = 174
 		Me.L35C4.Name = "L35C4"
 		'
 		'L35C5
 		'
 		Me.L35C5.Size = New System.Drawing.Size(68, 18)
 		Me.L35C5.Location = New System.Drawing.Point(549, 632)
-		Me.L35C5.TabIndex = 175
 		Me.L35C5.Name = "L35C5"
 		'
 		'L36C1
 		'
 		Me.L36C1.Size = New System.Drawing.Size(347, 18)
 		Me.L36C1.Location = New System.Drawing.Point(2, 650)
-		Me.L36C1.TabIndex = 176
 		Me.L36C1.Name = "L36C1"
 		'
 		'L36C2
 		'
 		Me.L36C2.Size = New System.Drawing.Size(68, 18)
 		Me.L36C2.Location = New System.Drawing.Point(347, 650)
-		Me.L36C2.TabIndex = 177
 		Me.L36C2.Name = "L36C2"
 		'
 		'L36C3
 		'
 		Me.L36C3.Size = New System.Drawing.Size(68, 18)
 		Me.L36C3.Location = New System.Drawing.Point(415, 650)
-		Me.L36C3.TabIndex = 178
 		Me.L36C3.Name = "L36C3"
 		'
 		'L36C4
 		'
 		Me.L36C4.Size = New System.Drawing.Size(68, 18)
 		Me.L36C4.Location = New System.Drawing.Point(482, 650)
-		Me.L36C4.TabIndex = 179
 		Me.L36C4.Name = "L36C4"
 		'
 		'L36C5
 		'
 		Me.L36C5.Size = New System.Drawing.Size(68, 18)
 		Me.L36C5.Location = New System.Drawing.Point(549, 650)
-		Me.L36C5.TabIndex = 180
 		Me.L36C5.Name = "L36C5"
 		'
 		'L37C1
 		'
 		Me.L37C1.Size = New System.Drawing.Size(347, 18)
 		Me.L37C1.Location = New System.Drawing.Point(2, 668)
-		Me.L37C1.TabIndex = 181
 		Me.L37C1.Name = "L37C1"
 		'
 		'L37C2
 		'
 		Me.L37C2.Size = New System.Drawing.Size(68, 18)
 		Me.L37C2.Location = New System.Drawing.Point(347, 668)
-		Me.L37C2.TabIndex = 182
 		Me.L37C2.Name = "L37C2"
 		'
 		'L37C3
 		'
 		Me.L37C3.Size = New System.Drawing.Size(68, 18)
 		Me.L37C3.Location = New System.Drawing.Point(415, 668)
-		Me.L37C3.TabIndex = 183
 		Me.L37C3.Name = "L37C3"
 		'
 		'L37C4
 		'
 		Me.L37C4.Size = New System.Drawing.Size(68, 18)
 		Me.L37C4.Location = New System.Drawing.Point(482, 668)
-		Me.L37C4.TabIndex = 184
 		Me.L37C4.Name = "L37C4"
 		'
 		'L37C5
 		'
 		Me.L37C5.Size = New System.Drawing.Size(68, 18)
 		Me.L37C5.Location = New System.Drawing.Point(549, 668)
-		Me.L37C5.TabIndex = 185
 		Me.L37C5.Name = "L37C5"
 		'
 		'L38C1
 		'
 		Me.L38C1.Size = New System.Drawing.Size(347, 18)
 		Me.L38C1.Location = New System.Drawing.Point(2, 686)
-		Me.L38C1.TabIndex = 186
 		Me.L38C1.Name = "L38C1"
 		'
 		'L38C2
 		'
 		Me.L38C2.Size = New System.Drawing.Size(68, 18)
 		Me.L38C2.Location = New System.Drawing.Point(347, 686)
-		Me.L38C2.TabIndex = 187
 		Me.L38C2.Name = "L38C2"
 		'
 		'L38C3
 		'
 		Me.L38C3.Size = New System.Drawing.Size(68, 18)
 		Me.L38C3.Location = New System.Drawing.Point(415, 686)
-		Me.L38C3.TabIndex = 188
 		Me.L38C3.Name = "L38C3"
 		'
 		'L38C4
 		'
 		Me.L38C4.Size = New System.Drawing.Size(68, 18)
 		Me.L38C4.Location = New System.Drawing.Point(482, 686)
-		Me.L38C4.TabIndex = 189
 		Me.L38C4.Name = "L38C4"
 		'
 		'L38C5
 		'
 		Me.L38C5.Size = New System.Drawing.Size(68, 18)
 		Me.L38C5.Location = New System.Drawing.Point(549, 686)
-		Me.L38C5.TabIndex = 190
 		Me.L38C5.Name = "L38C5"
 		'
 		'L39C1
 		'
 		Me.L39C1.Size = New System.Drawing.Size(347, 18)
 		Me.L39C1.Location = New System.Drawing.Point(2, 704)
-		Me.L39C1.TabIndex = 191
 		Me.L39C1.Name = "L39C1"
 		'
 		'L39C2
 		'
 		Me.L39C2.Size = New System.Drawing.Size(68, 18)
 		Me.L39C2.Location = New System.Drawing.Point(347, 704)
-		Me.L39C2.TabIndex = 192
 		Me.L39C2.Name = "L39C2"
 		'
 		'L39C3
 		'
 		Me.L39C3.Size = New System.Drawing.Size(68, 18)
 		Me.L39C3.Location = New System.Drawing.Point(415, 704)
-		Me.L39C3.TabIndex = 193
 		Me.L39C3.Name = "L39C3"
 		'
 		'L39C4
 		'
 		Me.L39C4.Size = New System.Drawing.Size(68, 18)
 		Me.L39C4.Location = New System.Drawing.Point(482, 704)
-		Me.L39C4.TabIndex = 194
 		Me.L39C4.Name = "L39C4"
 		'
 		'L39C5
 		'
 		Me.L39C5.Size = New System.Drawing.Size(68, 18)
 		Me.L39C5.Location = New System.Drawing.Point(549, 704)
-		Me.L39C5.TabIndex = 195
 		Me.L39C5.Name = "L39C5"
 		'
 		'L40C1
 		'
 		Me.L40C1.Size = New System.Drawing.Size(347, 18)
 		Me.L40C1.Location = New System.Drawing.Point(2, 722)
-		Me.L40C1.TabIndex = 196
 		Me.L40C1.Name = "L40C1"
 		'
 		'L40C2
 		'
 		Me.L40C2.Size = New System.Drawing.Size(68, 18)
 		Me.L40C2.Location = New System.Drawing.Point(347, 722)
-		Me.L40C2.TabIndex = 197
 		Me.L40C2.Name = "L40C2"
 		'
 		'L40C3
 		'
 		Me.L40C3.Size = New System.Drawing.Size(68, 18)
 		Me.L40C3.Location = New System.Drawing.Point(415, 722)
-		Me.L40C3.TabIndex = 198
 		Me.L40C3.Name = "L40C3"
 		'
 		'L40C4
 		'
 		Me.L40C4.Size = New System.Drawing.Size(68, 18)
 		Me.L40C4.Location = New System.Drawing.Point(482, 722)
-		Me.L40C4.TabIndex = 199
 		Me.L40C4.Name = "L40C4"
 		'
 		'L40C5
 		'
 		Me.L40C5.Size = New System.Drawing.Size(68, 18)
 		Me.L40C5.Location = New System.Drawing.Point(549, 722)
-		Me.L40C5.TabIndex = 200
 		Me.L40C5.Name = "L40C5"
 		'
 		'L41C1
 		'
 		Me.L41C1.Size = New System.Drawing.Size(347, 18)
 		Me.L41C1.Location = New System.Drawing.Point(2, 740)
-		Me.L41C1.TabIndex = 201
 		Me.L41C1.Name = "L41C1"
 		'
 		'L41C2
 		'
 		Me.L41C2.Size = New System.Drawing.Size(68, 18)
 		Me.L41C2.Location = New System.Drawing.Point(347, 740)
-		Me.L41C2.TabIndex = 202
 		Me.L41C2.Name = "L41C2"
 		'
 		'L41C3
 		'
 		Me.L41C3.Size = New System.Drawing.Size(68, 18)
 		Me.L41C3.Location = New System.Drawing.Point(415, 740)
-		Me.L41C3.TabIndex = 203
 		Me.L41C3.Name = "L41C3"
 		'
 		'L41C4
 		'
 		Me.L41C4.Size = New System.Drawing.Size(68, 18)
 		Me.L41C4.Location = New System.Drawing.Point(482, 740)
-		Me.L41C4.TabIndex = 204
 		Me.L41C4.Name = "L41C4"
 		'
 		'L41C5
 		'
 		Me.L41C5.Size = New System.Drawing.Size(68, 18)
 		Me.L41C5.Location = New System.Drawing.Point(549, 740)
-		Me.L41C5.TabIndex = 205
 		Me.L41C5.Name = "L41C5"
 		'
 		'_Surface_0

@@ -75,7 +75,7 @@ Public Class PubIrTests
     End Sub
 
     <Fact>
-    Public Sub IrSearchByIdentifierOrOffice_FollowsItsRules()
+    Public Sub IrSearchByIdentifierStreetOrOffice_FollowsItsRules()
         Demarrer("IR")
         SurIU(Sub()
                   MDIDGI.IRnsco.Text = "990 01 01 0001000001 A"
@@ -88,6 +88,13 @@ Public Class PubIrTests
               End Sub)
         SurIU(Sub()
                   MDIDGI.IRnsco.Text = ""
+                  MDIDGI.IRCommune.SelectedIndex = MDIDGI.IRCommune.FindStringExact("VILLEBELLE")
+                  MDIDGI.IRLibVoie.SelectedIndex = MDIDGI.IRLibVoie.FindStringExact("PLACE DE LA MAIRIE")
+                  ChercherIR("R")
+                  Assert.Equal("BERNARD LUC", MDIDGI.entiteIRRedevable.txtEntiteCourante.Text)
+                  Assert.Equal("REDEVABLE 1/1", MDIDGI.entiteIRRedevable.cmdEntite.Text)
+
+                  MDIDGI.IRCommune.Text = "" : MDIDGI.IRLibVoie.Text = ""
                   MDIDGI.IRCdi.SelectedIndex = MDIDGI.IRCdi.FindStringExact("CDI DE SAINT-EXEMPLE")
                   ChercherIR("MARTIN")
                   Assert.Equal("MARTIN PIERRE", MDIDGI.entiteIRRedevable.txtEntiteCourante.Text)
