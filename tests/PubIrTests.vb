@@ -122,6 +122,7 @@ Public Class PubIrTests
                   Assert.Equal({"2023", "12 RUE DES LILAS"}, {f.AnneeAFT.Text, f.LTEVH2.Text})
                   ' Table bconf: its columns (ChargerBConfNom) and its memo record (ChargerBConf).
                   Assert.Equal({"CDI DE SAINT-EXEMPLE", "SIP DE SAINT-EXEMPLE", "1 PLACE DU CENTRE"}, {f.LSCD.Text, f.LSSA.Text, f.LICIA3.Text})
+                  Assert.Equal("01 99 00 00 00", f.NTCD1.Text)
               End Sub)
     End Sub
 

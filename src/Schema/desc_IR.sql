@@ -54,12 +54,13 @@ INSERT INTO DescriptionNature (fic, codenr, memo)
 
 -- BCONF/XX: the tax office record of table bconf (ChargerBConf fills frmIRRedevable from its
 -- first memo record; ChargerBConfNom takes the format and nature of LSCD and LSSA from it).
+-- NTCD1: the office's telephone number.
 INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BCONF', 'XX',
  'cenr$LSCD$LSSA$LICIA3$LICIA4$NTCD1$LDSAJ1$LDSAJ2$LTDEAF');
 INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BCONF', 'XX',
- '$$$$$$$$');
+ '$$$$$00 00 00 00 00$$$');
 INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BCONF', 'XX',
- 'X$$$$$$$$');
+ 'X$$$$$N$$$');
 
 -- Code lists: family situation (IR/20 CIDEC) and the line texts of the notice pages (IR_LXCX:
 -- key IR & L1C1 & 31 & code, the same list for every page).
