@@ -47,7 +47,8 @@ Friend Module Programme
                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                       f.Dispose()
                   Next
-                  Form_Width = 0 : Form_Height = 0
+                  ' As in a new process: no commune database open yet.
+                  Form_Width = 0 : Form_Height = 0 : cnn = Nothing
                   DecrypterCommand(commande)
                   BdService = InStr(1, NumCD, "_S", CompareMethod.Text) > 0
                   If Not BD_ConnexionACCESS("") Then Throw New Exception("BD_ConnexionACCESS failed")

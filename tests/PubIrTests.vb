@@ -8,13 +8,6 @@ Public Class PubIrTests
         MDIDGI.CommandBar_Click(MDIDGI.CommandBar(0), EventArgs.Empty)
     End Sub
 
-    ' A new process starts with no commune database open, which the PUB start needs (ComboVille
-    ' connects only while cnn is Nothing); Demarrer keeps the previous test's cnn.
-    Private Shared Sub DemarrerPUB()
-        SurIU(Sub() cnn = Nothing)
-        Demarrer("PUB")
-    End Sub
-
     Private Shared Sub ChercherIR(ByVal nom As String)
         MDIDGI.IRRedevable.Text = nom
         Rechercher()
@@ -22,7 +15,7 @@ Public Class PubIrTests
 
     <Fact>
     Public Sub PubSearchByName_FillsTheTaxpayer_AndFrmPubOpensFilled()
-        DemarrerPUB()
+        Demarrer("PUB")
         SurIU(Sub()
                   MDIDGI.ComboVille.SelectedIndex = MDIDGI.ComboVille.FindStringExact("SAINT-EXEMPLE")
                   Assert.True(MDIDGI.PUBLibVoie.Visible)
@@ -52,7 +45,7 @@ Public Class PubIrTests
 
     <Fact>
     Public Sub PubSearchWithoutAName_GivesItsMessage()
-        DemarrerPUB()
+        Demarrer("PUB")
         For Each nom As String In {"", "*RAND"}
             SurIU(Sub()
                       MDIDGI.PUBRedevable.Text = nom
