@@ -102,6 +102,8 @@ Partial Friend Class MDIDGI
         ' With several roles the user picks one. If the dialog leaves suiteEditionRP False, the
         ' statement is abandoned.
         If propRole.Count > 1 Then
+            ' The dialog is only hidden when closed, so the roles of the last statement go first.
+            frmChoixRole.cmbRole.Items.Clear()
             For idxp = 0 To propRole.Count
                 frmChoixRole.cmbRole.Items.Add(propRole(idxp))
             Next
@@ -994,6 +996,93 @@ errInitVueRP:
     ''' part (lastPart) closes the statement.
     ''' </summary>
     Private Sub CreerVueRP(ByVal DnuPro As String, ByVal CcoDiR As String, ByVal TypeRP As Short, ByVal k As Integer, ByVal lastPart As Boolean)
+        On Error GoTo CreerVueRP_Err
+        Dim NomDossier, NomFichier, Ligne As String
+        Dim IDFIC As Object
+        Dim nbligne, i, j As Integer
+        Dim Valeurs() As Object
+
+        NomDossier = GetTempPath()
+        NomFichier = "VueRP" & k & ".html"
+        IDFIC = FreeFile()
+        FileOpen(IDFIC, NomDossier & NomFichier, OpenMode.Output)
+
+        'entete, référence et propriétaires
+        PrintLine(IDFIC, CADEntete(0).txtLigne)
+        EcrireTitreRP(IDFIC, nbligne, DnuPro, CcoDiR)
+        EcrireProprioRP(IDFIC, nbligne, DnuPro, CcoDiR, TypeRP)
+
+        'propriétés bâties : les valeurs suivent les colonnes de CADEnteteBati (les lots sont des
+        'lignes de tbmemoBatiRP)
+        EcrireEnteteBati(IDFIC, nbligne)
+        For i = 1 To UBound(tbmemoBatiRP)
+            With tbmemoBatiRP(i)
+                Valeurs = New Object() {.jat, .ccosec, .dnupla, .cpart, .dnvoiri, .Adr, .ccoriv, .dnubat, .Desc, .dniv, .dpor, .invar, .cleinvar, .star, .ccoeva, .af, .ccomlc, .categ, .revenuCadas, .coll, .gnextl, .janimp, .jandeb, .rcexba2, .pourexo, .tom, .coeftom, .bateom}
+                Ligne = CADBati(0).txtLigne
+                For j = 0 To UBound(Valeurs)
+                    Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
+                Next
+            End With
+            PrintLine(IDFIC, Ligne)
+        Next
+
+        If lastPart Then
+            'pied bâti avec les totaux (DA, FA)
+            Valeurs = New Object() {BatExoCom, BatExoDep, BatExoReg, RevBatiImpos, BatImpCom, BatImpDep, BatImpReg}
+            For i = 0 To UBound(CADPiedBati)
+                Ligne = CADPiedBati(i).txtLigne
+                If InStr(Ligne, "##") Then
+                    For j = 0 To UBound(Valeurs)
+                        Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
+                    Next
+                End If
+                PrintLine(IDFIC, Ligne)
+            Next
+
+            'propriétés non bâties : les valeurs suivent les colonnes de CADEnteteNBat
+            EcrireEnteteNBat(IDFIC, nbligne)
+            For i = 1 To UBound(tbmemoParcRP)
+                If tbmemoParcRP(i).Afficher Then
+                    With tbmemoParcRP(i)
+                        Valeurs = New Object() {.jdatat, .ccosec, .dnupla, .dnvoiri, .Adr, .ccoriv, .parcprim, .fpdp, .star, .suf, .grssgr, .classe, .natcult, .contenance, .Revcadas, .coll, .natexo, .anret, .fracrcexo, .pourcexo, .tc, .RefLF}
+                    End With
+                    Ligne = CADNBat(0).txtLigne
+                    For j = 0 To UBound(Valeurs)
+                        Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
+                    Next
+                    PrintLine(IDFIC, Ligne)
+                End If
+            Next
+
+            'pied non bâti avec les totaux (DA, FA)
+            Valeurs = New Object() {ParcExoCom, ParcExoDep, ParcExoReg, RevParcImpos, ParcContenance, ParcImpCom, ParcImpDep, ParcImpReg, BatMajo}
+            For i = 0 To UBound(CADPiedNBat)
+                Ligne = CADPiedNBat(i).txtLigne
+                If InStr(Ligne, "##") Then
+                    For j = 0 To UBound(Valeurs)
+                        Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
+                    Next
+                End If
+                PrintLine(IDFIC, Ligne)
+            Next
+        Else
+            ' Une partie intermédiaire ferme seulement la table des bâtis.
+            PrintLine(IDFIC, CADPiedBati(0).txtLigne)
+        End If
+        PrintLine(IDFIC, "</BODY></HTML>")
+        FileClose(IDFIC)
+
+        HTML_OuvreDoc(NomDossier, NomFichier, "")
+        lblInfo.Text = ""
+        ' Après une partie intermédiaire, l'utilisateur choisit d'éditer la suite ou d'arrêter.
+        If Not lastPart Then
+            suiteEditionRP = (MsgBox("Partie " & k & " du relevé de propriété éditée. Editer la suite ?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "VisuDGFiP") = MsgBoxResult.Yes)
+        End If
+        Exit Sub
+
+CreerVueRP_Err:
+        suiteEditionRP = False
+        On Error Resume Next : FileClose(IDFIC)
     End Sub
 
 End Class

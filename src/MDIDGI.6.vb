@@ -40,8 +40,8 @@ Partial Friend Class MDIDGI
                     NOM = tbmemoPropRP(J).dnomus
                     Prenom = tbmemoPropRP(J).dprnus
 
-                    ' Only TypeRP 0 to 3 fill markers. Any other value writes the line with its
-                    ' markers left in.
+                    ' TypeRP 0 (owners) fills every marker; 1 to 4 (third parties and the limited
+                    ' statements) leave out the birth date and place.
                     Select Case TypeRP
 
                         Case 0
@@ -68,7 +68,7 @@ Partial Friend Class MDIDGI
 
                         ' These types write no birth date or birthplace, so ##4## and ##6## are
                         ' blanked rather than filled.
-                        Case 1, 2, 3
+                        Case 1, 2, 3, 4
 
                             L = Replace(L, "##1##", RenvoieVal(tbmemoPropRP(J).TypeDroit))
                             L = Replace(L, "##2##", RenvoieVal(tbmemoPropRP(J).DNUPER))

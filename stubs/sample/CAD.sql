@@ -36,3 +36,46 @@ INSERT INTO Prop (dnupro, dnulp, dnuper, ccodir, ddenom, dnomlp, dnomus, DPrnUs,
 INSERT INTO Parcelle (ccopre, ccosec, dnupla, dnupro, ccoriv, dnvoiri, dindic, CCPPER, memo) VALUES
  (NULL, 'A', 1, 'A00001', '0005', '0001', NULL, NULL,
   pack('10$0$$A$0001$000000950$T$A00001$30061998$$0$$$$$U$$$$1$$0001$$00005$0005$9902'));
+
+-- Reports
+-- Owner B00100 (two role numbers CCPPER 101 and 102): parcels AC 20 (101) and AC 21 (102), a lot of
+-- PDL 001 on parcel AC 22 (account B00200), locals 0100001 (101, with an exoneration and a
+-- garage) and 0100002 (102, lot 0000005 of PDL 001 on AC 21): the Relevé de propriété and the
+-- local sheet. MEMOPDF: forms 6034 and 6035, base64 of a gzip file whose header names the PDF.
+-- @db BD99001
+INSERT INTO Prop (dnupro, dnulp, dnuper, ccodir, ddenom, dnomlp, dnomus, DPrnUs, memo) VALUES
+ ('B00100', 1, '000301', '0', 'DUPONT/JEAN', 'DUPONT', 'DUPONT', 'JEAN',
+  pack('$$000301$P$$1$1$1$$$$$DUPONT/JEAN$$$12 RUE DES LILAS$$99001 SAINT-EXEMPLE$$$$$M$DUPONT$JEAN$12031950$LYON$$$$$$DUPONT$JEAN')),
+ ('B00100', 2, '000302', '0', 'DUPONT/MARIE', 'DUPONT', 'DURAND', 'MARIE',
+  pack('$$000302$U$$1$1$2$$$$$DUPONT/MARIE$$$12 RUE DES LILAS$$99001 SAINT-EXEMPLE$$$$$MME$DUPONT$MARIE$04071952$NANTES$$$$$$DURAND$MARIE')),
+ ('B00200', 1, '000400', '0', 'SYNDICAT DES COPROPRIETAIRES LES TILLEULS', NULL, NULL, NULL,
+  pack('$$000400$G$$1$2$$$$$$SYNDICAT DES COPROPRIETAIRES LES TILLEULS$$$3 CHEMIN DU MOULIN$$99001 SAINT-EXEMPLE$$$$$$$$$$$$$$SDC$$'));
+
+INSERT INTO Parcelle (ccopre, ccosec, dnupla, dnupro, ccoriv, dnvoiri, dindic, CCPPER, memo) VALUES
+ (NULL, 'AC', 20, 'B00100', '0010', '0015', NULL, '101',
+  pack('10$0$$AC$0020$000000540$T$B00100$15032010$$0$$$$$U$$$$$1$0015$$00010$0010$9901@21$$000000540$dnupro{B00100}$$0001250$$AB$01$$$$$$$$$$A$$$$$$@36$$0001250$0001250$0001250$$')),
+ (NULL, 'AC', 21, 'B00100', '0020', '0004', 'B', '102',
+  pack('10$0$$AC$0021$000000310$T$B00100$02052016$$1$$$$$U$$$$$1$0004$B$00020$0020$9901@21$$000000310$dnupro{B00100}$$0000840$$AB$02$$$$$$$$$$A$$$$$$@36$$0000840$0000840$0000840$$')),
+ (NULL, 'AC', 22, 'B00200', '0020', '0006', NULL, '101',
+  pack('10$0$$AC$0022$000001200$T$B00200$15032019$$1$$$$$U$$$$$1$0006$$00020$0020$9901@21$$000001200$dnupro{B00100}$$0000300$$AB$02$$$$AC$22$1$0000012$$$A$$$$$$'));
+
+INSERT INTO Bati (invar, ccopre, ccosec, dnupla, dnupro, ccoriv, dnvoiri, dindic, dnubat, "Desc", dniv, dpor, toprev, gpdl, CCPPER, memo) VALUES
+ ('0100001', NULL, 'AC', 20, 'B00100', '0010', '0015', NULL, 'A', '01', '00', '01001', '0', NULL, '101',
+  pack('00$$AC$0020$A$01$00$01001$0010$00010$0015$$9901$RUE DES LILAS$K$101@10$$T$B00100$15032010$$C$1$P$$$MA$$$$$$P$$$$$$$$$$$$0$$$02$1975$@21$001$H$A$5$110$100$0085$002950$002950$$P$$0012$$$100$$$$$$002950$100$$$$$DUPONT JEAN$@30$001$001$C$5000$ECO$2021$2025$$$$$$$$$$001475@36$001$$$$$$002950$002950$$$001475$002950$$001475@60$001$001$GA$$0018$050$$$$$$$$$0004$$$100$090')),
+ ('0100002', NULL, 'AC', 21, 'B00100', '0020', '0004', 'B', 'B', '02', '03', '03002', '0', '1', '102',
+  pack('00$$AC$0021$B$02$03$03002$0020$00020$0004$B$9901$CHEMIN DU MOULIN$K$102@10$1$T$B00100$15032010$$C$1$P$$$AP$$$$$$P$$$$$$$$$$$$0$$$02$1975$@21$001$H$A$5$110$100$0052$001830$001830$$P$$0012$$$100$$$$$$001830$100$$$$$MARTIN LUC$@36$001$$$$$$001830$001830$$$001830$001830$$001830'));
+
+INSERT INTO PDL (ccopre, ccosec, dnupla, dnupdl, dnupro, ctpdl, memo) VALUES
+ (NULL, 'AC', 22, 1, 'B00200', 'CL',
+  pack('10$001$LES TILLEULS$CL$$$$B00200$9901@20$$AC$22@30$0000012$1$000000045$245$10000$$15032019$dnupro{B00100}$')),
+ (NULL, 'AC', 21, 1, 'B00100', 'CL',
+  pack('10$001$RESIDENCE DU MOULIN$CL$$$$B00100$9901@20$$AC$21@30$0000005$2$000000052$120$1000$$02052016$dnupro{B00100}$'));
+
+INSERT INTO Lot (ccopre, ccosec, dnupla, dnupdl, dnulot, memo) VALUES
+ (NULL, 'AC', 21, 1, '0000005', pack('10$invarl{0100002}$120$1000'));
+
+INSERT INTO MEMOPDF (clememo, typememo, memopdf) VALUES
+ ('6034', 'pdf',
+  'H4sICAAAAAAC/0ZJQ0hFNjAzNC5wZGYAbZJRb5swFIXf+RXnJWr3kGKDnaZTVYmkjhqNQBScqlK1B7dxUqoMJnCmrr++toPaaAwhBN8959xr7MHydjakFyygIKifXoPra4Ty72+NcKqM2tc7hEu10y0iK1jh5ibQ1cYJo57hqAt/lJsWj7GT/7Qp9aEyoCfG+L9G92y0lR77hAu9KdWkfsMjsYBfcYxZZPNWuq0PzbNt5Pyz2jr8CwXrBnS3bVsZm9aC/zM263X3GWFxeDL+00GKcKJafazc6f0fbcpndZLCT1JSXe3MC+hl5AStabT6FUykn4kyyC1GBJdjArkBHUOmOBcykZbGDEOk+TRZP+D27C6ZzC2f59k3nOF8mi8W60yAEIoimWdyKB7EYpkK60myTAhEJIq9tItYianIClHgOyLP75NUrFe+g5zfC8hcWmLLzI1jS04lpFtUN3a3vLdGbwOCUUA+L4w4jzm2+GJXOFaqL8bHPUYp77GI0R6L6QkzjSr3uvH/tyjfNUZ25+vaHaRuO1ujGuPn5DELBgORz4IPx7ROQ80CAAA='),
+ ('6035', 'pdf',
+  'H4sICAAAAAAC/0ZJQ0hFNjAzNS5wZGYAbVLdbpswGL3nKc5NtPYiwwZM06mqRDJHjUogAqeqVO3CbZyMKoUKnCrb08920BqNIYTgfOfP2KPV9/mYfo08CoLm+dW7uYEvfr0r+DOp5b7ZwV/JneoQGEKB21tP1RtLDAaCE8+/rzYdnkJL/2FcmkOtQc+E4X+F9tkqQz3l+Eu1qeS0OeKJGIBdM0yiwPgVqmsO7YsJsvp5YxTuhSLqC9rbxNbauHVg/9SOBunOwy8Pz9p9WpDCn8pOnSZ3av+hdPUiz1zYmUuq6p3+CXoVWUKnWyXfvKlwnWgEsUVMcDUhEBvQCUSKCy4SYdCQYYw0nyXrR6yKfM7LcpFnGU/LS3zBxSxfLtcZByEUZbLIxJg/8uUq5UaVGBpHQILQUXuTgs94VvIS3xA4/CFJ+bpwGWLxwCFyYRAzjmwhM7IsLuyy+uL9Ao+t2noEsUf+XogZM423+MSucZrUnxibDDBK2QALIjrAQnqG6VZWe9W6P1xWvxVis/dNY49Sv6Gdlq12PVkYe6MRz+feH6EBztHPAgAA');
