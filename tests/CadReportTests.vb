@@ -51,11 +51,11 @@ Public Class CadReportTests
         Assert.Contains(">DUPONT/JEAN<", html)
         Assert.Contains("Né(e) le 12031950", html)
         Assert.Contains(">DURAND/MARIE<", html)
-        ' Parcel AC 20 and the lot 0000012 of PDL 001 on parcel AC 22; local 0100001 and its
+        ' Parcel AC 20 and the lot 0000012 of PDL 001 on parcel AC 22; local 0010100001 and its
         ' exoneration; commune taxable revenue of the locals.
         Assert.Contains("RUE DES LILAS</TD><TD WIDTH=4% class=""BordD"">0010", html)
         Assert.Contains("001&nbsp;&nbsp;&nbsp; LOT &nbsp;&nbsp;&nbsp;&nbsp;0000012", html)
-        Assert.Contains(">0100001&nbsp;K<", html)
+        Assert.Contains(">0010100001&nbsp;K<", html)
         Assert.Contains(">ECO<", html)
         Assert.Contains("REV&nbsp;IMPOSABLE&nbsp;COM</TD><TD>2950<", html)
         Assert.EndsWith("</BODY></HTML>", html.TrimEnd())
@@ -68,9 +68,9 @@ Public Class CadReportTests
         ' A second statement offers the owner's two roles again, not those of the first as well.
         Dim html As String = Editer(1, "102")
         Assert.Equal({"101", "102"}, roles)
-        Assert.Contains(">0100002&nbsp;K<", html)
+        Assert.Contains(">0010100002&nbsp;K<", html)
         Assert.Contains("LOT &nbsp;&nbsp;&nbsp;&nbsp;0000005", html)
-        Assert.DoesNotContain("0100001", html)
+        Assert.DoesNotContain("0010100001", html)
         Assert.DoesNotContain("RUE DES LILAS</TD><TD WIDTH=4%", html)
         ' Third-party statement: no birth date.
         Assert.DoesNotContain("Né(e)", html)
@@ -82,8 +82,8 @@ Public Class CadReportTests
         Dim html As String = Editer(3, "101", 2)
         Assert.Contains(">DUPONT/JEAN<", html)
         Assert.DoesNotContain("##", html)
-        Assert.Contains(">0100001&nbsp;K<", html)
-        Assert.DoesNotContain("0100002", html)
+        Assert.Contains(">0010100001&nbsp;K<", html)
+        Assert.DoesNotContain("0010100002", html)
     End Sub
 
     <Fact>
@@ -91,7 +91,7 @@ Public Class CadReportTests
         Demarrer("CAD", "-s -l SERVICE")
         Dim html As String = Editer(2, "")
         Assert.Contains("Descriptif d'un local", html)
-        Assert.Contains("0100001 &nbsp; K", html)
+        Assert.Contains("0010100001 &nbsp; K", html)
         Assert.Contains("MAISON", html)
         Assert.Contains("DUPONT/JEAN/PROPRIETAIRE", html)
         Assert.Contains(">GARAGE<", html)

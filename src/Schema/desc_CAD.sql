@@ -32,76 +32,70 @@ INSERT INTO EquivalenceListe (NomFichier, NomChamps, Enr, Code, Valeur) VALUES
 INSERT INTO NonVisible (NomFichier, Enr, NomChamps) VALUES ('NBAT', '10', 'ccocif');
 
 -- Reports
--- Records the Relevé de propriété (MDIDGI.13 EditerVueRP, MDIDGI.11/12 lots and parcels) and the
--- local sheet (MDIDGI.7 EditerFicheBatiCAD, DORROREL_Util.5 templates) read by field name;
--- the names are also the controls of frmProp, frmBati, frmPEV, frmExoPEV, frmDep, frmSUF,
--- frmImpSUF, frmPDL and frmLot. DLOT/10 is the record of the Lot table (invarl: the local).
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('PROP', '',
- 'cenr$ccocif$dnuper$ccodro$ccodem$gdesip$gtoper$ccoqua$dnatpr$ccogrm$dsglpm$dforme$ddenom$dlign3$gtyp4$dlign4$dlign5$dlign6$ccopay$ccoriv$dnvoiri$dindic$dqualp$dnomlp$dprnlp$jdatnss$dldnss$expnee$dnomcp$dprncp$dsiren$dformjur$dnomus$dprnus');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('PROP', '',
- '$$$$$$$$$$$$$$$$$$$$$$$$$JJMMAAAA$$$$$$$$');
-INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('PROP', '',
- 'X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$D$X$X$X$X$X$X$X$X');
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '00',
- 'cenr$ccopre$ccosec$dnupla$dnubat$desc$dniv$dpor$ccoriv$ccovoi$dnvoiri$dindic$ccocif$dvoilib$cleinvar$ccpper');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '00',
- '$$$$$$$$$$$$$$$');
-INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '00',
- 'X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X');
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '10',
- 'cenr$gpdl$dsrpar$dnupro$jdatat$dnufnl$ccoeva$dteloc$gtauom$dcomrd$ccoplc$cconlc$dvltrt$ccoape$cc48lc$dloy48a$top48a$dnatlc$dnupas$gnexcf$dtaucf$dnatcg$jdatcgl$dnutbx$dvltla$janloc$ccsloc$fburx$gimtom$toprev$postel$ccoifp$dnbniv$jannat$cchpr');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '10',
- '$$$$JJMMAAAA$$$$$$$$$$$$$$$$$$JJMMAAAA$$$$$$$$$$$$');
-INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '10',
- 'X$X$X$X$D$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$D$X$X$X$X$X$X$X$X$X$X$X$X');
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '21',
- 'cenr$dnupev$ccoaff$ccostb$dcapec$dcetlc$dcsplca$dsupot$dvlper$dvlpera$gnexpl$ccthp$retimp$dnuref$rclsst$gnidom$dcsglca$ccogrb$cocdi$cosatp$gsatp$clocv$dvltpe$dcralca$dcapecr$dcfloc$ccocac$dnutrf$libocc$ccortar');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '21',
- '$$$$$9V99$9V99$$$$$$$$$$9V99$$$$$$$9V99$$$$$$');
-INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '21',
- 'X$X$X$X$X$N$N$N$N$N$X$X$X$X$X$X$N$X$X$X$X$X$N$N$X$X$X$X$X$X');
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '30',
- 'cenr$dnupev$dnuexb$ccolloc$pexb$gnextl$jandeb$janimp$vecdif$vecdifa$fcexb$fcexba$rcexba$dvldif2$dvldif2a$fcexb2$fcexba2$rcexba2');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '30',
- '$$$$$$$$$$$$$$$$$');
-INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '30',
- 'X$X$X$X$X$X$X$X$N$N$N$N$N$N$N$N$N$N');
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '36',
- 'cenr$dnupev$vlbaia$vlbaiacom$vlbaiadep$vlbaiareg$vlbai$vlbaicom$vlbaidep$vlbaireg$bipevla$bipevlacom$bipevladep$bipevlareg$bateom');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '36',
- '$$$$$$$$$$$$$$');
-INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '36',
- 'X$X$N$N$N$N$N$N$N$N$N$N$N$N$N');
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '38',
- 'cenr$dnupev$bipevacom38');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '38',
- '$$');
-INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '38',
- 'X$X$N');
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '60',
- 'cenr$dnupev$dnudes$cconad$asitet$dsudep$dcimlc2$detent2$geaulc2$gelelc2$gchclc2$dnbbai2$dnbdou2$dnblav2$dnbwc2$deqtlc2$dmatgm2$dmatto2$dcspdea$dcetde2');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '60',
- '$$$$$$9V99$$$$$$$$$$$$9V99$9V99');
-INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '60',
- 'X$X$X$X$X$N$N$X$X$X$X$X$X$X$X$X$X$X$N$N');
+-- Records that the Relevé de propriété (MDIDGI.11-13: EditerVueRP, lots, parcels) and the local
+-- sheet (MDIDGI.7 EditerFicheBatiCAD) read by field name. Same rows as the screens' (frmSUF,
+-- frmImpSUF, frmBati, frmPEV, frmExoPEV, frmImpPEV, frmDep, frmProp, frmPDL, frmLot), except
+-- PROP, which names ccodro in lower case: the reports compare the names exactly ("ccodro").
 INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('NBAT', '21',
- 'cenr$ccosub$dcntsf$dnupro$gnexps$drcsuba$crgnum$dsgrpf$dclssf$cnatsp$drgpos$ccoprel$ccosecl$dnuplal$dnupdl$dnulot$rclsi$gnidom$ccostn$ccortar$postel$dcmjor$topja$datja$drcsub');
+ 'cenr$ccosub$dnupro$dcntsf$gnexps$ccostn$crgnum$dsgrpf$dclssf$cnatsp$drgpos$dcmjor$topja$datja$gnidom$postel$drcsub$drcsuba$ccoprel$ccosecl$dnuplal$dnupdl$dnulot$rclsi$ccortar');
 INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('NBAT', '21',
- '$$$$$9999V99$$$$$$$$$$$$$$$$$$JJMMAAAA$9999V99');
+ '$$$$$$$$$$$$$JJMMAAAA$$$$$$$$$$$');
 INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('NBAT', '21',
- 'X$X$N$X$X$N$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$D$N');
+ 'X$X$X$N$X$X$X$X$X$X$X$X$X$D$X$X$N$N$X$X$X$X$X$X$X');
 INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('NBAT', '36',
- 'cenr$ccosub$bisufadcom$bisufaddep$bisufadreg$bisufadgrp$majposacom');
+ 'cenr$majposacom$bisufadcom$bisufadgrp$bisufaddep$bisufadreg');
 INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('NBAT', '36',
- '$$9999V99$9999V99$9999V99$9999V99$9999V99');
+ '$$$$$');
 INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('NBAT', '36',
- 'X$X$N$N$N$N$N');
-INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('FPDL', '10',
- 'cenr$dnupdl$dnompdl$ctpdl$dmrpdl$dnivim$gprmut$dnupro$ccocif');
-INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('FPDL', '10',
+ 'X$N$N$N$N$N');
+INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '00',
+ 'cenr$ccodir$ccocom$invar$ccopre$ccosec$dnupla$dnubat$Desc$dniv$dpor$CCORIV$ccovoi$dnvoiri$dindic$Ccocif$dvoilib$cleinvar$TextLOCINC2');
+INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '00',
+ '$$$$$$$$$$$$$$$$$$');
+INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '00',
+ 'X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X');
+INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '10',
+ 'cenr$gpdl$dsrpar$dnupro$jdatat$dnufnl$ccoeva$dteloc$gtauom$dcomrd$ccoplc$cconlc$dvltrt$ccoape$cc48lc$dloy48a$top48a$dnatlc$dnupas$gnexcf$dtaucf$cchpr$jannat$dnbniv$Text3$postel$dnatcg$jdatcgl$dnutbx$dvltla$janloc$ccsloc$fburx$gimtom$ccoifp');
+INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '10',
+ '$$$$JJMMAAAA$$$$$$$$$$$$$$$$$$AAAA$$$$$JJMMAAAA$$$AAAA$$$$');
+INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '10',
+ 'X$X$X$X$D$X$X$X$X$X$X$X$N$X$X$N$X$X$X$X$X$X$D$X$X$X$X$D$X$N$D$X$X$X$X');
+INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '21',
+ 'cenr$dnupev$ccoaff$ccostb$dcapec$dcetlc$dcsplca$dsupot$dvlper$dvlpera$gnexpl$ccthp$retimp$dnuref$rclsst$gnidom$dcsglca$dcralca$dvltpe$clocv$ccortar$dnutrf$dcfloc$ccocac$cocdi$cosatp$gsatp$libocc$gnextl');
+INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '21',
+ '$$$$$$$$$$$$$$$$$$$$$$$$$$$$');
+INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '21',
+ 'X$X$X$X$X$X$X$N$N$N$X$X$X$X$X$X$X$X$N$X$X$X$X$X$X$X$X$X$X');
+INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '30',
+ 'cenr$dnuexb$gnextl$ccolloc$pexb$jandeb$janimp$vecdif$vecdifa$fcexb$fcexba$rcexba$dvldif2$dvldif2a$fcexb2$fcexba2$rcexba2$valplaf$janbil$fcexba2_exo$rcexba2_c$rcexba2_gc$rcexba2_d$rcexba2_tse');
+INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '30',
+ '$$$$$AAAA$AAAA$$$$$$$$$$$$AAAA$$$$$');
+INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '30',
+ 'X$X$X$X$X$D$D$N$N$N$N$N$N$N$N$N$N$N$D$N$N$N$N$N');
+INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '36',
+ 'cenr$vlbaicom$vlbaiacom$bipevlacom$vlbaidep$vlbaiadep$bipevladep$vlbaiareg$bateom');
+INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '36',
  '$$$$$$$$');
+INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '36',
+ 'X$N$N$N$N$N$N$N$N');
+INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('BATI', '60',
+ 'cenr$dnudes$cconad$dsudep$dcimlc2$asitet$detent2$dcspdea$dcetde2$geaulc2$gelelc2$gchclc2$dnbbai2$dnbdou2$dnblav2$dnbwc2$deqtlc2$dmatgm2$dmatto2');
+INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('BATI', '60',
+ '$$$$$$$$$$$$$$$$$$');
+INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '60',
+ 'X$X$X$N$X$X$X$X$X$X$X$X$N$N$N$N$N$X$X');
+INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('PROP', '',
+ 'cenr$dnupro$dnulp$DNUPER$ccodro$gtoper$ccoqua$dqualp$ddenom$dnomlp$dprnlp$expnee$dnomus$dprnus$dnomcp$dprncp$jdatnss$dldnss$dsglpm$dforme$dformjur$dsiren$dnatpr$ccogrm$ccodem$gdesip$CheckGDESIP4$dlign3$dlign4$dlign5$dlign6$gtyp4$ccopay$dnirpp$ccodir$Ccocif$ccoriv$dnvoiri$dindic');
+INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('PROP', '',
+ '$$$$$$$$$$$$$$$$JJMMAAAA$$$$$$$$$$$$$$$$$$$$$$');
+INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('PROP', '',
+ 'X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$D$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X$X');
+INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('FPDL', '10',
+ 'cenr$ccopre$ccosec$dnupla$dnupdl$dnupro$ctpdl$dnompdl$dmrpdl$gprmut$dnivim$ccocif');
+INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('FPDL', '10',
+ '$$$$$$$$$$$');
 INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('FPDL', '10',
- 'X$X$X$X$X$X$X$X$X');
+ 'X$X$X$X$X$X$X$X$X$X$X$X');
 INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('FPDL', '20',
  'cenr$ccoprea$ccoseca$dnuplaa');
 INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('FPDL', '20',
@@ -109,22 +103,21 @@ INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('FPDL', '20',
 INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('FPDL', '20',
  'X$X$X$X');
 INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('FPDL', '30',
- 'cenr$dnulot$cconlo$dcntlo$dnumql$ddenql$dfilot$datact$dnupro$dreflf');
+ 'cenr$ccopre$ccosec$dnupla$dnupdl$dnulot$dnupro$dnumql$ddenql$cconlo$dcntlo$datact$dfilot$dreflf$ccocif');
 INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('FPDL', '30',
- '$$$$$$$JJMMAAAA$$');
+ '$$$$$$$$$$$JJMMAAAA$$$');
 INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('FPDL', '30',
- 'X$X$X$N$N$N$X$D$X$X');
+ 'X$X$X$X$X$X$X$N$N$X$N$D$X$X$X');
 INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('DLOT', '10',
- 'cenr$invarl$dnuml$ddenl');
+ 'cenr$dnuml$ddenl$invarl');
 INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('DLOT', '10',
  '$$$');
 INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('DLOT', '10',
- 'X$X$N$N');
+ 'X$N$N$X');
 
 INSERT INTO EquivalenceListe (NomFichier, NomChamps, Enr, Code, Valeur) VALUES
  ('PROP', 'ccodro', '', 'P', 'PROPRIETAIRE'),
  ('PROP', 'ccodro', '', 'U', 'USUFRUITIER'),
- ('PROP', 'ccodro', '', 'G', 'GERANT'),
  ('BATI', 'cconlc', '10', 'MA', 'MAISON'),
  ('BATI', 'cconlc', '10', 'AP', 'APPARTEMENT'),
  ('BATI', 'cconad', '60', 'GA', 'GARAGE');
