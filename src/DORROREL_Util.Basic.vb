@@ -14,7 +14,8 @@ Partial Module DORROREL_Util
         Dim pop As New ContextMenuStrip
         pop.Items.Add(subMenu)
         controlPop.ContextMenuStrip = pop
-        pop.Show()
+        ' As VB6's PopupMenu: the menu's items (the menu itself may be hidden), at the mouse.
+        subMenu.DropDown.Show(Cursor.Position, menuDirection)
         Return pop
     End Function
 

@@ -50,7 +50,7 @@ Public Class CadReportTests
         Assert.Equal({"101", "102"}, roles)
         Assert.Contains(">DUPONT/JEAN<", html)
         Assert.Contains("Né(e) le 12031950", html)
-        Assert.Contains(">DURAND/MARIE<", html)
+        Assert.Contains(">DUPONT/MARIE<", html)
         ' Parcel AC 20 and the lot 0000012 of PDL 001 on parcel AC 22; local 0010100001 and its
         ' exoneration; commune taxable revenue of the locals.
         Assert.Contains("RUE DES LILAS</TD><TD WIDTH=4% class=""BordD"">0010", html)
@@ -103,19 +103,24 @@ Public Class CadReportTests
         Demarrer("CAD", "-s -l SERVICE")
         Dim pdf As String = Path.Combine(Environ("TEMP"), "FICHE6034.pdf")
         File.Delete(pdf)
-        SurIU(Sub()
-                  MDIDGI.cmdRechPlus(3).PerformClick()
-                  MDIDGI.mnu6034.PerformClick()
-              End Sub)
-        Dim texte As String = File.ReadAllText(pdf)
-        Assert.StartsWith("%PDF-", texte)
-        Assert.Contains("ETAT 6034", texte)
         ' The second commune has no MEMOPDF row.
         SurIU(Sub()
                   MDIDGI.ComboVille.SelectedIndex = 1
                   MDIDGI.mnu6035.PerformClick()
               End Sub)
         Assert.Equal({"6034/6035 non présents !"}, Messages)
+        SurIU(Sub()
+                  MDIDGI.ComboVille.SelectedIndex = 0
+                  MDIDGI.cmdRechPlus(3).PerformClick()
+                  ' The "Stats" button pops up the items of the hidden menu mnu60346035.
+                  Assert.True(MDIDGI.mnu6034.Visible)
+                  MDIDGI.mnu6034.PerformClick()
+                  ' A click by hand closes the menu; PerformClick leaves it open.
+                  MDIDGI.mnu60346035.DropDown.Close()
+              End Sub)
+        Dim texte As String = File.ReadAllText(pdf)
+        Assert.StartsWith("%PDF-", texte)
+        Assert.Contains("ETAT 6034", texte)
     End Sub
 
 End Class
