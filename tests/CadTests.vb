@@ -264,7 +264,7 @@ Public Class CadTests
         SurIU(Sub()
                   Chercher("TabEntiteVoie", MDIDGI.VoieLibelle, "*MOUL*")
                   Assert.Empty(Messages)
-                  Assert.Equal("001 ZC 5", MDIDGI.entiteParc.txtEntiteCourante.Text)
+                  Assert.Equal(" AC 21", MDIDGI.entiteParc.txtEntiteCourante.Text)
               End Sub)
     End Sub
 End Class

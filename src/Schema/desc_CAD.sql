@@ -133,7 +133,7 @@ INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('BATI', '72',
 
 -- PROP/(empty): owner (frmProp, entiteProp): record code empty.
 INSERT INTO DescriptionTable (fic, codenr, memo) VALUES ('PROP', '',
- 'cenr$dnupro$dnulp$DNUPER$CCODRO$gtoper$ccoqua$dqualp$ddenom$dnomlp$dprnlp$expnee$dnomus$dprnus$dnomcp$dprncp$jdatnss$dldnss$dsglpm$dforme$dformjur$dsiren$dnatpr$ccogrm$ccodem$gdesip$CheckGDESIP4$dlign3$dlign4$dlign5$dlign6$gtyp4$ccopay$dnirpp$ccodir$Ccocif$ccoriv$dnvoiri$dindic');
+ 'cenr$dnupro$dnulp$DNUPER$ccodro$gtoper$ccoqua$dqualp$ddenom$dnomlp$dprnlp$expnee$dnomus$dprnus$dnomcp$dprncp$jdatnss$dldnss$dsglpm$dforme$dformjur$dsiren$dnatpr$ccogrm$ccodem$gdesip$CheckGDESIP4$dlign3$dlign4$dlign5$dlign6$gtyp4$ccopay$dnirpp$ccodir$Ccocif$ccoriv$dnvoiri$dindic');
 INSERT INTO DescriptionFormat (fic, codenr, memo) VALUES ('PROP', '',
  '$$$$$$$$$$$$$$$$JJMMAAAA$$$$$$$$$$$$$$$$$$$$$$');
 INSERT INTO DescriptionNature (fic, codenr, memo) VALUES ('PROP', '',
