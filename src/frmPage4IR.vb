@@ -1,23 +1,12 @@
-Option Strict Off
-Option Explicit On
-
+''' <summary>
+''' Page 4 of the income-tax notice (record 34); its lines 42 to 56 are on frmPage4bIR.
+''' </summary>
 Friend Class frmPage4IR
-	Inherits System.Windows.Forms.Form
-	' Lines 1 to 41 of page 4 of the notice (record 34); lines 42 to 56 are on frmPage4bIR.
-	Dim redimFait As Boolean
+	Inherits frmPageIR
 
-	Private Sub frmPage4IR_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		redimFait = False
-		MajCtrlTexte(Me, "IR", "01", False, redimFait, False)
-		MajCtrlTexte(Me, "IR", "20", False, redimFait, False)
-	End Sub
-
-	Public Sub PostTraitement()
-		PostTraitementIR(Me)
-	End Sub
-
-	Private Sub PageSuivante_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PageSuivante.Click
-		' The second half reads the same memo record, the one this page was loaded with.
-		MDIDGI.ChargeEcran("frmPage4bIR", MDIDGI.curNumEnr)
+	Public Sub New()
+		MyBase.New()
+		Me.Name = "frmPage4IR"
+		Me.lblTitre.Text = "PAGE 4"
 	End Sub
 End Class

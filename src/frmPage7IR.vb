@@ -1,23 +1,12 @@
-Option Strict Off
-Option Explicit On
-
+''' <summary>
+''' Page 7 of the income-tax notice (record 37); its lines 42 to 56 are on frmPage7bIR.
+''' </summary>
 Friend Class frmPage7IR
-	Inherits System.Windows.Forms.Form
-	' Lines 1 to 41 of page 7 of the notice (record 37); lines 42 to 56 are on frmPage7bIR.
-	Dim redimFait As Boolean
+	Inherits frmPageIR
 
-	Private Sub frmPage7IR_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-		redimFait = False
-		MajCtrlTexte(Me, "IR", "01", False, redimFait, False)
-		MajCtrlTexte(Me, "IR", "20", False, redimFait, False)
-	End Sub
-
-	Public Sub PostTraitement()
-		PostTraitementIR(Me)
-	End Sub
-
-	Private Sub PageSuivante_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PageSuivante.Click
-		' The second half reads the same memo record, the one this page was loaded with.
-		MDIDGI.ChargeEcran("frmPage7bIR", MDIDGI.curNumEnr)
+	Public Sub New()
+		MyBase.New()
+		Me.Name = "frmPage7IR"
+		Me.lblTitre.Text = "PAGE 7"
 	End Sub
 End Class

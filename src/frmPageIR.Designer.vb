@@ -1,4 +1,4 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class frmPage9IR
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Class frmPageIR
 #Region "Windows Form Designer generated code "
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
 		MyBase.New()
@@ -446,7 +446,7 @@
 		Me.SuspendLayout()
 		CType(Me.Surface, System.ComponentModel.ISupportInitialize).BeginInit()
 		'
-		'frmPage9IR
+		'frmPageIR
 		'
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
 		Me.Text = "REDEVABLE"
@@ -454,7 +454,7 @@
 		Me.Location = New System.Drawing.Point(0, 0)
 		Me.AutoScroll = True
 		Me.ShowInTaskbar = False
-		Me.Name = "frmPage9IR"
+		Me.Name = "frmPageIR"
 		'
 		'PageSuivante
 		'
@@ -1706,7 +1706,7 @@
 		'
 		Me.lblTitre.TextAlign = System.Drawing.ContentAlignment.TopCenter
 		Me.lblTitre.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-		Me.lblTitre.Text = "PAGE 9"
+		Me.lblTitre.Text = "PAGE"
 		Me.lblTitre.Size = New System.Drawing.Size(637, 19)
 		Me.lblTitre.Location = New System.Drawing.Point(2, 1)
 		Me.lblTitre.TabIndex = 0
