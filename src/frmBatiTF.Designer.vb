@@ -56,45 +56,45 @@ Partial Class frmBatiTF
         '
         'Address and TEOM zone
         '
-        Libelle("lbl_numimm", "Adresse", 7, 26, 40) : Me.numimm = Champ("numimm", 46, 26, 30)
-        Me.btq = Champ("btq", 78, 26, 16, G) : Me.libvoie = Champ("libvoie", 96, 26, 198, G)
-        Libelle("lbl_ccoriv", "Rivoli", 304, 26, 33) : Me.ccoriv = Champ("ccoriv", 337, 26, 30, G)
-        Libelle("lbl_codeom", "Zone TEOM", 376, 26, 53) : Me.codeom = Champ("codeom", 429, 26, 20, G)
-        Libelle("lbl_txbapp", "Taux TEOM", 459, 26, 50) : Me.txbapp = Champ("txbapp", 508, 26, 40)
+        Libelle(Me, "lbl_numimm", "Adresse", 7, 26, 40) : Me.numimm = Champ(Me, "numimm", 46, 26, 30)
+        Me.btq = Champ(Me, "btq", 78, 26, 16, G) : Me.libvoie = Champ(Me, "libvoie", 96, 26, 198, G)
+        Libelle(Me, "lbl_ccoriv", "Rivoli", 304, 26, 33) : Me.ccoriv = Champ(Me, "ccoriv", 337, 26, 30, G)
+        Libelle(Me, "lbl_codeom", "Zone TEOM", 376, 26, 53) : Me.codeom = Champ(Me, "codeom", 429, 26, 20, G)
+        Libelle(Me, "lbl_txbapp", "Taux TEOM", 459, 26, 50) : Me.txbapp = Champ(Me, "txbapp", 508, 26, 40)
         '
         'Rates, bases and contributions by beneficiary
         '
-        Libelle("lblCol0_70", "Commune", 86, 57, 58, True) : Libelle("lblCol1_70", "Syndicat", 147, 57, 58, True) : Libelle("lblCol2_70", "Inter-Co", 207, 57, 58, True)
-        Libelle("lblCol3_70", "Départ.", 268, 57, 58, True) : Libelle("lblCol4_70", "TSE", 329, 57, 58, True) : Libelle("lblCol5_70", "TSE autres", 389, 57, 58, True)
-        Libelle("lblCol6_70", "GEMAPI", 450, 57, 58, True) : Libelle("lblCol7_70", "TEOM", 511, 57, 58, True) : Libelle("lblCol8_70", "Total", 572, 57, 58, True)
-        Libelle("lbl_txbc", "Taux", 7, 79, 76) : Me.txbc = Champ("txbc", 86, 79, 58)
-        Me.txbs = Champ("txbs", 147, 79, 58) : Me.txbic = Champ("txbic", 207, 79, 58)
-        Me.txbd = Champ("txbd", 268, 79, 58) : Me.txbtsef = Champ("txbtsef", 389, 79, 58)
-        Me.txbgemapi = Champ("txbgemapi", 450, 79, 58)
-        Libelle("lbl_basec", "Base", 7, 98, 76) : Me.basec = Champ("basec", 86, 98, 58)
-        Me.bases = Champ("bases", 147, 98, 58) : Me.baseic = Champ("baseic", 207, 98, 58)
-        Me.based = Champ("based", 268, 98, 58) : Me.basetse = Champ("basetse", 329, 98, 58)
-        Me.basetsen = Champ("basetsen", 389, 98, 58) : Me.baseg = Champ("baseg", 450, 98, 58)
-        Me.basetom = Champ("basetom", 511, 98, 58)
-        Libelle("lbl_cotisc", "Cotisation", 7, 118, 76) : Me.cotisc = Champ("cotisc", 86, 118, 58)
-        Me.cotiss = Champ("cotiss", 147, 118, 58) : Me.cotisic = Champ("cotisic", 207, 118, 58)
-        Me.cotisd = Champ("cotisd", 268, 118, 58) : Me.cotistse = Champ("cotistse", 329, 118, 58)
-        Me.cotistsen = Champ("cotistsen", 389, 118, 58) : Me.cotisgemapi = Champ("cotisgemapi", 450, 118, 58)
-        Me.cotisom = Champ("cotisom", 511, 118, 58) : Me.cotistotal = Champ("cotistotal", 572, 118, 58)
-        Libelle("lbl_cotisclissee", "Cot. lissée", 7, 138, 76)
-        Me.cotisclissee = Champ("cotisclissee", 86, 138, 58)
-        Me.cotisslissee = Champ("cotisslissee", 147, 138, 58)
-        Me.cotisiclissee = Champ("cotisiclissee", 207, 138, 58)
-        Me.cotisdlissee = Champ("cotisdlissee", 268, 138, 58)
-        Me.cotistselissee = Champ("cotistselissee", 329, 138, 58)
-        Me.cotistsenlissee = Champ("cotistsenlissee", 389, 138, 58)
-        Me.cotisgemapilissee = Champ("cotisgemapilissee", 450, 138, 58)
-        Me.cotisteomlissee = Champ("cotisteomlissee", 511, 138, 58)
+        Libelle(Me, "lblCol0_70", "Commune", 86, 57, 58, True) : Libelle(Me, "lblCol1_70", "Syndicat", 147, 57, 58, True) : Libelle(Me, "lblCol2_70", "Inter-Co", 207, 57, 58, True)
+        Libelle(Me, "lblCol3_70", "Départ.", 268, 57, 58, True) : Libelle(Me, "lblCol4_70", "TSE", 329, 57, 58, True) : Libelle(Me, "lblCol5_70", "TSE autres", 389, 57, 58, True)
+        Libelle(Me, "lblCol6_70", "GEMAPI", 450, 57, 58, True) : Libelle(Me, "lblCol7_70", "TEOM", 511, 57, 58, True) : Libelle(Me, "lblCol8_70", "Total", 572, 57, 58, True)
+        Libelle(Me, "lbl_txbc", "Taux", 7, 79, 76) : Me.txbc = Champ(Me, "txbc", 86, 79, 58)
+        Me.txbs = Champ(Me, "txbs", 147, 79, 58) : Me.txbic = Champ(Me, "txbic", 207, 79, 58)
+        Me.txbd = Champ(Me, "txbd", 268, 79, 58) : Me.txbtsef = Champ(Me, "txbtsef", 389, 79, 58)
+        Me.txbgemapi = Champ(Me, "txbgemapi", 450, 79, 58)
+        Libelle(Me, "lbl_basec", "Base", 7, 98, 76) : Me.basec = Champ(Me, "basec", 86, 98, 58)
+        Me.bases = Champ(Me, "bases", 147, 98, 58) : Me.baseic = Champ(Me, "baseic", 207, 98, 58)
+        Me.based = Champ(Me, "based", 268, 98, 58) : Me.basetse = Champ(Me, "basetse", 329, 98, 58)
+        Me.basetsen = Champ(Me, "basetsen", 389, 98, 58) : Me.baseg = Champ(Me, "baseg", 450, 98, 58)
+        Me.basetom = Champ(Me, "basetom", 511, 98, 58)
+        Libelle(Me, "lbl_cotisc", "Cotisation", 7, 118, 76) : Me.cotisc = Champ(Me, "cotisc", 86, 118, 58)
+        Me.cotiss = Champ(Me, "cotiss", 147, 118, 58) : Me.cotisic = Champ(Me, "cotisic", 207, 118, 58)
+        Me.cotisd = Champ(Me, "cotisd", 268, 118, 58) : Me.cotistse = Champ(Me, "cotistse", 329, 118, 58)
+        Me.cotistsen = Champ(Me, "cotistsen", 389, 118, 58) : Me.cotisgemapi = Champ(Me, "cotisgemapi", 450, 118, 58)
+        Me.cotisom = Champ(Me, "cotisom", 511, 118, 58) : Me.cotistotal = Champ(Me, "cotistotal", 572, 118, 58)
+        Libelle(Me, "lbl_cotisclissee", "Cot. lissée", 7, 138, 76)
+        Me.cotisclissee = Champ(Me, "cotisclissee", 86, 138, 58)
+        Me.cotisslissee = Champ(Me, "cotisslissee", 147, 138, 58)
+        Me.cotisiclissee = Champ(Me, "cotisiclissee", 207, 138, 58)
+        Me.cotisdlissee = Champ(Me, "cotisdlissee", 268, 138, 58)
+        Me.cotistselissee = Champ(Me, "cotistselissee", 329, 138, 58)
+        Me.cotistsenlissee = Champ(Me, "cotistsenlissee", 389, 138, 58)
+        Me.cotisgemapilissee = Champ(Me, "cotisgemapilissee", 450, 138, 58)
+        Me.cotisteomlissee = Champ(Me, "cotisteomlissee", 511, 138, 58)
         '
         'Surface
         '
-        Me._Surface_0 = Cadre(0, 3, 21, 634, 28)
-        Me._Surface_1 = Cadre(1, 3, 52, 634, 107)
+        Me._Surface_0 = Cadre(Me.Surface, 0, 3, 21, 634, 28)
+        Me._Surface_1 = Cadre(Me.Surface, 1, 3, 52, 634, 107)
         Me.ShapeContainer1.Name = "ShapeContainer1"
         Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me._Surface_1, Me._Surface_0})
         Me.ShapeContainer1.Size = New System.Drawing.Size(644, 164)
@@ -113,43 +113,5 @@ Partial Class frmBatiTF
         Me.PerformLayout()
     End Sub
 
-    ' A field: a text box named as the description rows name it, at (X, Y).
-    Private Function Champ(ByVal Nom As String, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, Optional ByVal Alignement As System.Windows.Forms.HorizontalAlignment = System.Windows.Forms.HorizontalAlignment.Right) As System.Windows.Forms.TextBox
-        Dim T As New System.Windows.Forms.TextBox()
-        T.Name = Nom
-        T.Location = New System.Drawing.Point(X, Y)
-        T.Size = New System.Drawing.Size(Largeur, 18)
-        T.TextAlign = Alignement
-        Me.Controls.Add(T)
-        Return T
-    End Function
-
-    ' A label at (X, Y); a framed one is a column title.
-    Private Sub Libelle(ByVal Nom As String, ByVal Texte As String, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, Optional ByVal Titre As Boolean = False)
-        Dim L As New System.Windows.Forms.Label()
-        L.Name = Nom
-        L.Text = Texte
-        L.BackColor = System.Drawing.Color.Transparent
-        L.Location = New System.Drawing.Point(X, Y + 2)
-        L.Size = New System.Drawing.Size(Largeur, 16)
-        If Titre Then
-            L.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-            L.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        End If
-        Me.Controls.Add(L)
-    End Sub
-
-    ' Member Index of the Surface array: the rectangle behind a group of fields.
-    Private Function Cadre(ByVal Index As Short, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, ByVal Hauteur As Integer) As Microsoft.VisualBasic.PowerPacks.RectangleShape
-        Dim R As New Microsoft.VisualBasic.PowerPacks.RectangleShape()
-        R.BackColor = System.Drawing.Color.FromArgb(250, 242, 154)
-        R.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Opaque
-        R.BorderColor = System.Drawing.SystemColors.WindowText
-        R.Location = New System.Drawing.Point(X, Y)
-        R.Name = "_Surface_" & Index
-        R.Size = New System.Drawing.Size(Largeur, Hauteur)
-        Me.Surface.SetIndex(R, Index)
-        Return R
-    End Function
 #End Region
 End Class

@@ -53,34 +53,34 @@ Partial Class frmCommuneTF
         '
         'Commune and IFP
         '
-        Libelle("lbl_AnneeTrait", "Année", 7, 26, 33) : Me.AnneeTrait = Champ("AnneeTrait", 40, 26, 30)
-        Libelle("lbl_ccodep", "Dépt/Dir", 76, 26, 43) : Me.ccodep = Champ("ccodep", 119, 26, 20)
-        Me.ccodir = Champ("ccodir", 140, 26, 13)
-        Libelle("lbl_ccocom", "Commune", 156, 26, 49) : Me.ccocom = Champ("ccocom", 205, 26, 23)
-        Me.libcom = Champ("libcom", 230, 26, 145, G)
-        Libelle("lbl_ifp", "Code IFP", 386, 26, 43) : Me.ifp = Champ("ifp", 429, 26, 26)
+        Libelle(Me, "lbl_AnneeTrait", "Année", 7, 26, 33) : Me.AnneeTrait = Champ(Me, "AnneeTrait", 40, 26, 30)
+        Libelle(Me, "lbl_ccodep", "Dépt/Dir", 76, 26, 43) : Me.ccodep = Champ(Me, "ccodep", 119, 26, 20)
+        Me.ccodir = Champ(Me, "ccodir", 140, 26, 13)
+        Libelle(Me, "lbl_ccocom", "Commune", 156, 26, 49) : Me.ccocom = Champ(Me, "ccocom", 205, 26, 23)
+        Me.libcom = Champ(Me, "libcom", 230, 26, 145, G)
+        Libelle(Me, "lbl_ifp", "Code IFP", 386, 26, 43) : Me.ifp = Champ(Me, "ifp", 429, 26, 26)
         '
         'Rates of the built and non built land
         '
-        Libelle("lblCol0_70", "Commune", 86, 57, 58, True) : Libelle("lblCol1_70", "Syndicat", 147, 57, 58, True) : Libelle("lblCol2_70", "Inter-Co", 207, 57, 58, True)
-        Libelle("lblCol3_70", "Départ.", 268, 57, 58, True) : Libelle("lblCol4_70", "TSE autres", 329, 57, 58, True) : Libelle("lblCol5_70", "GEMAPI", 389, 57, 58, True)
-        Libelle("lbl_txbc", "Taux bâti", 7, 79, 76) : Me.txbc = Champ("txbc", 86, 79, 58)
-        Me.txbs = Champ("txbs", 147, 79, 58) : Me.txbic = Champ("txbic", 207, 79, 58)
-        Me.txbd = Champ("txbd", 268, 79, 58) : Me.txbtsef = Champ("txbtsef", 329, 79, 58)
-        Me.txbgemapi = Champ("txbgemapi", 389, 79, 58)
-        Libelle("lblCol0_130", "Commune", 86, 107, 58, True) : Libelle("lblCol1_130", "Syndicat", 147, 107, 58, True) : Libelle("lblCol2_130", "Inter-Co", 207, 107, 58, True)
-        Libelle("lblCol3_130", "TATFPNB", 268, 107, 58, True) : Libelle("lblCol4_130", "GEMAPI", 329, 107, 58, True) : Libelle("lblCol5_130", "TSE", 389, 107, 58, True)
-        Libelle("lblCol6_130", "Ch. Agr", 450, 107, 58, True) : Libelle("lblCol7_130", "CAAA", 511, 107, 58, True)
-        Libelle("lbl_txnc", "Taux non bâti", 7, 128, 76) : Me.txnc = Champ("txnc", 86, 128, 58)
-        Me.txns = Champ("txns", 147, 128, 58) : Me.txnic = Champ("txnic", 207, 128, 58)
-        Me.txntatfpnb = Champ("txntatfpnb", 268, 128, 58) : Me.txngemapi = Champ("txngemapi", 329, 128, 58)
-        Me.txntsef = Champ("txntsef", 389, 128, 58) : Me.txnca = Champ("txnca", 450, 128, 58)
-        Me.txncaaa = Champ("txncaaa", 511, 128, 58)
+        Libelle(Me, "lblCol0_70", "Commune", 86, 57, 58, True) : Libelle(Me, "lblCol1_70", "Syndicat", 147, 57, 58, True) : Libelle(Me, "lblCol2_70", "Inter-Co", 207, 57, 58, True)
+        Libelle(Me, "lblCol3_70", "Départ.", 268, 57, 58, True) : Libelle(Me, "lblCol4_70", "TSE autres", 329, 57, 58, True) : Libelle(Me, "lblCol5_70", "GEMAPI", 389, 57, 58, True)
+        Libelle(Me, "lbl_txbc", "Taux bâti", 7, 79, 76) : Me.txbc = Champ(Me, "txbc", 86, 79, 58)
+        Me.txbs = Champ(Me, "txbs", 147, 79, 58) : Me.txbic = Champ(Me, "txbic", 207, 79, 58)
+        Me.txbd = Champ(Me, "txbd", 268, 79, 58) : Me.txbtsef = Champ(Me, "txbtsef", 329, 79, 58)
+        Me.txbgemapi = Champ(Me, "txbgemapi", 389, 79, 58)
+        Libelle(Me, "lblCol0_130", "Commune", 86, 107, 58, True) : Libelle(Me, "lblCol1_130", "Syndicat", 147, 107, 58, True) : Libelle(Me, "lblCol2_130", "Inter-Co", 207, 107, 58, True)
+        Libelle(Me, "lblCol3_130", "TATFPNB", 268, 107, 58, True) : Libelle(Me, "lblCol4_130", "GEMAPI", 329, 107, 58, True) : Libelle(Me, "lblCol5_130", "TSE", 389, 107, 58, True)
+        Libelle(Me, "lblCol6_130", "Ch. Agr", 450, 107, 58, True) : Libelle(Me, "lblCol7_130", "CAAA", 511, 107, 58, True)
+        Libelle(Me, "lbl_txnc", "Taux non bâti", 7, 128, 76) : Me.txnc = Champ(Me, "txnc", 86, 128, 58)
+        Me.txns = Champ(Me, "txns", 147, 128, 58) : Me.txnic = Champ(Me, "txnic", 207, 128, 58)
+        Me.txntatfpnb = Champ(Me, "txntatfpnb", 268, 128, 58) : Me.txngemapi = Champ(Me, "txngemapi", 329, 128, 58)
+        Me.txntsef = Champ(Me, "txntsef", 389, 128, 58) : Me.txnca = Champ(Me, "txnca", 450, 128, 58)
+        Me.txncaaa = Champ(Me, "txncaaa", 511, 128, 58)
         '
         'Surface
         '
-        Me._Surface_0 = Cadre(0, 3, 21, 634, 28)
-        Me._Surface_1 = Cadre(1, 3, 52, 634, 98)
+        Me._Surface_0 = Cadre(Me.Surface, 0, 3, 21, 634, 28)
+        Me._Surface_1 = Cadre(Me.Surface, 1, 3, 52, 634, 98)
         Me.ShapeContainer1.Name = "ShapeContainer1"
         Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me._Surface_1, Me._Surface_0})
         Me.ShapeContainer1.Size = New System.Drawing.Size(644, 156)
@@ -99,43 +99,5 @@ Partial Class frmCommuneTF
         Me.PerformLayout()
     End Sub
 
-    ' A field: a text box named as the description rows name it, at (X, Y).
-    Private Function Champ(ByVal Nom As String, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, Optional ByVal Alignement As System.Windows.Forms.HorizontalAlignment = System.Windows.Forms.HorizontalAlignment.Right) As System.Windows.Forms.TextBox
-        Dim T As New System.Windows.Forms.TextBox()
-        T.Name = Nom
-        T.Location = New System.Drawing.Point(X, Y)
-        T.Size = New System.Drawing.Size(Largeur, 18)
-        T.TextAlign = Alignement
-        Me.Controls.Add(T)
-        Return T
-    End Function
-
-    ' A label at (X, Y); a framed one is a column title.
-    Private Sub Libelle(ByVal Nom As String, ByVal Texte As String, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, Optional ByVal Titre As Boolean = False)
-        Dim L As New System.Windows.Forms.Label()
-        L.Name = Nom
-        L.Text = Texte
-        L.BackColor = System.Drawing.Color.Transparent
-        L.Location = New System.Drawing.Point(X, Y + 2)
-        L.Size = New System.Drawing.Size(Largeur, 16)
-        If Titre Then
-            L.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-            L.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        End If
-        Me.Controls.Add(L)
-    End Sub
-
-    ' Member Index of the Surface array: the rectangle behind a group of fields.
-    Private Function Cadre(ByVal Index As Short, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, ByVal Hauteur As Integer) As Microsoft.VisualBasic.PowerPacks.RectangleShape
-        Dim R As New Microsoft.VisualBasic.PowerPacks.RectangleShape()
-        R.BackColor = System.Drawing.Color.FromArgb(250, 242, 154)
-        R.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Opaque
-        R.BorderColor = System.Drawing.SystemColors.WindowText
-        R.Location = New System.Drawing.Point(X, Y)
-        R.Name = "_Surface_" & Index
-        R.Size = New System.Drawing.Size(Largeur, Hauteur)
-        Me.Surface.SetIndex(R, Index)
-        Return R
-    End Function
 #End Region
 End Class

@@ -57,50 +57,50 @@ Partial Class frmNonbatiTF
         '
         'Rates, bases and contributions by beneficiary
         '
-        Libelle("lblCol0_32", "Commune", 86, 26, 58, True) : Libelle("lblCol1_32", "Syndicat", 147, 26, 58, True) : Libelle("lblCol2_32", "Inter-Co", 207, 26, 58, True)
-        Libelle("lblCol3_32", "TATFPNB", 268, 26, 58, True) : Libelle("lblCol4_32", "GEMAPI", 329, 26, 58, True) : Libelle("lblCol5_32", "TSE", 389, 26, 58, True)
-        Libelle("lblCol6_32", "Autres", 450, 26, 58, True) : Libelle("lblCol7_32", "Ch. Agr", 511, 26, 58, True) : Libelle("lblCol8_32", "CAAA", 572, 26, 58, True)
-        Libelle("lbl_txnc", "Taux", 7, 48, 76) : Me.txnc = Champ("txnc", 86, 48, 58)
-        Me.txns = Champ("txns", 147, 48, 58) : Me.txnic = Champ("txnic", 207, 48, 58)
-        Me.txntatfpnb = Champ("txntatfpnb", 268, 48, 58) : Me.txngemapi = Champ("txngemapi", 329, 48, 58)
-        Me.txntsef = Champ("txntsef", 389, 48, 58) : Me.txnca = Champ("txnca", 511, 48, 58)
-        Me.txncaaa = Champ("txncaaa", 572, 48, 58)
-        Libelle("lbl_basec", "Base NTA", 7, 67, 76) : Me.basec = Champ("basec", 86, 67, 58)
-        Me.bases = Champ("bases", 147, 67, 58) : Me.baseic = Champ("baseic", 207, 67, 58)
-        Me.basetatfpnb = Champ("basetatfpnb", 268, 67, 58) : Me.basegemapi = Champ("basegemapi", 329, 67, 58)
-        Me.basentatse = Champ("basentatse", 389, 67, 58) : Me.baser = Champ("baser", 450, 67, 58)
-        Me.baseca = Champ("baseca", 511, 67, 58) : Me.basecaaa = Champ("basecaaa", 572, 67, 58)
-        Libelle("lbl_bastacosy", "Base TA", 7, 87, 76) : Me.bastacosy = Champ("bastacosy", 86, 87, 58)
-        Me.bastacosy2 = Champ("bastacosy2", 147, 87, 58)
-        Me.bastainterco = Champ("bastainterco", 207, 87, 58) : Me.basegta = Champ("basegta", 329, 87, 58)
-        Me.bastachagr = Champ("bastachagr", 511, 87, 58) : Me.bastacaaa = Champ("bastacaaa", 572, 87, 58)
-        Libelle("lbl_cotisc", "Cotisation", 7, 107, 76) : Me.cotisc = Champ("cotisc", 86, 107, 58)
-        Me.cotiss = Champ("cotiss", 147, 107, 58) : Me.cotisic = Champ("cotisic", 207, 107, 58)
-        Me.cotistatfpnb = Champ("cotistatfpnb", 268, 107, 58) : Me.cotisg = Champ("cotisg", 329, 107, 58)
-        Me.cotistsen = Champ("cotistsen", 389, 107, 58) : Me.cotisr = Champ("cotisr", 450, 107, 58)
-        Me.cotisca = Champ("cotisca", 511, 107, 58) : Me.cotiscaaadp = Champ("cotiscaaadp", 572, 107, 58)
-        Libelle("lbl_cotiscaaadf", "Droit fixe CAAA", 7, 126, 76)
-        Me.cotiscaaadf = Champ("cotiscaaadf", 572, 126, 58)
+        Libelle(Me, "lblCol0_32", "Commune", 86, 26, 58, True) : Libelle(Me, "lblCol1_32", "Syndicat", 147, 26, 58, True) : Libelle(Me, "lblCol2_32", "Inter-Co", 207, 26, 58, True)
+        Libelle(Me, "lblCol3_32", "TATFPNB", 268, 26, 58, True) : Libelle(Me, "lblCol4_32", "GEMAPI", 329, 26, 58, True) : Libelle(Me, "lblCol5_32", "TSE", 389, 26, 58, True)
+        Libelle(Me, "lblCol6_32", "Autres", 450, 26, 58, True) : Libelle(Me, "lblCol7_32", "Ch. Agr", 511, 26, 58, True) : Libelle(Me, "lblCol8_32", "CAAA", 572, 26, 58, True)
+        Libelle(Me, "lbl_txnc", "Taux", 7, 48, 76) : Me.txnc = Champ(Me, "txnc", 86, 48, 58)
+        Me.txns = Champ(Me, "txns", 147, 48, 58) : Me.txnic = Champ(Me, "txnic", 207, 48, 58)
+        Me.txntatfpnb = Champ(Me, "txntatfpnb", 268, 48, 58) : Me.txngemapi = Champ(Me, "txngemapi", 329, 48, 58)
+        Me.txntsef = Champ(Me, "txntsef", 389, 48, 58) : Me.txnca = Champ(Me, "txnca", 511, 48, 58)
+        Me.txncaaa = Champ(Me, "txncaaa", 572, 48, 58)
+        Libelle(Me, "lbl_basec", "Base NTA", 7, 67, 76) : Me.basec = Champ(Me, "basec", 86, 67, 58)
+        Me.bases = Champ(Me, "bases", 147, 67, 58) : Me.baseic = Champ(Me, "baseic", 207, 67, 58)
+        Me.basetatfpnb = Champ(Me, "basetatfpnb", 268, 67, 58) : Me.basegemapi = Champ(Me, "basegemapi", 329, 67, 58)
+        Me.basentatse = Champ(Me, "basentatse", 389, 67, 58) : Me.baser = Champ(Me, "baser", 450, 67, 58)
+        Me.baseca = Champ(Me, "baseca", 511, 67, 58) : Me.basecaaa = Champ(Me, "basecaaa", 572, 67, 58)
+        Libelle(Me, "lbl_bastacosy", "Base TA", 7, 87, 76) : Me.bastacosy = Champ(Me, "bastacosy", 86, 87, 58)
+        Me.bastacosy2 = Champ(Me, "bastacosy2", 147, 87, 58)
+        Me.bastainterco = Champ(Me, "bastainterco", 207, 87, 58) : Me.basegta = Champ(Me, "basegta", 329, 87, 58)
+        Me.bastachagr = Champ(Me, "bastachagr", 511, 87, 58) : Me.bastacaaa = Champ(Me, "bastacaaa", 572, 87, 58)
+        Libelle(Me, "lbl_cotisc", "Cotisation", 7, 107, 76) : Me.cotisc = Champ(Me, "cotisc", 86, 107, 58)
+        Me.cotiss = Champ(Me, "cotiss", 147, 107, 58) : Me.cotisic = Champ(Me, "cotisic", 207, 107, 58)
+        Me.cotistatfpnb = Champ(Me, "cotistatfpnb", 268, 107, 58) : Me.cotisg = Champ(Me, "cotisg", 329, 107, 58)
+        Me.cotistsen = Champ(Me, "cotistsen", 389, 107, 58) : Me.cotisr = Champ(Me, "cotisr", 450, 107, 58)
+        Me.cotisca = Champ(Me, "cotisca", 511, 107, 58) : Me.cotiscaaadp = Champ(Me, "cotiscaaadp", 572, 107, 58)
+        Libelle(Me, "lbl_cotiscaaadf", "Droit fixe CAAA", 7, 126, 76)
+        Me.cotiscaaadf = Champ(Me, "cotiscaaadf", 572, 126, 58)
         '
         'Young farmers' relief, other bases, total
         '
-        Libelle("lblCol0_200", "Commune", 86, 164, 58, True) : Libelle("lblCol1_200", "Syndicat", 147, 164, 58, True) : Libelle("lblCol2_200", "Inter-Co", 207, 164, 58, True)
-        Libelle("lblCol3_200", "Dégrèv.", 268, 164, 58, True)
-        Libelle("lbl_basjaclc", "JA - CL", 7, 185, 76)
-        Me.basjaclc = Champ("basjaclc", 86, 185, 58) : Me.basjacls = Champ("basjacls", 147, 185, 58)
-        Me.basjaclic = Champ("basjaclic", 207, 185, 58) : Me.cotisjacl = Champ("cotisjacl", 268, 185, 58)
-        Libelle("lbl_basjaec", "JA - Etat", 7, 205, 76) : Me.basjaec = Champ("basjaec", 86, 205, 58)
-        Me.basjaes = Champ("basjaes", 147, 205, 58) : Me.basjaeic = Champ("basjaeic", 207, 205, 58)
-        Me.cotisjaetat = Champ("cotisjaetat", 268, 205, 58)
-        Libelle("lbl_baseconst", "Base supp TC commune", 7, 233, 112)
-        Me.baseconst = Champ("baseconst", 122, 233, 58) : Me.baseconsti = Champ("baseconsti", 183, 233, 58)
-        Libelle("lbl_baseFF", "Forfait forestier", 268, 233, 79) : Me.baseFF = Champ("baseFF", 347, 233, 58)
-        Libelle("lbl_total", "Total non bâti", 429, 233, 73) : Me.total = Champ("total", 502, 233, 58)
+        Libelle(Me, "lblCol0_200", "Commune", 86, 164, 58, True) : Libelle(Me, "lblCol1_200", "Syndicat", 147, 164, 58, True) : Libelle(Me, "lblCol2_200", "Inter-Co", 207, 164, 58, True)
+        Libelle(Me, "lblCol3_200", "Dégrèv.", 268, 164, 58, True)
+        Libelle(Me, "lbl_basjaclc", "JA - CL", 7, 185, 76)
+        Me.basjaclc = Champ(Me, "basjaclc", 86, 185, 58) : Me.basjacls = Champ(Me, "basjacls", 147, 185, 58)
+        Me.basjaclic = Champ(Me, "basjaclic", 207, 185, 58) : Me.cotisjacl = Champ(Me, "cotisjacl", 268, 185, 58)
+        Libelle(Me, "lbl_basjaec", "JA - Etat", 7, 205, 76) : Me.basjaec = Champ(Me, "basjaec", 86, 205, 58)
+        Me.basjaes = Champ(Me, "basjaes", 147, 205, 58) : Me.basjaeic = Champ(Me, "basjaeic", 207, 205, 58)
+        Me.cotisjaetat = Champ(Me, "cotisjaetat", 268, 205, 58)
+        Libelle(Me, "lbl_baseconst", "Base supp TC commune", 7, 233, 112)
+        Me.baseconst = Champ(Me, "baseconst", 122, 233, 58) : Me.baseconsti = Champ(Me, "baseconsti", 183, 233, 58)
+        Libelle(Me, "lbl_baseFF", "Forfait forestier", 268, 233, 79) : Me.baseFF = Champ(Me, "baseFF", 347, 233, 58)
+        Libelle(Me, "lbl_total", "Total non bâti", 429, 233, 73) : Me.total = Champ(Me, "total", 502, 233, 58)
         '
         'Surface
         '
-        Me._Surface_0 = Cadre(0, 3, 21, 634, 128)
-        Me._Surface_1 = Cadre(1, 3, 159, 634, 98)
+        Me._Surface_0 = Cadre(Me.Surface, 0, 3, 21, 634, 128)
+        Me._Surface_1 = Cadre(Me.Surface, 1, 3, 159, 634, 98)
         Me.ShapeContainer1.Name = "ShapeContainer1"
         Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me._Surface_1, Me._Surface_0})
         Me.ShapeContainer1.Size = New System.Drawing.Size(644, 262)
@@ -119,43 +119,5 @@ Partial Class frmNonbatiTF
         Me.PerformLayout()
     End Sub
 
-    ' A field: a text box named as the description rows name it, at (X, Y).
-    Private Function Champ(ByVal Nom As String, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, Optional ByVal Alignement As System.Windows.Forms.HorizontalAlignment = System.Windows.Forms.HorizontalAlignment.Right) As System.Windows.Forms.TextBox
-        Dim T As New System.Windows.Forms.TextBox()
-        T.Name = Nom
-        T.Location = New System.Drawing.Point(X, Y)
-        T.Size = New System.Drawing.Size(Largeur, 18)
-        T.TextAlign = Alignement
-        Me.Controls.Add(T)
-        Return T
-    End Function
-
-    ' A label at (X, Y); a framed one is a column title.
-    Private Sub Libelle(ByVal Nom As String, ByVal Texte As String, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, Optional ByVal Titre As Boolean = False)
-        Dim L As New System.Windows.Forms.Label()
-        L.Name = Nom
-        L.Text = Texte
-        L.BackColor = System.Drawing.Color.Transparent
-        L.Location = New System.Drawing.Point(X, Y + 2)
-        L.Size = New System.Drawing.Size(Largeur, 16)
-        If Titre Then
-            L.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-            L.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        End If
-        Me.Controls.Add(L)
-    End Sub
-
-    ' Member Index of the Surface array: the rectangle behind a group of fields.
-    Private Function Cadre(ByVal Index As Short, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, ByVal Hauteur As Integer) As Microsoft.VisualBasic.PowerPacks.RectangleShape
-        Dim R As New Microsoft.VisualBasic.PowerPacks.RectangleShape()
-        R.BackColor = System.Drawing.Color.FromArgb(250, 242, 154)
-        R.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Opaque
-        R.BorderColor = System.Drawing.SystemColors.WindowText
-        R.Location = New System.Drawing.Point(X, Y)
-        R.Name = "_Surface_" & Index
-        R.Size = New System.Drawing.Size(Largeur, Hauteur)
-        Me.Surface.SetIndex(R, Index)
-        Return R
-    End Function
 #End Region
 End Class

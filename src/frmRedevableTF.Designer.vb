@@ -58,73 +58,73 @@ Partial Class frmRedevableTF
         '
         'Article: year, commune, role, services
         '
-        Libelle("lbl_AnneeTrait", "Année", 7, 26, 33) : Me.AnneeTrait = Champ("AnneeTrait", 40, 26, 30)
-        Libelle("lbl_ccodep", "Commune", 72, 26, 47) : Me.ccodep = Champ("ccodep", 119, 26, 20)
-        Me.ccocom = Champ("ccocom", 140, 26, 23) : Me.libcom = Champ("libcom", 165, 26, 132, G)
-        Libelle("lbl_ifp", "Code IFP", 307, 26, 43) : Me.ifp = Champ("ifp", 350, 26, 26)
-        Libelle("lbl_numtax", "Article", 386, 26, 36) : Me.numtax = Champ("numtax", 422, 26, 46)
-        Libelle("lbl_numrole", "Rôle", 478, 26, 26) : Me.numrole = Champ("numrole", 505, 26, 26)
-        Libelle("lbl_ccdif", "CDIF/CDI", 7, 48, 46) : Me.ccdif = Champ("ccdif", 53, 48, 30)
-        Libelle("lbl_csect", "Sect. foncier", 89, 48, 56) : Me.csect = Champ("csect", 145, 48, 23)
-        Libelle("lbl_ccpper", "Trésorerie", 175, 48, 46) : Me.ccpper = Champ("ccpper", 221, 48, 23)
-        Libelle("lbl_dnupro", "Compte", 251, 48, 36) : Me.dnupro = Champ("dnupro", 287, 48, 46, G)
-        Libelle("lbl_numfact", "N° facture", 340, 48, 46) : Me.numfact = Champ("numfact", 386, 48, 86, G)
-        Libelle("lbl_hcnt", "Caract TF", 477, 48, 43) : Me.hcnt = Champ("hcnt", 520, 48, 16)
-        Libelle("lbl_BOND", "CodRol", 543, 48, 36) : Me.BOND = Champ("BOND", 579, 48, 16)
+        Libelle(Me, "lbl_AnneeTrait", "Année", 7, 26, 33) : Me.AnneeTrait = Champ(Me, "AnneeTrait", 40, 26, 30)
+        Libelle(Me, "lbl_ccodep", "Commune", 72, 26, 47) : Me.ccodep = Champ(Me, "ccodep", 119, 26, 20)
+        Me.ccocom = Champ(Me, "ccocom", 140, 26, 23) : Me.libcom = Champ(Me, "libcom", 165, 26, 132, G)
+        Libelle(Me, "lbl_ifp", "Code IFP", 307, 26, 43) : Me.ifp = Champ(Me, "ifp", 350, 26, 26)
+        Libelle(Me, "lbl_numtax", "Article", 386, 26, 36) : Me.numtax = Champ(Me, "numtax", 422, 26, 46)
+        Libelle(Me, "lbl_numrole", "Rôle", 478, 26, 26) : Me.numrole = Champ(Me, "numrole", 505, 26, 26)
+        Libelle(Me, "lbl_ccdif", "CDIF/CDI", 7, 48, 46) : Me.ccdif = Champ(Me, "ccdif", 53, 48, 30)
+        Libelle(Me, "lbl_csect", "Sect. foncier", 89, 48, 56) : Me.csect = Champ(Me, "csect", 145, 48, 23)
+        Libelle(Me, "lbl_ccpper", "Trésorerie", 175, 48, 46) : Me.ccpper = Champ(Me, "ccpper", 221, 48, 23)
+        Libelle(Me, "lbl_dnupro", "Compte", 251, 48, 36) : Me.dnupro = Champ(Me, "dnupro", 287, 48, 46, G)
+        Libelle(Me, "lbl_numfact", "N° facture", 340, 48, 46) : Me.numfact = Champ(Me, "numfact", 386, 48, 86, G)
+        Libelle(Me, "lbl_hcnt", "Caract TF", 477, 48, 43) : Me.hcnt = Champ(Me, "hcnt", 520, 48, 16)
+        Libelle(Me, "lbl_BOND", "CodRol", 543, 48, 36) : Me.BOND = Champ(Me, "BOND", 579, 48, 16)
         '
         'Debtors: first in the left column, second in the right one
         '
-        Libelle("lblDebiteur1", "1er débiteur légal ou fonctionnaire logé", 99, 75, 257, True)
-        Libelle("lblDebiteur2", "Gestionnaire ou 2è débiteur légal", 363, 75, 257, True)
-        Libelle("lbl_premzone", "Désignation", 7, 97, 86)
-        Me.premzone = Champ("premzone", 99, 97, 257, G) : Me.premzone2 = Champ("premzone2", 363, 97, 257, G)
-        Me.deuxzone = Champ("deuxzone", 99, 116, 257, G) : Me.deuxzone2 = Champ("deuxzone2", 363, 116, 257, G)
-        Libelle("lbl_troiszone", "Adresse", 7, 136, 86)
-        Me.troiszone = Champ("troiszone", 99, 136, 257, G)
-        Me.troiszone2 = Champ("troiszone2", 363, 136, 257, G)
-        Me.quatzone = Champ("quatzone", 99, 156, 257, G) : Me.quatzone2 = Champ("quatzone2", 363, 156, 257, G)
-        Me.cinqzone = Champ("cinqzone", 99, 175, 257, G) : Me.cinqzone2 = Champ("cinqzone2", 363, 175, 257, G)
-        Me.sixzone = Champ("sixzone", 99, 195, 205, G) : Me.Transapl1 = Champ("Transapl1", 307, 195, 50, G)
-        Me.sixzone2 = Champ("sixzone2", 363, 195, 205, G) : Me.Transapl2 = Champ("Transapl2", 571, 195, 50, G)
-        Libelle("lbl_coddr", "Dt réel | Dém", 7, 215, 86)
-        Me.coddr = Champ("coddr", 99, 215, 99, G) : Me.coddem = Champ("coddem", 201, 215, 40, G)
-        Me.coddr2 = Champ("coddr2", 363, 215, 99, G) : Me.coddem2 = Champ("coddem2", 465, 215, 40, G)
-        Libelle("lbl_debmajic1", "N° MAJIC", 7, 235, 86)
-        Me.debmajic1 = Champ("debmajic1", 99, 235, 66, G)
-        Me.debmajic2 = Champ("debmajic2", 363, 235, 66, G)
-        Libelle("lbl_NumSpi1", "N° SPI", 7, 254, 86)
-        Me.NumSpi1 = Champ("NumSpi1", 99, 254, 86, G) : Me.NumSpi2 = Champ("NumSpi2", 363, 254, 86, G)
+        Libelle(Me, "lblDebiteur1", "1er débiteur légal ou fonctionnaire logé", 99, 75, 257, True)
+        Libelle(Me, "lblDebiteur2", "Gestionnaire ou 2è débiteur légal", 363, 75, 257, True)
+        Libelle(Me, "lbl_premzone", "Désignation", 7, 97, 86)
+        Me.premzone = Champ(Me, "premzone", 99, 97, 257, G) : Me.premzone2 = Champ(Me, "premzone2", 363, 97, 257, G)
+        Me.deuxzone = Champ(Me, "deuxzone", 99, 116, 257, G) : Me.deuxzone2 = Champ(Me, "deuxzone2", 363, 116, 257, G)
+        Libelle(Me, "lbl_troiszone", "Adresse", 7, 136, 86)
+        Me.troiszone = Champ(Me, "troiszone", 99, 136, 257, G)
+        Me.troiszone2 = Champ(Me, "troiszone2", 363, 136, 257, G)
+        Me.quatzone = Champ(Me, "quatzone", 99, 156, 257, G) : Me.quatzone2 = Champ(Me, "quatzone2", 363, 156, 257, G)
+        Me.cinqzone = Champ(Me, "cinqzone", 99, 175, 257, G) : Me.cinqzone2 = Champ(Me, "cinqzone2", 363, 175, 257, G)
+        Me.sixzone = Champ(Me, "sixzone", 99, 195, 205, G) : Me.Transapl1 = Champ(Me, "Transapl1", 307, 195, 50, G)
+        Me.sixzone2 = Champ(Me, "sixzone2", 363, 195, 205, G) : Me.Transapl2 = Champ(Me, "Transapl2", 571, 195, 50, G)
+        Libelle(Me, "lbl_coddr", "Dt réel | Dém", 7, 215, 86)
+        Me.coddr = Champ(Me, "coddr", 99, 215, 99, G) : Me.coddem = Champ(Me, "coddem", 201, 215, 40, G)
+        Me.coddr2 = Champ(Me, "coddr2", 363, 215, 99, G) : Me.coddem2 = Champ(Me, "coddem2", 465, 215, 40, G)
+        Libelle(Me, "lbl_debmajic1", "N° MAJIC", 7, 235, 86)
+        Me.debmajic1 = Champ(Me, "debmajic1", 99, 235, 66, G)
+        Me.debmajic2 = Champ(Me, "debmajic2", 363, 235, 66, G)
+        Libelle(Me, "lbl_NumSpi1", "N° SPI", 7, 254, 86)
+        Me.NumSpi1 = Champ(Me, "NumSpi1", 99, 254, 86, G) : Me.NumSpi2 = Champ(Me, "NumSpi2", 363, 254, 86, G)
         '
         'Taxed address and totals
         '
-        Libelle("lbl_adrimpos", "Adresse bâtie", 7, 284, 86)
-        Me.adrimpos = Champ("adrimpos", 99, 284, 257, G)
-        Libelle("lbl_TotCotisBati", "Total cotisation bâti", 7, 305, 112)
-        Me.TotCotisBati = Champ("TotCotisBati", 122, 305, 66)
-        Libelle("lbl_TotCotisNBati", "Total cotis. non bâti", 7, 325, 112)
-        Me.TotCotisNBati = Champ("TotCotisNBati", 122, 325, 66)
-        Libelle("lbl_cotistsegp", "Dont TSE autres", 7, 344, 112)
-        Me.cotistsegp = Champ("cotistsegp", 122, 344, 66)
-        Libelle("lbl_cotistasalissee", "Dont TASA", 7, 364, 112)
-        Me.cotistasalissee = Champ("cotistasalissee", 122, 364, 66)
-        Libelle("lbl_deghab", "Dégrèvement ECF", 211, 305, 112) : Me.deghab = Champ("deghab", 327, 305, 66)
-        Libelle("lbl_Cotisjacl", "Dégrèvement JA-CL", 211, 325, 112)
-        Me.Cotisjacl = Champ("Cotisjacl", 327, 325, 66)
-        Libelle("lbl_cotisjaetat", "Dégrèvement JA-Etat", 211, 344, 112)
-        Me.cotisjaetat = Champ("cotisjaetat", 327, 344, 66)
-        Libelle("lbl_cotisteomi", "Dont TEOMI", 211, 364, 112)
-        Me.cotisteomi = Champ("cotisteomi", 327, 364, 66)
-        Libelle("lbl_sompay", "Montant impôt", 416, 305, 112) : Me.sompay = Champ("sompay", 531, 305, 66)
-        Libelle("lbl_cotisinfdouz", "Non valeur", 416, 325, 112)
-        Me.cotisinfdouz = Champ("cotisinfdouz", 531, 325, 66)
-        Libelle("lbl_baseecf", "Base exo ECF", 416, 344, 112) : Me.baseecf = Champ("baseecf", 531, 344, 66)
-        Libelle("lbl_fpdl", "Total frais", 416, 364, 112) : Me.fpdl = Champ("fpdl", 531, 364, 66)
+        Libelle(Me, "lbl_adrimpos", "Adresse bâtie", 7, 284, 86)
+        Me.adrimpos = Champ(Me, "adrimpos", 99, 284, 257, G)
+        Libelle(Me, "lbl_TotCotisBati", "Total cotisation bâti", 7, 305, 112)
+        Me.TotCotisBati = Champ(Me, "TotCotisBati", 122, 305, 66)
+        Libelle(Me, "lbl_TotCotisNBati", "Total cotis. non bâti", 7, 325, 112)
+        Me.TotCotisNBati = Champ(Me, "TotCotisNBati", 122, 325, 66)
+        Libelle(Me, "lbl_cotistsegp", "Dont TSE autres", 7, 344, 112)
+        Me.cotistsegp = Champ(Me, "cotistsegp", 122, 344, 66)
+        Libelle(Me, "lbl_cotistasalissee", "Dont TASA", 7, 364, 112)
+        Me.cotistasalissee = Champ(Me, "cotistasalissee", 122, 364, 66)
+        Libelle(Me, "lbl_deghab", "Dégrèvement ECF", 211, 305, 112) : Me.deghab = Champ(Me, "deghab", 327, 305, 66)
+        Libelle(Me, "lbl_Cotisjacl", "Dégrèvement JA-CL", 211, 325, 112)
+        Me.Cotisjacl = Champ(Me, "Cotisjacl", 327, 325, 66)
+        Libelle(Me, "lbl_cotisjaetat", "Dégrèvement JA-Etat", 211, 344, 112)
+        Me.cotisjaetat = Champ(Me, "cotisjaetat", 327, 344, 66)
+        Libelle(Me, "lbl_cotisteomi", "Dont TEOMI", 211, 364, 112)
+        Me.cotisteomi = Champ(Me, "cotisteomi", 327, 364, 66)
+        Libelle(Me, "lbl_sompay", "Montant impôt", 416, 305, 112) : Me.sompay = Champ(Me, "sompay", 531, 305, 66)
+        Libelle(Me, "lbl_cotisinfdouz", "Non valeur", 416, 325, 112)
+        Me.cotisinfdouz = Champ(Me, "cotisinfdouz", 531, 325, 66)
+        Libelle(Me, "lbl_baseecf", "Base exo ECF", 416, 344, 112) : Me.baseecf = Champ(Me, "baseecf", 531, 344, 66)
+        Libelle(Me, "lbl_fpdl", "Total frais", 416, 364, 112) : Me.fpdl = Champ(Me, "fpdl", 531, 364, 66)
         '
         'Surface
         '
-        Me._Surface_0 = Cadre(0, 3, 21, 624, 48)
-        Me._Surface_1 = Cadre(1, 3, 72, 624, 203)
-        Me._Surface_2 = Cadre(2, 3, 279, 624, 108)
+        Me._Surface_0 = Cadre(Me.Surface, 0, 3, 21, 624, 48)
+        Me._Surface_1 = Cadre(Me.Surface, 1, 3, 72, 624, 203)
+        Me._Surface_2 = Cadre(Me.Surface, 2, 3, 279, 624, 108)
         Me.ShapeContainer1.Name = "ShapeContainer1"
         Me.ShapeContainer1.Shapes.AddRange(New Microsoft.VisualBasic.PowerPacks.Shape() {Me._Surface_2, Me._Surface_1, Me._Surface_0})
         Me.ShapeContainer1.Size = New System.Drawing.Size(634, 394)
@@ -143,43 +143,5 @@ Partial Class frmRedevableTF
         Me.PerformLayout()
     End Sub
 
-    ' A field: a text box named as the description rows name it, at (X, Y).
-    Private Function Champ(ByVal Nom As String, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, Optional ByVal Alignement As System.Windows.Forms.HorizontalAlignment = System.Windows.Forms.HorizontalAlignment.Right) As System.Windows.Forms.TextBox
-        Dim T As New System.Windows.Forms.TextBox()
-        T.Name = Nom
-        T.Location = New System.Drawing.Point(X, Y)
-        T.Size = New System.Drawing.Size(Largeur, 18)
-        T.TextAlign = Alignement
-        Me.Controls.Add(T)
-        Return T
-    End Function
-
-    ' A label at (X, Y); a framed one is a column title.
-    Private Sub Libelle(ByVal Nom As String, ByVal Texte As String, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, Optional ByVal Titre As Boolean = False)
-        Dim L As New System.Windows.Forms.Label()
-        L.Name = Nom
-        L.Text = Texte
-        L.BackColor = System.Drawing.Color.Transparent
-        L.Location = New System.Drawing.Point(X, Y + 2)
-        L.Size = New System.Drawing.Size(Largeur, 16)
-        If Titre Then
-            L.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-            L.TextAlign = System.Drawing.ContentAlignment.TopCenter
-        End If
-        Me.Controls.Add(L)
-    End Sub
-
-    ' Member Index of the Surface array: the rectangle behind a group of fields.
-    Private Function Cadre(ByVal Index As Short, ByVal X As Integer, ByVal Y As Integer, ByVal Largeur As Integer, ByVal Hauteur As Integer) As Microsoft.VisualBasic.PowerPacks.RectangleShape
-        Dim R As New Microsoft.VisualBasic.PowerPacks.RectangleShape()
-        R.BackColor = System.Drawing.Color.FromArgb(250, 242, 154)
-        R.BackStyle = Microsoft.VisualBasic.PowerPacks.BackStyle.Opaque
-        R.BorderColor = System.Drawing.SystemColors.WindowText
-        R.Location = New System.Drawing.Point(X, Y)
-        R.Name = "_Surface_" & Index
-        R.Size = New System.Drawing.Size(Largeur, Hauteur)
-        Me.Surface.SetIndex(R, Index)
-        Return R
-    End Function
 #End Region
 End Class
