@@ -375,6 +375,10 @@ L0:
 	Sub mnuInterneSolmeVan_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuInterneSolmeVan.Click
 		initMenusInternes()
 	End Sub
+
+	Sub mnuInterneDGFiP_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuInterneDGFiP.Click
+		initMenusInternes()
+	End Sub
 	
 	Sub mnuRegion_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuRegion.Click
     initMenusInternes()

@@ -22,6 +22,7 @@ Partial Class MDIDGI
 		Me.mnuHelp = New System.Windows.Forms.ToolStripMenuItem
 		Me.mnuApropos = New System.Windows.Forms.ToolStripMenuItem
 		Me.mnuInterneSolmeVan = New System.Windows.Forms.ContextMenuStrip(Me.components)
+		Me.mnuInterneDGFiP = New System.Windows.Forms.ContextMenuStrip(Me.components)
 		Me.mnuService = New System.Windows.Forms.ToolStripMenuItem
 		Me.mnuVille = New System.Windows.Forms.ToolStripMenuItem
 		Me.mnuColloc = New System.Windows.Forms.ToolStripMenuItem
@@ -605,6 +606,13 @@ Partial Class MDIDGI
 		Me.mnuInterneSolmeVan.Size = New System.Drawing.Size(240, 20)
 		Me.mnuInterneSolmeVan.Text = "&Outil de validation interne SolmeVan"
 		Me.mnuInterneSolmeVan.Visible = False
+		'
+		'mnuInterneDGFiP
+		'
+		Me.mnuInterneDGFiP.Name = "mnuInterneDGFiP"
+		Me.mnuInterneDGFiP.Size = New System.Drawing.Size(240, 20)
+		Me.mnuInterneDGFiP.Text = "&Outil de validation interne DGFiP"
+		Me.mnuInterneDGFiP.Visible = False
 		'
 		'mnuService
 		'

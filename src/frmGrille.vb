@@ -197,9 +197,27 @@ erreur:
         Else
             lstValEntite.Sorting = System.Windows.Forms.SortOrder.Ascending
         End If
+        ' Sorts on the clicked column, in the order just chosen.
+        lstValEntite.ListViewItemSorter = New TriColonne(e.Column, lstValEntite.Sorting)
 
         lstValEntite.Cursor = Cursors.Help
     End Sub
+
+    Private Class TriColonne
+        Implements IComparer
+        Private ReadOnly colonne As Integer
+        Private ReadOnly ordre As System.Windows.Forms.SortOrder
+
+        Public Sub New(ByVal colonne As Integer, ByVal ordre As System.Windows.Forms.SortOrder)
+            Me.colonne = colonne
+            Me.ordre = ordre
+        End Sub
+
+        Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
+            Dim r As Integer = String.Compare(x.SubItems(colonne).Text, y.SubItems(colonne).Text)
+            Return If(ordre = System.Windows.Forms.SortOrder.Descending, -r, r)
+        End Function
+    End Class
 
 
 End Class
