@@ -568,7 +568,8 @@ err_:
         MDIDGI.Navigateur.NbEntite = NbEntite
 
         'REDIMENTIONNE LE PICTURE CONTENANT LES CONTROLS DE RECHERCHE
-        If TypeCD <> "CAD" Then MDIDGI.pctTop.Height = 0
+        ' Mono gives a docked panel its height back when the window moves: it is hidden as well.
+        If TypeCD <> "CAD" Then MDIDGI.pctTop.Height = 0 : MDIDGI.pctTop.Visible = False
 
         'SELECTIONNE L'ASSISE QUI VA DEFINIR LES ENTITES PRINCIPALES
 
