@@ -31,6 +31,16 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub OtherTypes_ShowNoCadastreTabs()
+        Demarrer("TH", "-l COMMUNE")
+        SurIU(Sub()
+                  Application.DoEvents()
+                  Assert.False(MDIDGI.pctTop.Visible)
+                  Assert.Same(MDIDGI.TabEntiteTHRedevable, MDIDGI.tbRech.SelectedTab)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AMissingCommuneDatabase_GivesTheOpeningMessage()
         Demarrer("CAD")
         File.Delete(Path.Combine(Path.GetDirectoryName(CheminBd), "BD99002"))
