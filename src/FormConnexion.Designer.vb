@@ -48,7 +48,7 @@ Partial Class FormConnexion
 		Me.ShowInTaskbar = False
 		Me.AcceptButton = Me.cmdValider
 		Me.Name = "FormConnexion"
-		Me.lblMessage.Text = "Session inactive : saisissez de nouveau votre mot de passe."
+		Me.lblMessage.Text = "Session inactive : saisissez votre mot de passe."
 		Me.lblMessage.Size = New System.Drawing.Size(316, 20)
 		Me.lblMessage.Location = New System.Drawing.Point(12, 12)
 		Me.lblMessage.TabIndex = 0
