@@ -1,5 +1,5 @@
 ''' <summary>
-''' The start on a sample delivery (job 1) and the choice of a commune (job 2).
+''' The start on a sample delivery (job 1); the choice of a commune (job 2) is in ShellTests.
 ''' </summary>
 Public Class StartTests
     <Fact>
@@ -12,20 +12,6 @@ Public Class StartTests
                   Assert.Equal("001", MDIDGI.ComboInsee.Text)
                   Assert.Equal("BD99001", MDIDGI.DernCommune)
                   Assert.False(MsJet_ExecReq(cnn, "Select * from Parcelle").EOF)
-                  Assert.Empty(Messages)
-              End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub ChoosingTheOtherCommune_OpensItsDatabase()
-        Demarrer("CAD")
-        SurIU(Sub()
-                  Dim premiere As DAO.Database = cnn
-                  MDIDGI.ComboVille.SelectedIndex = 1
-                  Assert.Equal("BD99002", MDIDGI.DernCommune)
-                  Assert.Equal("002", MDIDGI.ComboInsee.Text)
-                  Assert.NotSame(premiere, cnn)
-                  Assert.Same(cnn, MDIDGI.Navigateur.BD)
                   Assert.Empty(Messages)
               End Sub)
     End Sub
