@@ -10,7 +10,7 @@ Public Class CadReportTests
     ' Searches the owner account, then CommandBar(2) "Vue RP": frmEditCAD gets the document
     ' (optEdition) and scope (LocalParcelle, -1 none), frmChoixRole the role number. Returns the
     ' file that the program sent to the browser (ObjHTML).
-    Private Function Editer(ByVal optEdition As Integer, ByVal role As String, Optional ByVal portee As Integer = -1) As String
+    Private Function Editer(ByVal optEdition As Integer, ByVal role As String, Optional ByVal portee As Integer = -1, Optional ByVal compte As String = "B00100") As String
         Dim clique As Boolean = False
         roles.Clear()
         Dialogue = Sub(f As Form)
@@ -32,7 +32,7 @@ Public Class CadReportTests
             SurIU(Sub()
                       MDIDGI.CommandBar_Click(MDIDGI.CommandBar(1), EventArgs.Empty)
                       MDIDGI.tbRech.SelectedTab = MDIDGI.TabEntiteProp
-                      MDIDGI.PropDNUPRO.Text = "B00100"
+                      MDIDGI.PropDNUPRO.Text = compte
                       MDIDGI.CommandBar_Click(MDIDGI.CommandBar(0), EventArgs.Empty)
                       ObjHTML = Nothing
                       MDIDGI.CommandBar_Click(MDIDGI.CommandBar(2), EventArgs.Empty)
@@ -59,6 +59,16 @@ Public Class CadReportTests
         Assert.Contains(">ECO<", html)
         Assert.Contains("REV&nbsp;IMPOSABLE&nbsp;COM</TD><TD>2950<", html)
         Assert.EndsWith("</BODY></HTML>", html.TrimEnd())
+    End Sub
+
+    <Fact>
+    Public Sub VueRP_OneRoleOwnerHoldsTheExemptionPercentages()
+        Demarrer("CAD", "-s -l SERVICE")
+        ' A00012 has one role number (no frmChoixRole): local 0010012345 and parcel AB 13 are
+        ' exempted at 50 %.
+        Dim html As String = Editer(0, "", compte:="A00012")
+        Assert.Contains(">000000218</TD><TD class=""BordD"">50,00<", html)
+        Assert.Contains(">0,29</TD><TD WIDTH=2% class=""BordD"">50<", html)
     End Sub
 
     <Fact>
