@@ -491,6 +491,7 @@ L0:
     Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
 
     If KeyAscii = 13 Then
+      ParcLibVoie_Leave(ParcLibVoie, New System.EventArgs())
       CommandBar_Click(CommandBar.Item(0), New System.EventArgs())
     End If
 

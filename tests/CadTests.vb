@@ -140,6 +140,20 @@ Public Class CadTests
     End Sub
 
     <Fact>
+    Public Sub ParcLibVoie_EnterSearchesTheChosenStreet()
+        Demarrer("CAD")
+        SurIU(Sub()
+                  MDIDGI.tbRech.SelectedTab = MDIDGI.tbRech.TabPages("TabEntiteParc")
+                  MDIDGI.ParcLibVoie.Focus()
+                  MDIDGI.ParcLibVoie.SelectedIndex = MDIDGI.ParcLibVoie.Items.IndexOf("DES LILAS (0010)")
+                  ' Enter in the street list, the focus staying there.
+                  GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(MDIDGI.ParcLibVoie, New Object() {New KeyPressEventArgs(ChrW(13))})
+                  Assert.Empty(Messages)
+                  Assert.Equal("AB 12", MDIDGI.entiteParc.txtEntiteCourante.Text.Trim())
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Grille_ListsTheResults_PickingOneMovesTheEntity()
         Demarrer("CAD", "-s")
         Dim lignes As New List(Of String)
