@@ -23,7 +23,7 @@ Partial Class MDIDGI
         entiteDep.Separateur = " "
         entiteDep.Size = New System.Drawing.Size(155, 19)
         entiteDep.TabIndex = 44
-        entiteDep.Titre = "DépEnd Withance"
+        entiteDep.Titre = "Dépendance"
         entiteDep.TitreAffiche = False
         entiteDep.Titrelst = "Nature|cconad|Surface réelle|dsudep|localisation|asitet|Etat entretien|detent2"
         entiteDep.TypeCD = "CAD"
