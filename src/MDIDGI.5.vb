@@ -259,7 +259,7 @@ Partial Friend Class MDIDGI
 
         If pdfB64 <> "" Then
             cheminfich = sCommunB64VersFichier(pdfB64)
-            ShellExecute(Me.Handle.ToInt32, "open", cheminfich, vbNullString, vbNullString, 1)
+            ExecFichier(Me, Strings.Left(cheminfich, InStrRev(cheminfich, "\") - 1), Mid(cheminfich, InStrRev(cheminfich, "\") + 1))
         Else
             MsgBox("6034/6035 non présents !", MsgBoxStyle.Critical)
         End If

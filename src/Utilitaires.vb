@@ -287,7 +287,7 @@ L0:
         ' The trailing backslash is removed because one is added below, so "C:\Doc\" and
         ' "C:\Doc" both give "C:\Doc\x.pdf".
         If NomChemin <> "" Then NomChemin = IIf(Right(NomChemin, 1) = "\", Mid(NomChemin, 1, Len(NomChemin) - 1), NomChemin)
-        hwndAppX = Appli.hwnd
+        hwndAppX = Appli.Handle.ToInt32
 
         ChOpt = "" 'paramètre à modifier <---------------
         ChDoc = NomChemin & "\" & NomDocument
