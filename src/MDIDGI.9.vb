@@ -263,9 +263,10 @@ Partial Friend Class MDIDGI
         Exit Sub
         Resume Next
 
-' Any error restores the cursor and leaves the sub.
+' Any error closes the sheet, restores the cursor and leaves the sub.
 ErrorHandler:
 
+        FileClose(FichierIdentif)
         Cursor.Current = Cursors.Arrow
 
     End Sub

@@ -107,6 +107,18 @@ Public Class TfTests
     End Sub
 
     <Fact>
+    Public Sub RoleSheet_AfterAnEmptySearch_HoldsTheNextDebtor()
+        Demarrer("TF")
+        SurIU(Sub()
+                  Chercher("ZZZ")
+                  Assert.Contains("Aucun résultat trouvé !", Messages)
+                  MDIDGI.CommandBar_Click(MDIDGI.CommandBar(2), EventArgs.Empty)
+                  Chercher("MARTIN")
+                  Assert.Contains("<TD>MARTIN PIERRE</TD>", FicheRole())
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ServiceDatabase_ShowsTheServiceFieldsOnTheScreenAndTheSheet()
         Demarrer("TF", "-s")
         SurIU(Sub()
