@@ -10,6 +10,11 @@ Friend Class frmAbattementsTH
 
     Private Sub frmAbattementsTH_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         redimFait = False
+        ' Every control is hidden in the designer: show them all, then MajCtrlTexte hides the
+        ' fields the description marks as hidden.
+        For Each ctrl As System.Windows.Forms.Control In Me.Controls
+            ctrl.Visible = True
+        Next
         MajCtrlTexte(Me, "TH", "", False, redimFait, False)
         MajCtrlTexte(Me, "TH", "A1", False, redimFait, False)
         MajCtrlTexte(Me, "TH", "A2", False, redimFait, False)

@@ -63,6 +63,23 @@ Public Class ThTests
     End Sub
 
     <Fact>
+    Public Sub Abatements_ShowTheirFieldsFilled()
+        Demarrer("TH", "-l COMMUNE")
+        SurIU(Sub()
+                  Chercher("DURAND")
+                  MDIDGI.entiteTHAbattements.MajNumEnreg(1)
+                  With ZalmeTra.My.MyProject.Forms.frmAbattementsTH
+                      Assert.True(.lblTitre.Visible)
+                      ' General abatement, dependants and quota of the commune.
+                      For Each champ As TextBox In {.AGBcne, .APAC12cne, .qagbcom}
+                          Assert.True(champ.Visible, champ.Name)
+                      Next
+                      Assert.Equal({"675", "450", "15"}, {.AGBcne.Text, .APAC12cne.Text, .qagbcom.Text})
+                  End With
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Article_ReliefGoesByRoleCode()
         Demarrer("TH", "-l COMMUNE")
         SurIU(Sub()
