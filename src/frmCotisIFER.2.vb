@@ -41,6 +41,7 @@ Partial Friend Class frmCotisIFER
 
             ' on construit le bloc quaterA
             frm_iferquaterA.Visible = True
+            frm_iferquaterA.BringToFront()
             frm_iferquaterA.Top = 0
             frm_iferquaterA.Left = 0
             ' The panel is sized to the whole form so it covers the hidden summary controls.
