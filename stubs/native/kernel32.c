@@ -88,15 +88,17 @@ int FreeLibrary(int hLibModule)
     return 1;
 }
 
-/* The temp folder (TMPDIR, else /tmp) ending with its separator. Like Windows: when the
- * buffer is too small nothing is written and the size needed (with the final null) is
- * returned, else the length written (without it). */
+/* The temp folder (TMP, else TEMP as on Windows, else TMPDIR, else /tmp) ending with its
+ * separator. Like Windows: when the buffer is too small nothing is written and the size
+ * needed (with the final null) is returned, else the length written (without it). */
 int GetTempPathA(int nBufferLength, char *lpBuffer)
 {
-    const char *tmp = getenv("TMPDIR");
+    const char *tmp = getenv("TMP");
     char path[4096];
     int len;
 
+    if (!tmp || !*tmp) tmp = getenv("TEMP");
+    if (!tmp || !*tmp) tmp = getenv("TMPDIR");
     if (!tmp || !*tmp) tmp = "/tmp";
     len = snprintf(path, sizeof path, "%s%s", tmp, tmp[strlen(tmp) - 1] == '/' ? "" : "/");
     if (nBufferLength < len + 1 || !lpBuffer) return len + 1;
