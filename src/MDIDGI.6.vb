@@ -308,6 +308,7 @@ Partial Friend Class MDIDGI
                 ' The street list loses all its items, not just the shown text, so it must be
                 ' filled again before the next search.
                 PUBLibVoie.Items.Clear()
+                PUBLibVoie.Text = ""
                 PUBNumVoie.Text = ""
                 ComboVille.Text = ""
 
@@ -318,6 +319,7 @@ Partial Friend Class MDIDGI
                 IRCommune.Text = ""
                 ' As for PUB, the street list is emptied, not only its text.
                 IRLibVoie.Items.Clear()
+                IRLibVoie.Text = ""
                 IRNumVoie.Text = ""
                 IRnsco.Text = ""
                 IRCdi.Text = ""

@@ -103,6 +103,19 @@ Public Class PubIrTests
     End Sub
 
     <Fact>
+    Public Sub IrClear_EmptiesTheStreet_SoTheNextSearchIgnoresIt()
+        Demarrer("IR")
+        SurIU(Sub()
+                  MDIDGI.IRCommune.SelectedIndex = MDIDGI.IRCommune.FindStringExact("SAINT-EXEMPLE")
+                  MDIDGI.IRLibVoie.SelectedIndex = MDIDGI.IRLibVoie.FindStringExact("CHEMIN DU MOULIN")
+                  MDIDGI.CommandBar_Click(MDIDGI.CommandBar(1), EventArgs.Empty)
+                  ChercherIR("DURAND")
+                  Assert.Equal("DURAND MARIE", MDIDGI.entiteIRRedevable.txtEntiteCourante.Text)
+                  Assert.Empty(Messages)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub IrTaxpayerScreen_ShowsBothRecordsAndTheTaxOffice()
         Demarrer("IR")
         SurIU(Sub()
