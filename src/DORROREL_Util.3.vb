@@ -122,7 +122,7 @@ Partial Module DORROREL_Util
                     Dim ss As SimpleShape = CType(Shape, SimpleShape)
                     MajCtrlSimpleShape(ss, Fic, Enreg, RAZCtrl, redimFait, True)
                 Else
-                    MajCtrlShape(CType(Shape, SimpleShape), Fic, Enreg, RAZCtrl, redimFait, True)
+                    MajCtrlShape(Shape, Fic, Enreg, RAZCtrl, redimFait, True)
                 End If
             Next
         Else
@@ -209,9 +209,19 @@ Partial Module DORROREL_Util
     End If
   End Sub
 
-  Public Sub MajCtrlShape(ByRef shape As Microsoft.VisualBasic.PowerPacks.SimpleShape, ByRef Fic As String, _
+  Public Sub MajCtrlShape(ByRef shape As Microsoft.VisualBasic.PowerPacks.Shape, ByRef Fic As String, _
    ByRef Enreg As String, Optional ByRef RAZCtrl As Boolean = False, Optional ByRef redimFait As Boolean = False, Optional ByVal subCall As Boolean = False)
-
+    ' écriture
+    If MODE_1024 And redimFait = False Then
+      'resize line
+      On Error Resume Next
+      If ObjHasProperty(shape, "X1") Then
+        CObj(shape).X1 = CObj(shape).X1 * 1.28
+        CObj(shape).X2 = CObj(shape).X2 * 1.28
+        CObj(shape).Y1 = CObj(shape).Y1 * 1.28
+        CObj(shape).Y2 = CObj(shape).Y2 * 1.28
+      End If
+    End If
   End Sub
 
   Public Sub MajCtrlSimpleShape(ByRef shape As Microsoft.VisualBasic.PowerPacks.SimpleShape, ByRef Fic As String, _

@@ -38,4 +38,16 @@ Public Class CompatTests
                   End Using
               End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ScreenLoad_ScalesItsLinesOnce()
+        Demarrer("IR")
+        SurIU(Sub()
+                  Using f As New frmIRRedevable()
+                      f.Show()
+                      ' 303, 668 and 167 in the designer, times 1.28.
+                      Assert.Equal({388, 855, 214, 214}, {f._Line1_0.X1, f._Line1_0.X2, f._Line1_0.Y1, f._Line1_0.Y2})
+                  End Using
+              End Sub)
+    End Sub
 End Class
