@@ -997,9 +997,9 @@ errInitVueRP:
     ''' </summary>
     Private Sub CreerVueRP(ByVal DnuPro As String, ByVal CcoDiR As String, ByVal TypeRP As Short, ByVal k As Integer, ByVal lastPart As Boolean)
         On Error GoTo CreerVueRP_Err
-        Dim NomDossier, NomFichier, Ligne As String
+        Dim NomDossier, NomFichier As String
         Dim IDFIC As Object
-        Dim nbligne, i, j As Integer
+        Dim nbligne, i As Integer
         Dim Valeurs() As Object
 
         NomDossier = GetTempPath()
@@ -1018,25 +1018,15 @@ errInitVueRP:
         For i = 1 To UBound(tbmemoBatiRP)
             With tbmemoBatiRP(i)
                 Valeurs = New Object() {.jat, .ccosec, .dnupla, .cpart, .dnvoiri, .Adr, .ccoriv, .dnubat, .Desc, .dniv, .dpor, .invar, .cleinvar, .star, .ccoeva, .af, .ccomlc, .categ, .revenuCadas, .coll, .gnextl, .janimp, .jandeb, .rcexba2, .pourexo, .tom, .coeftom, .bateom}
-                Ligne = CADBati(0).txtLigne
-                For j = 0 To UBound(Valeurs)
-                    Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
-                Next
             End With
-            PrintLine(IDFIC, Ligne)
+            PrintLine(IDFIC, RemplirLigneRP(CADBati(0).txtLigne, Valeurs))
         Next
 
         If lastPart Then
             'pied bâti avec les totaux (DA, FA)
             Valeurs = New Object() {BatExoCom, BatExoDep, BatExoReg, RevBatiImpos, BatImpCom, BatImpDep, BatImpReg}
             For i = 0 To UBound(CADPiedBati)
-                Ligne = CADPiedBati(i).txtLigne
-                If InStr(Ligne, "##") Then
-                    For j = 0 To UBound(Valeurs)
-                        Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
-                    Next
-                End If
-                PrintLine(IDFIC, Ligne)
+                PrintLine(IDFIC, RemplirLigneRP(CADPiedBati(i).txtLigne, Valeurs))
             Next
 
             'propriétés non bâties : les valeurs suivent les colonnes de CADEnteteNBat
@@ -1046,24 +1036,14 @@ errInitVueRP:
                     With tbmemoParcRP(i)
                         Valeurs = New Object() {.jdatat, .ccosec, .dnupla, .dnvoiri, .Adr, .ccoriv, .parcprim, .fpdp, .star, .suf, .grssgr, .classe, .natcult, .contenance, .Revcadas, .coll, .natexo, .anret, .fracrcexo, .pourcexo, .tc, .RefLF}
                     End With
-                    Ligne = CADNBat(0).txtLigne
-                    For j = 0 To UBound(Valeurs)
-                        Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
-                    Next
-                    PrintLine(IDFIC, Ligne)
+                    PrintLine(IDFIC, RemplirLigneRP(CADNBat(0).txtLigne, Valeurs))
                 End If
             Next
 
             'pied non bâti avec les totaux (DA, FA)
             Valeurs = New Object() {ParcExoCom, ParcExoDep, ParcExoReg, RevParcImpos, ParcContenance, ParcImpCom, ParcImpDep, ParcImpReg, BatMajo}
             For i = 0 To UBound(CADPiedNBat)
-                Ligne = CADPiedNBat(i).txtLigne
-                If InStr(Ligne, "##") Then
-                    For j = 0 To UBound(Valeurs)
-                        Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
-                    Next
-                End If
-                PrintLine(IDFIC, Ligne)
+                PrintLine(IDFIC, RemplirLigneRP(CADPiedNBat(i).txtLigne, Valeurs))
             Next
         Else
             ' Une partie intermédiaire ferme seulement la table des bâtis.
@@ -1084,5 +1064,14 @@ CreerVueRP_Err:
         suiteEditionRP = False
         On Error Resume Next : FileClose(IDFIC)
     End Sub
+
+    ' Replaces each ##n## mark of a model line with the n-th value (##1## with Valeurs(0)).
+    Private Function RemplirLigneRP(ByVal Ligne As String, ByVal Valeurs() As Object) As String
+        Dim j As Integer
+        For j = 0 To UBound(Valeurs)
+            Ligne = Replace(Ligne, "##" & j + 1 & "##", RenvoieVal(Valeurs(j)))
+        Next
+        Return Ligne
+    End Function
 
 End Class
