@@ -121,6 +121,18 @@ Friend Module Programme
         t.SetApartmentState(ApartmentState.STA)
         t.Start()
         pret.WaitOne()
+        ' When the run ends, the forms are disposed and the loop ended on the UI thread, so that
+        ' the unloading of the test domain does not finalize them beside a live UI thread.
+        AddHandler AppDomain.CurrentDomain.DomainUnload,
+            Sub()
+                contexte.Send(Sub()
+                                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                      f.Dispose()
+                                  Next
+                                  Application.ExitThread()
+                              End Sub, Nothing)
+                t.Join(5000)
+            End Sub
     End Sub
 
     ' Closes the message boxes (recording their text) and hands other modal forms to Dialogue.
