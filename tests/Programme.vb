@@ -101,6 +101,10 @@ Friend Module Programme
                               veille.Dispose()
                           End Try
                       End Sub, Nothing)
+        ' The forms and fonts let go of are finalized now, while the UI thread waits: libgdiplus
+        ' frees fonts unsafely beside a UI thread that draws (the run's large nursery, README).
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
         If erreur IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(erreur).Throw()
     End Sub
 
