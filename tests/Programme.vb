@@ -43,10 +43,7 @@ Friend Module Programme
     Public Sub Demarrer(ByVal typeCD As String, Optional ByVal options As String = "")
         Dim commande As String = Echantillon(typeCD, options)
         SurIU(Sub()
-                  ' Disposed, not closed: closing MDIDGI ends the process (MDIDGI_FormClosed).
-                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                      f.Dispose()
-                  Next
+                  DisposerFenetres()
                   ' As in a new process: no commune database open yet.
                   Form_Width = 0 : Form_Height = 0 : cnn = Nothing
                   DecrypterCommand(commande)
@@ -130,13 +127,18 @@ Friend Module Programme
         AddHandler AppDomain.CurrentDomain.DomainUnload,
             Sub()
                 contexte.Send(Sub()
-                                  For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                      f.Dispose()
-                                  Next
+                                  DisposerFenetres()
                                   Application.ExitThread()
                               End Sub, Nothing)
                 t.Join(5000)
             End Sub
+    End Sub
+
+    ' Disposed, not closed: closing MDIDGI ends the process (MDIDGI_FormClosed).
+    Private Sub DisposerFenetres()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
     End Sub
 
     ' Closes the message boxes (recording their text) and hands other modal forms to Dialogue.
