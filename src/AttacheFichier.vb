@@ -96,7 +96,7 @@ L0:
             ' Each folder gets its trailing backslash in place, so the global array itself is
             ' changed.
             If Right(G_AttacheRepFic(iCpt), 1) <> "\" Then G_AttacheRepFic(iCpt) = G_AttacheRepFic(iCpt) & "\"
-            tRepertoire += "<Repertoire>" & G_AttacheRepFic(iCpt) & "</Repertoire>"
+            tRepertoire += "<Repertoire>" & System.Security.SecurityElement.Escape(G_AttacheRepFic(iCpt)) & "</Repertoire>"
         Next
         'Tests sur les variables de compression et de cryptage
         If G_AttacheCryptage Then sCryptage = "oui" Else sCryptage = "non"
@@ -119,11 +119,11 @@ L0:
         'Renvoi de la chaine XML contenant les informations à traite au module d'attachement 
         Return "<?xml version=""1.0"" encoding=""ISO-8859-1"" standalone=""no"" ?>" _
                  & "<AttacheFichier>" & "<Application><NomAppli>DROITS DE CITES</NomAppli></Application>" _
-                 & "<Identifiant>" & sNomDossier & "</Identifiant>" _
+                 & "<Identifiant>" & System.Security.SecurityElement.Escape(sNomDossier) & "</Identifiant>" _
                  & "<Habilitation>" & Habilitation & "</Habilitation>" _
                  & tRepertoire _
-                 & "<Compression Niveau=""1"" Password = """ & sNomDossier & """>" & sCompression & "</Compression>" _
-                 & "<Cryptage Type=""1"" Password = """ & sNomDossier & """>" & sCryptage & "</Cryptage>" _
+                 & "<Compression Niveau=""1"" Password = """ & System.Security.SecurityElement.Escape(sNomDossier) & """>" & sCompression & "</Compression>" _
+                 & "<Cryptage Type=""1"" Password = """ & System.Security.SecurityElement.Escape(sNomDossier) & """>" & sCryptage & "</Cryptage>" _
                  & "<Taille>" & G_AttacheTailleFic & "</Taille>" _
                  & "</AttacheFichier>"
 
