@@ -241,7 +241,7 @@ ErrExec:
 
                             End If
                         Else
-                            If LstArgs(I) = "'memo'" Then
+                            If LstArgs(I) = "'memo'" Or LstArgs(I) = "'parcelle.memo'" Then
 
                                 valeur = DORROREL_Util.AnalyseChaine(EchapperTexte(LstArgs(I + 1)))
                             Else
