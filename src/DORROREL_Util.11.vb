@@ -25,7 +25,7 @@ Partial Module DORROREL_Util
                         ' changed.
                         For j = 0 To 4
                             If sVal(j) = "" Then
-                                If InStr(frm.Controls(iCtrl).Text, ";") > 0 Then
+                                If UBound(sVal) > 0 Then
                                     ' The target box is this box's name minus its last two
                                     ' characters, plus "C" and j+1, so "A7C1" with j = 2 gives
                                     ' "A7C3". With j = 0 the target is this C1 box itself, so its
