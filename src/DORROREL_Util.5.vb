@@ -209,17 +209,17 @@ Partial Module DORROREL_Util
         iDebut = 1
         iFin = 1
 
-        iDebut = InStr(iFin, ligneHTML, "##", CompareMethod.Text) > 0
+        iDebut = InStr(iFin, ligneHTML, "##", CompareMethod.Text)
         While iDebut > 0
             'la on va contrôler qu'il reste bien 2 ## sinon on sort
-            iFin = InStr(iDebut + 3, ligneHTML, "##", CompareMethod.Text) > 0
+            iFin = InStr(iDebut + 3, ligneHTML, "##", CompareMethod.Text)
             If iFin > 0 Then
-                smem = Mid(ligneHTML, iDebut + 2, iFin - 2)
+                smem = Mid(ligneHTML, iDebut + 2, iFin - iDebut - 2)
                 ReDim Preserve tbVal(iNumbre)
                 tbVal(iNumbre) = smem
                 iNumbre = iNumbre + 1
                 'on cherche la suite
-                iDebut = InStr(iFin, ligneHTML, "##", CompareMethod.Text) > 0
+                iDebut = InStr(iFin + 2, ligneHTML, "##", CompareMethod.Text)
             Else
                 'on charge le reste de la chaine pour en sortir
                 iFin = Len(ligneHTML)
