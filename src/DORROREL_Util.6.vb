@@ -30,6 +30,7 @@ Partial Module DORROREL_Util
             sLib(i) = LineInput(f)
             i = i + 1
         Loop
+        FileClose(f)
         ilig = 0
         i = 0
         THEntete(ilig).TypeLigne = "1"
