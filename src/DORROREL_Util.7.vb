@@ -254,7 +254,7 @@ Partial Module DORROREL_Util
         TFNonBati(IndTF).TypeLigne = "1"
         ' Service mode inserts baseFF as the seventh name, so total moves from ##7## to ##8##.
         If Not BdService Then
-            TFNonBati(IndTF).txtLigne = "<TR><TD class=""TitreG"">Etat</TD><TD class=""Nb"">##1##</TD><TD class=""Nb"">##2##</TD><TD class=""Nb"">##3##</TD><TD class=""Nb"">##4##</TD><TD class=""Nb"">##5##</TD><TD class=""Nb""></TD>##6##<TD COLSPAN=1 class=""TitreC"">Total non bâti</TD><TD class=""Nb"">##7##</TD></TR>"
+            TFNonBati(IndTF).txtLigne = "<TR><TD class=""TitreG"">Etat</TD><TD class=""Nb"">##1##</TD><TD class=""Nb"">##2##</TD><TD class=""Nb"">##3##</TD><TD class=""Nb"">##4##</TD><TD class=""Nb"">##5##</TD><TD class=""Nb"">##6##</TD><TD COLSPAN=1 class=""TitreC"">Total non bâti</TD><TD class=""Nb"">##7##</TD></TR>"
             TFNonBati(IndTF).tbVal = Split("basjaec|basjaes|basjaeic|cotisjaetat|baseconst|baseconsti|total", "|")
         Else
             TFNonBati(IndTF).txtLigne = "<TR><TD class=""TitreG"">Etat</TD><TD class=""Nb"">##1##</TD><TD class=""Nb"">##2##</TD><TD class=""Nb"">##3##</TD><TD class=""Nb"">##4##</TD><TD class=""Nb"">##5##</TD><TD class=""Nb"">##6##</TD><TD class=""Nb"">##7##</TD><TD COLSPAN=1 class=""TitreC"">Total non bâti</TD><TD class=""Nb"">##8##</TD></TR>"
@@ -309,7 +309,7 @@ Partial Module DORROREL_Util
         TFBati(IndTF).TypeLigne = "1"
         ' Eight names for eight markers. ##4## and ##5## are hidden, as in the rows above.
         TFBati(IndTF).txtLigne = "<TR><TD class=""TitreG"">Cotisation lissée</TD><TD class=""Nb"">##1##</TD><TD class=""Nb"">##2##</TD><TD class=""Nb"">##3##</TD><TD class=""Nb""><!--##4##--></TD><TD class=""Nb""><!--##5##--></TD><TD class=""Nb"">##6##</TD><TD class=""Nb"">##7##</TD><TD class=""Nb"">##8##</TD></TR>"
-        TFBati(IndTF).tbVal = Split("cotisclissee|cotisslissee|cotisiclissee|cotisdlissee|cotistsenlissee|cotistselissee|cotisgemapilissee|cotisteomlissee", "|")
+        TFBati(IndTF).tbVal = Split("cotisclissee|cotisslissee|cotisiclissee|cotisdlissee|cotistselissee|cotistsenlissee|cotisgemapilissee|cotisteomlissee", "|")
         IndTF += 1
         IndTF = 0
         ' Closes the table opened by TFTitreBati.
