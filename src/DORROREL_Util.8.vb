@@ -28,6 +28,7 @@ Partial Module DORROREL_Util
             tbs(indent) = LineInput(nf)
             indent = indent + 1
         End While
+        FileClose(nf)
 ' From here on errors are resumed past, so a row written beyond the bounds above raises no visible
 ' error. The assignment is just skipped and the row is missing from the sheet.
 Fin:
@@ -101,7 +102,7 @@ Fin:
 
         TPEntete(cpt).TypeLigne = "1"
         If modeTPCFE = 1 Then
-            TPEntete(cpt).txtLigne = "<TABLE WIDTH=""100""% COLS=""1""><TR><TD class=""TitreC"">TAXE PROFESSIONNELLE - FICHE D'ARTICLE DE ROLE - ANNEE : ##1## - N° de rôle : 092 </TD></TR></TABLE>"
+            TPEntete(cpt).txtLigne = "<TABLE WIDTH=""100%"" COLS=""1""><TR><TD class=""TitreC"">TAXE PROFESSIONNELLE - FICHE D'ARTICLE DE ROLE - ANNEE : ##1## - N° de rôle : 092 </TD></TR></TABLE>"
         Else
             If modeTPCFE = 2 Then
                 TPEntete(cpt).txtLigne = "<TABLE WIDTH=""100%"" COLS=""1""><TR><TD class=""TitreC"">CFE / IFER - FICHE D'ARTICLE DE ROLE - ANNEE : ##1## - N° de rôle : 092 - Date de mise en recouvrement : ##2##</TD></TR></TABLE>"
