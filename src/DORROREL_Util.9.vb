@@ -298,7 +298,7 @@ PB_ctrl1:
         Dim Codemois
         Dim rangmois As Integer
         Dim NumRangMois As Integer
-        Dim rangAnnee As Short
+        Dim rangAnnee As Short = -1
         Dim Anneedossier As String
         Dim Moisdossier As String
 
@@ -350,7 +350,7 @@ PB_ctrl1:
                     ' si le numéro de séquence est atteint, il donc l'enregistrement demandé
                     If NumRangMois = numenr Then
                         'Récupérer la valeur de l'élément et la restituer
-                        RecupValentite = tb(rangmois).tbVal(Codemois)
+                        RecupValentite = tb(rangmois).tbVal(rangAnnee)
                         If Trim(RecupValentite) = "" Then RecupValentite = "..."
                         Return RecupValentite
                     End If
@@ -448,7 +448,7 @@ PBID:
         End If
 
         On Error GoTo PB_
-        Rbconf.AbsolutePosition = ind
+        If ind >= 0 Then Rbconf.AbsolutePosition = ind
         rang = 0
 
         '--recuperation description enreg BCONF
@@ -492,8 +492,12 @@ PBID:
         Format = TbFormatChamps(rang).TbParam(j)
         nature = TbNatureChamps(rang).TbParam(j)
         ChargerTypeCtrl(ctr1, LSSA, nature, Format, TbNomChamps(rang).CodeEnreg, TbNomChamps(rang).CodeFic)
+        Rbconf.Close()
         Exit Sub
 PB_:
+        On Error GoTo -1
+        On Error Resume Next
+        If Not Rbconf Is Nothing Then Rbconf.Close()
 
     End Sub
 
