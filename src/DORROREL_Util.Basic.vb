@@ -6,14 +6,20 @@ Partial Module DORROREL_Util
     Public AfficherTHLV As Boolean
 #End Region
 
+    Private ReadOnly MarquePopup As New Object
+
     ''' <summary>
     ''' Simuler le contextmenu de VB6.
     ''' </summary>
     Function PopupMenu(ByVal controlPop As Control, ByVal subMenu As ToolStripMenuItem, ByVal menuDirection As ToolStripDropDownDirection) As ContextMenuStrip
-        ' Assigning the new strip replaces any context menu the control already had.
+        ' Assigning the new strip replaces any context menu the control already had. A strip left
+        ' by an earlier call here is released.
+        Dim ancien As ContextMenuStrip = controlPop.ContextMenuStrip
         Dim pop As New ContextMenuStrip
+        pop.Tag = MarquePopup
         pop.Items.Add(subMenu)
         controlPop.ContextMenuStrip = pop
+        If ancien IsNot Nothing AndAlso ancien.Tag Is MarquePopup Then ancien.Dispose()
         ' As VB6's PopupMenu: the menu's items (the menu itself may be hidden), at the mouse.
         subMenu.DropDown.Show(Cursor.Position, menuDirection)
         Return pop
@@ -111,6 +117,7 @@ Partial Module DORROREL_Util
         Exit Function
         Resume Next
 L1:
+        ChercherEnregBatRP = -1
         Exit Function
 
     End Function
