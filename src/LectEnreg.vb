@@ -182,6 +182,11 @@ Module LectEnreg
 
 Errcreertable:
         'On affiche pas
+        On Error GoTo -1
+        On Error Resume Next
+        If Not rs Is Nothing Then rs.Close()
+        If Not rsf Is Nothing Then rsf.Close()
+        If Not rsn Is Nothing Then rsn.Close()
     End Sub
 
 End Module
