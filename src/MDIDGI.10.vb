@@ -158,6 +158,8 @@ Partial Friend Class MDIDGI
 
 CreationFicheIR_Err:
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Arrow
+        lblInfo.Text = ""
+        MsgBox("erreur lors de la création du rapport : " & Err.Description)
         On Error Resume Next : FileClose(IDFICIR)
     End Sub
 
@@ -273,6 +275,8 @@ CreationFicheIR_Err:
         Resume Next
 
 creationficheTP_Err:
+        lblInfo.Text = ""
+        MsgBox("erreur lors de la création du rapport : " & Err.Description)
         On Error Resume Next : System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Arrow
         FileClose(IDFICTP)
 
@@ -376,9 +380,11 @@ creationficheTP_Err:
             Next t
             rs.MoveNext()
         End While
+        rs.Close()
         Exit Sub
 RecuplotbatiErr:
         MsgBox("erreur lors de la recherche des lots non bâtis")
+        On Error Resume Next : rs.Close()
     End Sub
 
     Private Sub RecupLotProp(ByRef Lots() As typeLotRP, ByRef NumProp As String)

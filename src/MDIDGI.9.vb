@@ -263,9 +263,10 @@ Partial Friend Class MDIDGI
         Exit Sub
         Resume Next
 
-' Any error closes the sheet, restores the cursor and leaves the sub.
+' Any error shows its message, closes the sheet, restores the cursor and leaves the sub.
 ErrorHandler:
 
+        MsgBox("erreur lors de la création du rapport : " & Err.Description)
         FileClose(FichierIdentif)
         Cursor.Current = Cursors.Arrow
 
