@@ -154,6 +154,7 @@ Partial Friend Class MDIDGI
                                         tbmemoParcRP(IndPart).Adr = tbmemoParcRP(IndPart).Adr & "<br>" & VB6.Format(IIf(IsDBNull(Rs.Fields("dnupdl").Value), "", Rs.Fields("dnupdl").Value), "00#") & "&nbsp;&nbsp;&nbsp; LOT &nbsp;&nbsp;&nbsp;&nbsp;" & NumLot _
                                                                                         & "&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & Val(Numerateur) & "&nbsp;/&nbsp;" & Val(Denominateur)
                                     Else
+                                        If DatLot <> "" Then tbmemoParcRP(IndPart).jdatat = DatLot
                                         tbmemoParcRP(IndPart).dnvoiri = "*****"
                                         tbmemoParcRP(IndPart).Adr = VB6.Format(IIf(IsDBNull(Rs.Fields("dnupdl").Value), "", Rs.Fields("dnupdl").Value), "00#") & "&nbsp;&nbsp;&nbsp; LOT &nbsp;&nbsp;&nbsp;&nbsp;" & NumLot _
                                                                     & "&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;" & Val(Numerateur) & "&nbsp;/&nbsp;" & Val(Denominateur)
@@ -184,8 +185,10 @@ Partial Friend Class MDIDGI
             Next
             Rs.MoveNext()
         End While
+        Rs.Close()
         Exit Sub
 RFail:
+        If Not Rs Is Nothing Then Rs.Close()
     End Sub
 
     ''' <summary>
