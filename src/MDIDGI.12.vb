@@ -221,6 +221,13 @@ Partial Friend Class MDIDGI
                             End If
                         Next
                     End If
+                    If GesLot = False Then
+                        If bparnoncadas = True Then
+                            ' Rows of a parcel flagged by postel get an "IP" prefix, which
+                            ' turns Revcadas into display text.
+                            tbmemoParcRP(nbparc).Revcadas = "IP &nbsp;&nbsp;&nbsp;&nbsp;" & tbmemoParcRP(nbparc).Revcadas
+                        End If
+                    End If
                     'NATEXO
                     Do While bLotGes = True
                         If TbNBatRP(j + 1).CodeEnreg = "30" Then
@@ -265,7 +272,7 @@ Partial Friend Class MDIDGI
                                         If (tbmemoParcRP(nbparc - 1).natexo = "TA" And tbmemoParcRP(nbparc - 1).pourcexo = "100" And _
                                            tbmemoParcRP(nbparc - 2).natexo = "TA" And tbmemoParcRP(nbparc - 2).pourcexo = "100" And _
                                            tbmemoParcRP(nbparc - 3).natexo = "TA" And tbmemoParcRP(nbparc - 3).pourcexo = "100") Then
-                                            If tbmemoParcRP(nbparc).dnupla = tbmemoParcRP(nbparc - 3).dnupla Then
+                                            If tbmemoParcRP(nbparc).dnupla = "" And tbmemoParcRP(nbparc - 1).dnupla = "" And tbmemoParcRP(nbparc - 2).dnupla = "" Then
                                                 nbparc = nbparc - 3
                                                 tbmemoParcRP(nbparc).coll = ""
                                                 tbmemoParcRP(nbparc).fracrcexo = ""
@@ -302,13 +309,6 @@ Partial Friend Class MDIDGI
                             End If
                         Else
                             bLotGes = False
-                        End If
-                        If GesLot = False Then
-                            If bparnoncadas = True Then
-                                ' Rows of a parcel flagged by postel get an "IP" prefix, which
-                                ' turns Revcadas into display text.
-                                tbmemoParcRP(nbparc).Revcadas = "IP &nbsp;&nbsp;&nbsp;&nbsp;" & tbmemoParcRP(nbparc).Revcadas
-                            End If
                         End If
                     Loop
 
