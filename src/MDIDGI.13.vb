@@ -73,6 +73,7 @@ Partial Friend Class MDIDGI
 
                 rs.MoveNext()
             Loop
+            rs.Close()
         End If
         Sql = "Select distinct CCPPER From Parcelle Where dnupro = '" & Replace(DnuPro, "'", "''") & "'"
         rs = MsJet_ExecReq(cnn, Sql)
@@ -86,6 +87,7 @@ Partial Friend Class MDIDGI
 
                 rs.MoveNext()
             Loop
+            rs.Close()
         End If
 
         ' Jet LIKE uses * as wildcard. This matches parcels whose PDL memo names the owner, with a
@@ -98,6 +100,7 @@ Partial Friend Class MDIDGI
 
                 rs.MoveNext()
             Loop
+            rs.Close()
         End If
         ' With several roles the user picks one. If the dialog leaves suiteEditionRP False, the
         ' statement is abandoned.
@@ -224,6 +227,7 @@ Partial Friend Class MDIDGI
             Next
             rsProp.MoveNext()
         Loop
+        rsProp.Close()
         ' The account Y99999 with no owner row still gets one placeholder owner at index 1.
         If (pp = 0 AndAlso DnuPro = "Y99999") Then
             ReDim Preserve tbmemoPropRP(pp + 1)
@@ -316,17 +320,17 @@ Partial Friend Class MDIDGI
                             TbIntParc(iiIntParc) = TbParc(Region)
                             iiIntParc = iiIntParc + 1
                             Question = " (" & IIf(TbParc(Region - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(Region - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(Region - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(Region - 1).dnupla & ")"
-                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(iiIntParc).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
+                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(Region).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                             ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
                         Else
                             Question = " (" & IIf(TbParc(Region - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(Region - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(Region - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(Region - 1).dnupla & ")"
-                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(iiIntParc).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
+                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(Region - 1).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                             ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
                             ReDim TbIntParc(0)
                             iiIntParc = 0
                             TbIntParc(iiIntParc) = TbParc(Region)
                             Question = " (" & IIf(TbParc(Region).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(Region).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(Region).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(Region).dnupla & ")"
-                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(iiIntParc).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
+                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(Region).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                             ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
                         End If
                     Else
@@ -337,7 +341,7 @@ Partial Friend Class MDIDGI
                             iiIntParc = iiIntParc + 1
                         Else 'Changement de lot
                             Question = " (" & IIf(TbParc(Region - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(Region - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(Region - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(Region - 1).dnupla & ")"
-                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(iiIntParc).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
+                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(Region - 1).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                             ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
                             ReDim Preserve TbIntParc(0)
                             iiIntParc = 0
@@ -366,7 +370,9 @@ Partial Friend Class MDIDGI
         End If
 
         Dim TbLot() As typeLotRP
+        Dim BatiOuvert As Boolean
         rsBati = MsJet_ExecReq(cnn, Sql)
+        BatiOuvert = True
 
         Do While rsBati.EOF = False
             ' An empty numrolerp means no role was chosen and every premises is kept.
@@ -389,7 +395,7 @@ Partial Friend Class MDIDGI
                 Else
                     Cursor.Current = Windows.Forms.Cursors.WaitCursor
                 End If
-                nn = 1
+                nn = 0
                 k = k + 1
                 ReDim Preserve tbmemoBatiRP(0)
             End If
@@ -831,7 +837,7 @@ Partial Friend Class MDIDGI
 
                                                     ElseIf tbmemoBatiRP(nn).toprev = "1" Then
                                                         If tbmemoBatiRP(nn).revenuCadas = "" Then
-                                                            BatImpCom = -tbmemoBatiRP(nn).rcexba2
+                                                            BatImpCom = BatImpCom - tbmemoBatiRP(nn).rcexba2
                                                         Else
                                                             BatImpCom = BatImpCom - tbmemoBatiRP(nn).rcexba2
                                                         End If
@@ -869,7 +875,7 @@ Partial Friend Class MDIDGI
                                         ' gives "100,xx", e.g. "10000" gives "100,00". Otherwise
                                         ' the first four digits are used, e.g. "5000" gives
                                         ' "50,00".
-                                        If IsDBNull(TbBatRP(p).tbVal(i)) Then
+                                        If IsDBNull(TbBatRP(p).tbVal(i)) OrElse TbBatRP(p).tbVal(i) = "" Then
                                             tbmemoBatiRP(nn).pourexo = ""
                                         ElseIf Microsoft.VisualBasic.Mid(TbBatRP(p).tbVal(i), 1, 3) = 100 Then
                                             tbmemoBatiRP(nn).pourexo = Microsoft.VisualBasic.Mid(TbBatRP(p).tbVal(i), 1, 3) & "," & Microsoft.VisualBasic.Mid(TbBatRP(p).tbVal(i), 4, 2)
@@ -884,7 +890,7 @@ Partial Friend Class MDIDGI
                             If tbmemoBatiRP(nn).af = "B" Or tbmemoBatiRP(nn).af = "T" Then
                                 If nn > 1 Then
                                     If (tbmemoBatiRP(nn).invar = "" And tbmemoBatiRP(nn).ccoeva = tbmemoBatiRP(nn - 1).ccoeva) And tbmemoBatiRP(nn).ccomlc = tbmemoBatiRP(nn - 1).ccomlc And tbmemoBatiRP(nn).af = tbmemoBatiRP(nn - 1).af And tbmemoBatiRP(nn).gnextl = tbmemoBatiRP(nn - 1).gnextl And tbmemoBatiRP(nn).coll = tbmemoBatiRP(nn - 1).coll And tbmemoBatiRP(nn).janimp = tbmemoBatiRP(nn - 1).janimp And tbmemoBatiRP(nn).jandeb = tbmemoBatiRP(nn - 1).jandeb Then
-                                        tbmemoBatiRP(nn - 1).revenuCadas = CDbl(IIf(tbmemoBatiRP(nn - 1).revenuCadas = "", 0, tbmemoBatiRP(nn - 1).revenuCadas)) + CDbl(IIf(tbmemoBatiRP(nn).revenuCadas = "", 0, tbmemoBatiRP(nn).revenuCadas))
+                                        tbmemoBatiRP(nn - 1).revenuCadas = CDbl(IIf(tbmemoBatiRP(nn - 1).revenuCadas = "", 0, Replace(tbmemoBatiRP(nn - 1).revenuCadas, "*&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;&nbsp;", ""))) + CDbl(IIf(tbmemoBatiRP(nn).revenuCadas = "", 0, tbmemoBatiRP(nn).revenuCadas))
                                         tbmemoBatiRP(nn - 1).rcexba2 = CDbl(IIf(tbmemoBatiRP(nn - 1).rcexba2 = "", 0, tbmemoBatiRP(nn - 1).rcexba2)) + CDbl(IIf(tbmemoBatiRP(nn).rcexba2 = "", 0, tbmemoBatiRP(nn).rcexba2))
                                         ReDim Preserve tbmemoBatiRP(nn - 1)
                                         nn = nn - 1
@@ -969,6 +975,7 @@ suivbat:
         Loop
 
         rsBati.Close()
+        BatiOuvert = False
         ' Commune taxable plus commune exempt.
         RevBatiImpos = BatImpCom + BatExoCom
         ' The report is built if any parcel, lot or premises line was collected.
@@ -983,9 +990,11 @@ suivbat:
         Exit Sub
         Resume Next
 
-' Every error lands here and ends the statement with only the cursor restored and no message.
+' Every error lands here and ends the statement with the cursor restored, any open premises
+' recordset closed, and no message.
 errInitVueRP:
         Cursor.Current = Windows.Forms.Cursors.Arrow
+        If BatiOuvert AndAlso Not (rsBati Is Nothing) Then rsBati.Close()
 
     End Sub
 
