@@ -38,6 +38,8 @@ Partial Friend Class MDIDGI
         ' lstEnreg is Nothing until a search has been run for this tax type.
         If entiteTFRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
+          If Not Me.DesignMode Then Timer1.Enabled = True
+          compteurTimer = 0
           Exit Sub
         End If
         ' Button 2 is disabled while a sheet is built so a second click cannot start another
@@ -50,6 +52,8 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "TH" Then
         If entiteTHRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
+          If Not Me.DesignMode Then Timer1.Enabled = True
+          compteurTimer = 0
           Exit Sub
         End If
         CommandBar.Item((2)).Enabled = False
@@ -73,6 +77,8 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "TP" Then
         If entiteTPContribuable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
+          If Not Me.DesignMode Then Timer1.Enabled = True
+          compteurTimer = 0
           Exit Sub
         End If
         CommandBar.Item((2)).Enabled = False
@@ -92,6 +98,8 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "PUB" Then
         If entitePUBRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
+          If Not Me.DesignMode Then Timer1.Enabled = True
+          compteurTimer = 0
           Exit Sub
         End If
         CommandBar.Item((2)).Enabled = False
@@ -101,6 +109,8 @@ Partial Friend Class MDIDGI
     If Index = 2 And Var_globales.TypeCD = "IR" Then
       If entiteIRRedevable.lstEnreg Is Nothing Then
         MsgBox("Vous devez effectuer une recherche")
+        If Not Me.DesignMode Then Timer1.Enabled = True
+        compteurTimer = 0
         Exit Sub
       End If
       CommandBar.Item((2)).Enabled = False
@@ -129,6 +139,9 @@ L0:
 		System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Arrow
 		lblInfo.Text = ""
 		CommandBar.Item((2)).Enabled = True
+		MsgBox(Err.Description)
+		If Not Me.DesignMode Then Timer1.Enabled = True
+		compteurTimer = 0
 		
 	End Sub
 	
