@@ -496,6 +496,9 @@ Partial Friend Class MDIDGI
 
         compteurTimer = 0
 
+        grGrille.Dispose()
+        grGrille = Nothing
+
         frmGrille.ShowDialog()
         Exit Function
         Resume Next
@@ -511,6 +514,7 @@ L1:
         End If
 
         Cursor.Current = System.Windows.Forms.Cursors.Arrow
+        If grGrille IsNot Nothing Then grGrille.Dispose()
         Exit Function
 
     End Function
