@@ -201,7 +201,9 @@ Partial Friend Class MDIDGI
                     PDLCCOSEC.Text = LectEnreg.DORROREL_PrendreValeur(rsPDL.Fields("ccosec").Value)
                     PDLDNUPLA.Text = LectEnreg.DORROREL_PrendreValeur(rsPDL.Fields("dnupla").Value)
                     PDLdnupdl.Text = LectEnreg.DORROREL_PrendreValeur(rsPDL.Fields("dnupdl").Value)
+                    rsPDL.Close()
                 Else
+                    rsPDL.Close()
                     MsgBox("PDL " & ctlInvar.Text & " non trouvée!")
                     Exit Sub
                 End If
@@ -251,7 +253,9 @@ Partial Friend Class MDIDGI
 
         If Not rsDoc.EOF Then
             pdfB64 = (rsDoc.Fields.Item("memopdf").Value)
+            rsDoc.Close()
         Else
+            rsDoc.Close()
             MsgBox("6034/6035 non présents !", MsgBoxStyle.Critical)
             Exit Function
         End If
@@ -376,7 +380,7 @@ RP:
         On Error Resume Next
         Dim pos As Short
 
-        For pos = 0 To ComboVille.Items.Count
+        For pos = 0 To ComboVille.Items.Count - 1
 
             ' Matching ignores case and surrounding spaces in the typed text.
             If UCase(Trim(ComboVille.Text)) = UCase(VB6.GetItemString(ComboVille, pos)) Then
