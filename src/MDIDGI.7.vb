@@ -140,6 +140,7 @@ retryFBCad:
                 Next
                 rsLot.MoveNext()
             Loop
+            rsLot.Close()
 
             '***********
             'FICHE BATI
@@ -265,6 +266,7 @@ retryFBCad:
                 Next
                 rs1.MoveNext() 'ligne suivante si rs à plusieurs lignes (cad pro ou plusieurs locaux)
             Loop
+            rs1.Close()
 
             'Local
             For x = 0 To UBound(CADBatiLocal) - 1
@@ -449,6 +451,7 @@ retryFBCad:
                                                                 Value = Value + RenvoieVal(DORROREL_Util.RecupValMemo(CADBatiPrincipal(x).tbVal(y), TbBatiTemp(NumEnr50).tbVal(z), TbNatureChamps(NumDesc50).TbParam(z), TbFormatChamps(NumDesc50).TbParam(z), TbNomChamps(NumDesc50).CodeEnreg, TbNomChamps(NumDesc50).CodeFic))
                                                                 texte = VB.Replace(texte, "##" & y + 1 & "##", Value)
                                                                 bValeurTrouveSurRS = True
+                                                                On Error GoTo erreur
                                                                 Exit For
                                                         End Select
                                                     End If
