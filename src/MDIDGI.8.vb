@@ -119,6 +119,8 @@ Partial Friend Class MDIDGI
         Exit Sub
 GestError:
         Cursor.Current = Cursors.Arrow
+        lblInfo.Text = ""
+        MsgBox("Erreur lors de la création du rapport : " & Err.Description, MsgBoxStyle.Critical, "Fiche rôle TH")
         FileClose(hf)
     End Sub
 #End Region
