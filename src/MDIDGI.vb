@@ -62,7 +62,7 @@ Partial Friend Class MDIDGI
 	''' whole value.
 	''' </summary>
 	Private Declare Function GetKeyState Lib "user32" (ByVal nVirtKey As Integer) As Short
-	Private Declare Function SetKeyboardState Lib "user32" (ByVal nVirtKey As Integer) As Integer
+	Private Declare Function SetKeyboardState Lib "user32" (ByVal lpKeyState() As Byte) As Integer
 
 	''' <summary>
 	''' These three constants have no access modifier and are therefore Private to MDIDGI. The 15
