@@ -142,13 +142,10 @@ L0:
         ReDim Preserve tAccents(0)
 
         ajouterCodageHTML("&quot;", tHTML, Chr(34), tAccents)
-        ' Order matters: codes listed after &amp; are decoded even when escaped twice, so
-        ' "&amp;eacute;" ends as "é", while "&amp;quot;" ends as "&quot;".
-        ajouterCodageHTML("&amp;", tHTML, "&", tAccents)
         ajouterCodageHTML("&apos;", tHTML, "'", tAccents)
         ajouterCodageHTML("&lt;", tHTML, "<", tAccents)
         ajouterCodageHTML("&gt;", tHTML, ">", tAccents)
-        ajouterCodageHTML("&nbsp;", tHTML, "&", tAccents)
+        ajouterCodageHTML("&nbsp;", tHTML, " ", tAccents)
         ajouterCodageHTML("&copy;", tHTML, "©", tAccents)
         ajouterCodageHTML("&laquo;", tHTML, Chr(34), tAccents)
         ajouterCodageHTML("&deg;", tHTML, "°", tAccents)
@@ -191,6 +188,9 @@ L0:
         ajouterCodageHTML("&rsquo;", tHTML, "’", tAccents)
         ajouterCodageHTML("&ellips;", tHTML, "…", tAccents)
         ajouterCodageHTML("&euro;", tHTML, "€", tAccents)
+        ' Order matters: &amp; comes last, so "&amp;eacute;" ends as "&eacute;" and
+        ' "&amp;quot;" ends as "&quot;".
+        ajouterCodageHTML("&amp;", tHTML, "&", tAccents)
 
         ' The 48 entries give UBound 48, so indices 0 to 47 hold codes and slot 48 stays empty.
         initialiserTableauxHTML = UBound(tHTML)
