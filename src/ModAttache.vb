@@ -82,6 +82,7 @@ Module ModAttache
     Private Declare Function SetSystemCursor Lib "user32" (ByVal hcur As Integer, ByVal id As Integer) As Integer
     Private Declare Function LoadCursor Lib "user32" Alias "LoadCursorA" (ByVal hInstance As Integer, ByVal lpCursorName As Integer) As Integer
     Private Declare Function DestroyCursor Lib "user32" (ByVal hCursor As Integer) As Integer
+    Private Declare Function CopyIcon Lib "user32" (ByVal hIcon As Integer) As Integer
     Sub FormOnTop(ByRef handle As Integer, ByRef OnTop As Boolean)
         Dim swph_location As Integer, swp_Flags As Integer
         ' The flags add up to &H53. Position and size are kept, so the four zeros passed to
@@ -140,10 +141,11 @@ Module ModAttache
         Dim handle As Integer
         ' With an instance of 0, LoadCursor loads a predefined system cursor by its id, such as
         ' IDC_WAIT.
-        handle = LoadCursor(0, CursorType)
+        handle = CopyIcon(LoadCursor(0, CursorType))
         ' This replaces the standard arrow for every application, not only this one.
-        SetSystemCursor(handle, OCR_NORMAL)
-        DestroyCursor(handle)
+        If SetSystemCursor(handle, OCR_NORMAL) = 0 Then
+            DestroyCursor(handle)
+        End If
     End Function
 
 End Module
