@@ -129,7 +129,7 @@ L1:
 
         ' Erreur?
 
-        If Err.Number <> 0 Or strDrive <> Left(CurDir(), 2) Then
+        If Err.Number <> 0 Or UCase(strDrive) <> UCase(Left(CurDir(), 2)) Then
             ' A ChDrive error, or a current drive that did not change, both mean the drive
             ' cannot be measured.
             LngTailleDispo = -1
@@ -164,8 +164,8 @@ L1:
 
     'DORROREL 7.8
     Public Function EspaceLibreDuDisque(ByRef disk As String) As Integer
-        ' Measures C:\. Errors are ignored, so a failed call or a product above 2147483647
-        ' leaves 0 as the result.
+        ' Measures the root of disk. Errors are ignored, so a failed call leaves 0 as the
+        ' result, and a product above 2147483647 returns 2000000000.
         On Error Resume Next
         Dim EspaceLibre As Integer
         Dim lngByBlock As Integer
@@ -175,10 +175,14 @@ L1:
 
         ' Exemple pour les disques locaux
         ' La citation est obligatoire
-        GetDiskFreeSpace("C:\", lngByBlock, lngByCluster, lngNumCluster, lngDrivefreeBytes)
+        GetDiskFreeSpace(Left(disk, 1) & gstrSEP_DRIVE & "\", lngByBlock, lngByCluster, lngNumCluster, lngDrivefreeBytes)
+        Err.Clear()
 
         ' On calcule et on arrondi par défaut
         EspaceLibre = lngByCluster * lngByBlock * lngNumCluster
+        If Err.Number <> 0 Then
+            EspaceLibre = 2000000000
+        End If
         EspaceLibreDuDisque = EspaceLibre
     End Function
 
