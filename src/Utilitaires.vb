@@ -108,6 +108,7 @@ L0:
                 My.Forms.MDIDGI.ComboInsee.Items.Add(Right(Compatibility.VB6.Format(rs.Fields("codeCommune").Value, "0####"), 3))
             End If
             rs.Close()
+            rs = Nothing
         Next
 
         BD_ConnexionACCESS = True
@@ -128,9 +129,11 @@ L1:
                 Compatibility.VB6.SetItemString(My.Forms.MDIDGI.ComboVille, My.Forms.MDIDGI.ComboVille.Items.Count - 1, Compatibility.VB6.GetItemString(My.Forms.MDIDGI.ComboVille, My.Forms.MDIDGI.ComboVille.Items.Count - 1) & " " & RI)
             End If
 L2:
+            On Error GoTo L1
             Resume Next
         End If
         MsgBox("Erreur de lecture (" & CheminBd & " " & Err.Number & ") : " & Err.Description)
+        If Not rs Is Nothing Then rs.Close()
 
         BD_ConnexionACCESS = False
 
@@ -349,7 +352,7 @@ L0:
             End If
             objHTMLX.StartingAddress = ch
             objHTMLX.Show()
-            GoTo L3
+            HTML_VideObjHTML()
         End If
         GoTo L2
 
