@@ -115,7 +115,7 @@ Friend Class VisuHTML
 			' The timer stops itself once loading ends, so the page title is set only once.
 			timTimer.Enabled = False
 			
-			Me.Text = MDIDGI.Text & " | " & brwWebBrowser.Document.DomDocument.nameProp()
+			If brwWebBrowser.Document IsNot Nothing Then Me.Text = MDIDGI.Text & " | " & brwWebBrowser.Document.DomDocument.nameProp()
 		Else
 			Me.Text = MDIDGI.Text & " | Traitement en cours..."
 		End If
