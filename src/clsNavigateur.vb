@@ -231,7 +231,7 @@ Err_Renamed:
 
     Public Sub AfficheTousEntite()
         Dim i As Short
-        For i = 0 To mvarNbEntite - 1
+        For i = 0 To mvarNbEntite
             DORROREL_Util.FindControl(MDIDGI, mvarLstEntite(i)).Visible = True
         Next i
     End Sub
