@@ -232,6 +232,7 @@ Err_Renamed:
     Public Sub AfficheTousEntite()
         Dim i As Short
         For i = 0 To mvarNbEntite
+            If DORROREL_Util.FindControl(MDIDGI, mvarLstEntite(i)) Is Nothing Then Continue For
             DORROREL_Util.FindControl(MDIDGI, mvarLstEntite(i)).Visible = True
         Next i
     End Sub

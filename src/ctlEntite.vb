@@ -908,6 +908,7 @@ FinMajEnreg:
 
         For F = 0 To E - 1
             Ctl = FindCtlEntite(TDebug(F))
+            If Ctl Is Nothing Then Continue For
 
             ' Children are visible only while their parent is current. Each child then updates its
             ' own children, so hiding a parent hides its whole subtree.
@@ -987,6 +988,7 @@ Err_Handle:
                     End If
                     For F = 0 To E - 1
                         nmEntite = FindCtlEntite(TDebug(F))
+                        If nmEntite Is Nothing Then Continue For
                         ' Top-level siblings with the same TypeCD reload their recordsets.
                         If nmEntite.Pere = "" Then
                             If nmEntite.Name <> Me.Name Then
