@@ -156,7 +156,7 @@ Friend Class frmAbattementsTH
 			VLMIC.Text = ""
 		End If
 		
-		If txtse.Text <> "" Then
+		If txtse.Text <> "" Or txtsegp.Text <> "" Then
 			VLMtse.Text = VLMtse.Text
 		Else
 			VLMtse.Text = ""
