@@ -106,8 +106,8 @@ Partial Friend Class frmCommuneAgregatTF
         gesLissagePasSigne(totcbtsegp.Text, stotlissagegp, totlissagegp)
         gesLissagePasSigne(totcbg.Text, stotlissageg, totlissageg)
         gesLissagePasSigne(totcbh.Text, stotlissageh, totlissageh)
-        ' The household-waste smoothing is computed from totBOP.
-        gesLissagePasSigne(totBOP.Text, stotlissageom, totlissageom)
+        ' The household-waste smoothing is computed from totCOP.
+        gesLissagePasSigne(totCOP.Text, stotlissageom, totlissageom)
 
         Exit Sub
 bye:
