@@ -333,18 +333,18 @@ Erreur_Handler:
         frmDegrevCFE.Visible = False
         If tbInfo.SelectedTab Is Nothing Then Exit Sub
 
-        ' Tabs work in pairs, one general page and one relief page. An even TabIndex gives 1 and
+        ' Tabs work in pairs, one general page and one relief page. An even SelectedIndex gives 1 and
         ' shows the general panel. It loads this page's Tag and the Tag of the page at collection
-        ' position TabIndex + 1. An odd TabIndex gives 0 and shows the relief panel, loading
-        ' positions TabIndex - 1 and TabIndex. For example, TabIndex 3 gives (3 + 1) Mod 2 = 0, so
+        ' position SelectedIndex + 1. An odd SelectedIndex gives 0 and shows the relief panel, loading
+        ' positions SelectedIndex - 1 and SelectedIndex. For example, SelectedIndex 3 gives (3 + 1) Mod 2 = 0, so
         ' it loads the Tags at positions 2 and 3.
-        Select Case ((Me.tbInfo.SelectedTab.TabIndex + 1) Mod 2)
+        Select Case ((Me.tbInfo.SelectedIndex + 1) Mod 2)
             Case 1
                 frmGenCFE.Visible = True
-                ChargerCommuneAgregatsTP(Me, CStr(tbInfo.TabPages.Item(Me.tbInfo.SelectedTab.Name).Tag), CStr(tbInfo.TabPages.Item(Me.tbInfo.SelectedTab.TabIndex + 1).Tag))
+                ChargerCommuneAgregatsTP(Me, CStr(tbInfo.TabPages.Item(Me.tbInfo.SelectedTab.Name).Tag), CStr(tbInfo.TabPages.Item(Me.tbInfo.SelectedIndex + 1).Tag))
             Case 0
                 frmDegrevCFE.Visible = True
-                ChargerCommuneAgregatsTP(Me, CStr(Me.tbInfo.TabPages.Item(Me.tbInfo.SelectedTab.TabIndex - 1).Tag), CStr(Me.tbInfo.TabPages.Item(Me.tbInfo.SelectedTab.TabIndex).Tag))
+                ChargerCommuneAgregatsTP(Me, CStr(Me.tbInfo.TabPages.Item(Me.tbInfo.SelectedIndex - 1).Tag), CStr(Me.tbInfo.TabPages.Item(Me.tbInfo.SelectedIndex).Tag))
         End Select
         ' The order matters here. The blanking in privGestionTPCFE has to run after both loads, or
         ' the loads would write the hidden amounts back in.
