@@ -73,12 +73,13 @@ Partial Friend Class frmCotisIFERH
         Dim FormatChamps As String
         Dim NatureChamps As String
         lhCodeTP = ChercherDescription("P3", "TP")
-        Rang = 0
-        ' If several records carry P3, the last one wins. If none does, Rang stays 0 and the first
-        ' record's values are loaded.
+        Rang = -1
+        ' If several records carry P3, the last one wins. If none does, the P3 fields are not
+        ' loaded.
         For i = 0 To UBound(Tableau)
             If Tableau(i).CodeEnreg = "P3" Then Rang = i
         Next i
+        If Rang < 0 Then GoTo L0
         ' From here error handling is off, so a failure while filling a control is not caught here
         ' and goes to the caller.
         On Error GoTo 0
@@ -95,12 +96,14 @@ Partial Friend Class frmCotisIFERH
 
 L0:
         'Chargement des page TP de pied
+        On Error GoTo -1
         On Error GoTo L1
         lhCodeTP = ChercherDescription("P4", "TP")
-        Rang = 0
+        Rang = -1
         For i = 0 To UBound(Tableau)
             If Tableau(i).CodeEnreg = "P4" Then Rang = i
         Next i
+        If Rang < 0 Then GoTo L1
         On Error GoTo 0
         For i = 0 To UBound(TbNomChamps(lhCodeTP).TbParam)
             lhControle = Nothing
