@@ -74,6 +74,7 @@ Partial Class frmCotisTP
 
 L0:     'charger le tableau 2 
         ' A failure in the P4 lookup skips to the blanking step below.
+        On Error GoTo -1
         On Error GoTo L1
         indTab = ChercherDescription("P4", "TP")
         indMemo = 0
