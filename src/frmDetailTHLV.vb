@@ -266,7 +266,7 @@ Fin:
     Public Function majAffichageTHLV(ByRef [Afficher] As Boolean) As Boolean
         Dim n As Integer
 		
-        ' The copy runs before the resets below, so vltse2 keeps the loaded vltse value.
+        ' The copy runs before the resets below.
         If TSEautresTHLV Then vltse2.Text = vltse.Text
 		
         'Remettre à 0 les champs des TH
@@ -284,7 +284,7 @@ Fin:
             vltse.Text = ""
             cotistse.Text = ""
             thtse.Text = ""
-            vltse.Text = ""
+            vltse2.Text = ""
             cotistsegp.Text = ""
             txgemapithlv.Text = ""
             vllocsec.Text = ""
