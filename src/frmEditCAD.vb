@@ -121,13 +121,13 @@ Friend Class frmEditCAD
         Dim Index As Short = optEdition.GetIndex(eventSender)
         Select Case Index
             Case 3
-                ' Both record lists must be set here. This handler, unlike Load, does not test for
-                ' Nothing and has no error trap. EOF = False means a current record exists.
-                If MDIDGI.entiteBati.lstEnreg.EOF = False Then
+                ' A record list that is not set counts as having no current record. EOF = False
+                ' means a current record exists.
+                If Not MDIDGI.entiteBati.lstEnreg Is Nothing AndAlso MDIDGI.entiteBati.lstEnreg.EOF = False Then
                     ' With a current premises and a current parcel, all three scopes are shown and
                     ' "current premises" is preselected. With only a premises, that scope is
                     ' checked and kept hidden, so the user gets no choice.
-                    If MDIDGI.entiteParc.lstEnreg.EOF = False Then
+                    If Not MDIDGI.entiteParc.lstEnreg Is Nothing AndAlso MDIDGI.entiteParc.lstEnreg.EOF = False Then
                         'UPGRADE_WARNING: Couldn't resolve default property of object LocalParcelle().Checked. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
                         Me.LocalParcelle(0).Checked = True
                         'UPGRADE_WARNING: Couldn't resolve default property of object LocalParcelle().Visible. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
@@ -158,7 +158,7 @@ Friend Class frmEditCAD
                     ' With no current premises but a current parcel, scope buttons are checked and
                     ' hidden with no choice offered. With neither, every scope is cleared, and the
                     ' print then depends only on the selected tab.
-                    If MDIDGI.entiteParc.lstEnreg.EOF = False Then
+                    If Not MDIDGI.entiteParc.lstEnreg Is Nothing AndAlso MDIDGI.entiteParc.lstEnreg.EOF = False Then
                         'UPGRADE_WARNING: Couldn't resolve default property of object LocalParcelle().Checked. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
                         Me.LocalParcelle(1).Checked = True
                         'UPGRADE_WARNING: Couldn't resolve default property of object LocalParcelle().Visible. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
