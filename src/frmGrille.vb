@@ -85,7 +85,7 @@ Friend Class frmGrille
             Chaine = "<TR>"
             For nbcol = 1 To lstValEntite.Columns.Count - 2
                 ' Empty cells get &nbsp; so the browser still draws their borders.
-                Chaine = Chaine & "<TD>" & IIf(lstValEntite.Items.Item(j).SubItems.Item(nbcol).Text = "", "&nbsp;", lstValEntite.Items.Item(j).SubItems.Item(nbcol).Text) & "</TD>"
+                Chaine = Chaine & "<TD>" & IIf(lstValEntite.Items.Item(j).SubItems.Item(nbcol).Text = "", "&nbsp;", Replace(Replace(Replace(lstValEntite.Items.Item(j).SubItems.Item(nbcol).Text, "&", "&amp;"), "<", "&lt;"), ">", "&gt;")) & "</TD>"
             Next nbcol
             Chaine = Chaine & "</TR>"
             PrintLine(CInt(i), Chaine)
@@ -100,15 +100,19 @@ Friend Class frmGrille
         Exit Sub
         Resume Next
 erreur:
-        ' Error 55 is "File already open"; file 1 is closed and the open at label 1 is retried.
+        ' Error 55 is "File already open"; every file opened with FileOpen is closed and the open at label 1 is retried.
         If Err.Number = 55 Then
             'le numero existe deja 
-            FileClose(1)
+            FileClose()
             GoTo 1
 
         End If
-        ' Any other error ends the export with only the cursor restored.
+        ' Any other error closes the file, clears the status text, restores the cursor and shows the error.
+        Dim msgErreur As String = Err.Description
+        If Not IsNothing(i) Then FileClose(CInt(i))
+        MDIDGI.lblInfo.Text = ""
         System.Windows.Forms.Cursor.Current = Cursors.Arrow
+        MsgBox(msgErreur, MsgBoxStyle.Exclamation)
 
     End Sub
 
@@ -156,10 +160,14 @@ erreur:
     End Sub
 
     Private Sub LstValEntite_MouseDownEvent(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstValEntite.MouseDown
-        If GetROP2(Me.Handle.ToInt32()) <> R2_COPYPEN Then
-            SetROP2(Me.Handle.ToInt32(), R2_COPYPEN)
+        Dim g As System.Drawing.Graphics = Me.CreateGraphics()
+        Dim hdc As IntPtr = g.GetHdc()
+        If GetROP2(hdc.ToInt32()) <> R2_COPYPEN Then
+            SetROP2(hdc.ToInt32(), R2_COPYPEN)
         End If
-        LineTo(Me.Handle.ToInt32(), 200, 200)
+        LineTo(hdc.ToInt32(), 200, 200)
+        g.ReleaseHdc(hdc)
+        g.Dispose()
         Me.Refresh()
     End Sub
 
@@ -185,6 +193,11 @@ erreur:
 
         lstValEntite.Cursor = Cursors.WaitCursor
 
+        Dim ligneMarquee As System.Windows.Forms.ListViewItem = Nothing
+        If numLigneOld >= 0 And numLigneOld < lstValEntite.Items.Count Then
+            ligneMarquee = lstValEntite.Items.Item(numLigneOld)
+        End If
+
         ' Starting from None, this line sets Descending and the toggle below turns it to
         ' Ascending, so the first click sorts ascending and later clicks alternate.
         If lstValEntite.Sorting = System.Windows.Forms.SortOrder.None Then
@@ -199,8 +212,11 @@ erreur:
         End If
         ' Sorts on the clicked column, in the order just chosen.
         lstValEntite.ListViewItemSorter = New TriColonne(e.Column, lstValEntite.Sorting)
+        If Not ligneMarquee Is Nothing Then
+            numLigneOld = ligneMarquee.Index
+        End If
 
-        lstValEntite.Cursor = Cursors.Help
+        lstValEntite.Cursor = Cursors.Default
     End Sub
 
     Private Class TriColonne
