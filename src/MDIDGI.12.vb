@@ -452,9 +452,9 @@ SuivCata:
         Loop
         rst.Close()
         'totalisation exo
-        ParcExoCom = Math.Round(RevParcImpos + 0.01) - Math.Round(ParcImpCom + 0.01)
-        ParcExoDep = Math.Round(RevParcImpos + 0.01) - Math.Round(ParcImpDep + 0.01)
-        ParcExoReg = Math.Round(RevParcImpos + 0.01) - Math.Round(ParcImpReg + 0.01)
+        ParcExoCom = Math.Round(RevParcImpos, MidpointRounding.AwayFromZero) - Math.Round(ParcImpCom, MidpointRounding.AwayFromZero)
+        ParcExoDep = Math.Round(RevParcImpos, MidpointRounding.AwayFromZero) - Math.Round(ParcImpDep, MidpointRounding.AwayFromZero)
+        ParcExoReg = Math.Round(RevParcImpos, MidpointRounding.AwayFromZero) - Math.Round(ParcImpReg, MidpointRounding.AwayFromZero)
 
 
     End Sub

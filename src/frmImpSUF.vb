@@ -25,8 +25,8 @@ Friend Class frmImpSUF
     Public Sub PostTraitement()
         ' Text that is not a number leaves the field unchanged.
         On Error Resume Next
-        ' Math.Round sends halves to the even number; adding 0.01 rounds them up instead, so 2.5
+        ' Math.Round sends halves to the even number; AwayFromZero rounds them up instead, so 2.5
         ' gives 3, not 2.
-        If majposacom.Text <> "" Then majposacom.Text = CStr(Math.Round(CDbl(majposacom.Text) + 0.01))
+        If majposacom.Text <> "" Then majposacom.Text = CStr(Math.Round(CDbl(majposacom.Text), MidpointRounding.AwayFromZero))
     End Sub
 End Class
