@@ -72,6 +72,8 @@ Friend Class frmLot
 
         End If
 
+        rs.Close()
+
     End Sub
 
 
