@@ -34,19 +34,19 @@ L0:
 		' Shares arrive as hundredths with no separator, so the last two digits become the
 		' decimals: "150" shows as "1,50".
 		If PartR1.Text <> "" Then
-      PartR1.Text = Mid(PartR1.Text, 1, (Len(PartR1.Text)) - 2) & "," & Microsoft.VisualBasic.Right(PartR1.Text, 2)
+      PartR1.Text = Mid(PartR1.Text, 1, Math.Max((Len(PartR1.Text)) - 2, 0)) & "," & Microsoft.VisualBasic.Right(PartR1.Text.PadLeft(2, "0"c), 2)
     End If
 
 		If PartR2.Text <> "" Then
-      PartR2.Text = Mid(PartR2.Text, 1, (Len(PartR2.Text)) - 2) & "," & Microsoft.VisualBasic.Right(PartR2.Text, 2)
+      PartR2.Text = Mid(PartR2.Text, 1, Math.Max((Len(PartR2.Text)) - 2, 0)) & "," & Microsoft.VisualBasic.Right(PartR2.Text.PadLeft(2, "0"c), 2)
     End If
 
 		If PartR3.Text <> "" Then
-      PartR3.Text = Mid(PartR3.Text, 1, (Len(PartR3.Text)) - 2) & "," & Microsoft.VisualBasic.Right(PartR3.Text, 2)
+      PartR3.Text = Mid(PartR3.Text, 1, Math.Max((Len(PartR3.Text)) - 2, 0)) & "," & Microsoft.VisualBasic.Right(PartR3.Text.PadLeft(2, "0"c), 2)
     End If
 
 		If PartR4.Text <> "" Then
-      PartR4.Text = Mid(PartR4.Text, 1, (Len(PartR4.Text)) - 2) & "," & Microsoft.VisualBasic.Right(PartR4.Text, 2)
+      PartR4.Text = Mid(PartR4.Text, 1, Math.Max((Len(PartR4.Text)) - 2, 0)) & "," & Microsoft.VisualBasic.Right(PartR4.Text.PadLeft(2, "0"c), 2)
     End If
 
 		' An occupant with an income or a share gets year "0" if none was stored. Below, a missing
