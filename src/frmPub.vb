@@ -8,7 +8,7 @@ Friend Class frmPub
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 		' Only a top of exactly 5685 twips moves the box up to 4005 and shows "-"; any other top
 		' resets it to 5685. At 96 dpi these are 379 and 267 pixels.
-		If VB6.PixelsToTwipsY(Me.Frame1.Top) = 5685 Then
+		If Me.Frame1.Top = CInt(VB6.TwipsToPixelsY(5685)) Then
 			Me.Frame1.Top = CInt(VB6.TwipsToPixelsY(4005))
 			Me.Command1.Text = "-"
 		Else
