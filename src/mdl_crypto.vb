@@ -107,6 +107,9 @@ Module Mdl_crypto
 		f.Delete()
 		
 err_decrypt_commande: 
+		On Error GoTo -1
+		On Error Resume Next
+		If Not f Is Nothing Then f.Close()
 	End Function
 	
 	Public Function ParserLigneCommande(ByVal ligneCommande As String, ByRef version As String, ByRef utilisateur As String, ByRef mdpUtilisateur As String, ByRef datapath As String, ByRef dataref As String, ByRef password As String, ByRef destinataire As String) As Boolean
@@ -310,5 +313,8 @@ err_parser:
 		
 load_error: 
 		MsgBox("Chargement des données : " & Err.Description)
+		On Error GoTo -1
+		On Error Resume Next
+		FileClose(connex)
 	End Function
 End Module
