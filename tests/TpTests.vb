@@ -83,6 +83,21 @@ Public Class TpTests
     End Sub
 
     <Fact>
+    Public Sub CotisIFERH_WithoutP3Record_StillLoadsItsP4Page()
+        Demarrer("TP")
+        SurIU(Sub()
+                  Chercher("ENERG")
+                  Ouvrir(MDIDGI.entiteTPContribuable)
+                  ' A declaration that holds no P3 record.
+                  With MDIDGI.entiteTPCotisIFERH
+                      .memo = Array.FindAll(.memo, Function(m) m.CodeEnreg <> "P3")
+                  End With
+                  Ouvrir(MDIDGI.entiteTPCotisIFERH)
+                  Assert.NotEqual("", ZalmeTra.My.MyProject.Forms.frmCotisIFERH.qurpsr1.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RoleSheet_IsWrittenFromTheScreensAndHandedToTheBrowser()
         Demarrer("TP")
         SurIU(Sub()
