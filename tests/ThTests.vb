@@ -80,6 +80,20 @@ Public Class ThTests
     End Sub
 
     <Fact>
+    Public Sub Occupants_AShareUnderTenHundredthsShowsAsHundredths()
+        Demarrer("TH", "-s -l SERVICE")
+        SurIU(Sub()
+                  Chercher("DURAND MARIE")
+                  ' The first occupant's share stored as "5", that is 0,05.
+                  Dim memo = MDIDGI.entiteTHoccupants.memo
+                  Array.Find(memo, Function(m) m.CodeEnreg = "P3").tbVal(7) = "5"
+                  MDIDGI.entiteTHoccupants.memo = memo
+                  MDIDGI.entiteTHoccupants.MajNumEnreg(1)
+                  Assert.Equal(",05", ZalmeTra.My.MyProject.Forms.frmOccupantsTH.PartR1.Text)
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Article_ReliefGoesByRoleCode()
         Demarrer("TH", "-l COMMUNE")
         SurIU(Sub()
