@@ -112,16 +112,21 @@ Public Class ShellTests
         Demarrer("CAD", "-s")
         Dim premiere As String = Nothing
         Dim exporte As String = Nothing
+        Dim marques As Integer
         Dialogue = Sub(f)
                        Dim g As frmGrille = f
                        ' The export writes every row, as listed.
                        g.CommandBar.Item(2).PerformClick()
                        exporte = File.ReadAllText(ObjHTML.LocationURL, Text.Encoding.Default)
+                       ' Marks MARTIN/PIERRE, which the sort moves down.
+                       g.lstValEntite.Items(0).Selected = True
+                       Declencher(g.lstValEntite, "OnClick")
                        ' Sort on the owner's name (column 1), pick the first row and select it.
                        g.lstValEntite.GetType().GetMethod("OnColumnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g.lstValEntite, {New ColumnClickEventArgs(1)})
                        premiere = g.lstValEntite.Items(0).SubItems(1).Text
                        g.lstValEntite.Items(0).Selected = True
                        Declencher(g.lstValEntite, "OnClick")
+                       marques = g.lstValEntite.Items.Cast(Of ListViewItem)().Count(Function(l) l.Text = " X")
                        g.CommandBar.Item(0).PerformClick()
                    End Sub
         SurIU(Sub()
@@ -131,8 +136,28 @@ Public Class ShellTests
                   Assert.Equal("MARTIN/ANNE", MDIDGI.entiteProp.txtEntiteCourante.Text)
               End Sub)
         Assert.Equal("MARTIN/ANNE", premiere)
+        Assert.Equal(1, marques)
         Assert.Contains("<TD>MARTIN/PIERRE</TD>", exporte)
         Assert.Contains("<TD>MARTIN/ANNE</TD>", exporte)
+    End Sub
+
+    <Fact>
+    Public Sub ResultList_ExportWritesAnAmpersandInANameAsText()
+        Demarrer("CAD", "-s")
+        ' An owner named as firms often are.
+        Process.Start("sqlite3", CheminBd & "BD99001 ""UPDATE Prop SET ddenom = 'DURAND & FILS' WHERE dnupro = 'A00031'""").WaitForExit()
+        Dim exporte As String = Nothing
+        Dialogue = Sub(f)
+                       Dim g As frmGrille = f
+                       g.CommandBar.Item(2).PerformClick()
+                       exporte = File.ReadAllText(ObjHTML.LocationURL, Text.Encoding.Default)
+                       g.Close()
+                   End Sub
+        SurIU(Sub()
+                  ChercherProprietaire("DURAND")
+                  Declencher(MDIDGI.entiteProp.cmdEntite, "OnClick")
+              End Sub)
+        Assert.Contains("<TD>DURAND &amp; FILS</TD>", exporte)
     End Sub
 
     <Fact>
