@@ -96,6 +96,43 @@ Public Class CadReportTests
         Assert.DoesNotContain("0010100002", html)
     End Sub
 
+    ' Adds rows to the SAINT-EXEMPLE database, the memo (last value) packed as the program
+    ' packs memos.
+    Private Shared Sub Ajouter(ByVal table As String, ByVal ParamArray lignes() As String)
+        Dim bd As DAO.Database = MsJet_OpenDatabase(CheminBd & "BD99001", False, False, "")
+        For Each l As String In lignes
+            Dim debut As Integer = l.LastIndexOf(", '") + 3
+            bd.Execute("INSERT INTO " & table & " VALUES (" & l.Substring(0, debut) & AnalyseChaine(l.Substring(debut)) & "')")
+        Next
+        bd.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VueRP_EachPdlGroupLoadsItsOwnParcels_ALotKeepsItsDate()
+        Demarrer("CAD", "-s -l SERVICE")
+        ' Lots 31 to 33 of A00012: one in each PDL AD 1 to 3, on the parcel AD 11 to 13 that only
+        ' its PDL lists. Lot 34 (act of 2020) is on the SUF A of A00012's parcel AD 14.
+        Dim pdl As String = "NULL, 'AD', {0}, 1, 'A00020', 'CL', '10$$AD$000{0}$001$A00020$CL$RES$$$$9901@20$$AD${1}@30$$AD$000{0}$001$00000{2}$dnupro{{A00012}}$0000100$0001000$1$000000010$01062020$$$9901"
+        Dim parc As String = "NULL, 'AD', {0}, '{1}', '0010', '0001', NULL, '001', '10$0$$AD$00{0}$000000100$T${1}$15032010$$1$$$$$U$$$$$1$0001$$00010$0010$9901$@21${2}$A00012$000000100$$A$$S$02$$$$$$$$$000000300$$AD${3}$1$00000{4}$$"
+        Ajouter("PDL", String.Format(pdl, 1, 11, 31), String.Format(pdl, 2, 12, 32), String.Format(pdl, 3, 13, 33), String.Format(pdl, 4, 99, 34))
+        Ajouter("Parcelle", String.Format(parc, 11, "A00020", "", 1, 31), String.Format(parc, 12, "A00020", "", 2, 32), String.Format(parc, 13, "A00020", "", 3, 33), String.Format(parc, 14, "A00012", "A", 4, 34))
+        Dim html As String = Editer(0, "", compte:="A00012")
+        Assert.Contains("LOT &nbsp;&nbsp;&nbsp;&nbsp;0000032", html)
+        Assert.Contains("LOT &nbsp;&nbsp;&nbsp;&nbsp;0000033", html)
+        Assert.Matches("<TR ALIGN=RIGHT><TD WIDTH=3% class=""BordD"">21</TD>.*LOT &nbsp;&nbsp;&nbsp;&nbsp;0000034", html)
+    End Sub
+
+    <Fact>
+    Public Sub VueRP_FlaggedLocalWithAnEmptyRevenueTakesItsExemptionOffTheCommuneTotal()
+        Demarrer("CAD", "-s -l SERVICE")
+        ' Local 0010100003 of role 101 (toprev 1, no taxation record): 100 exempted for the commune,
+        ' percentage empty.
+        Ajouter("Bati", "'0010100003', NULL, 'AC', 20, 'B00100', '0010', '0015', NULL, 'A', '01', '00', '01002', '1', NULL, '101', '00$0$001$0010100003$$AC$0020$A$01$00$01002$0010$00010$0015$$9901$RUE DES LILAS$K$@10$$T$B00100$15032010$$C$1$P$$$MA$$$$$$P$$$$$1975$02$$$$$$$$$$$@21$001$H$A$05$1.10$1.00$000000085$000000100$000000100$$P$$0012$$$1.00$1.00$000000300$$$$$$$$$DUPONT JEAN$@30$001$ECO$C$$2021$2025$$$$$$$$$$000000100$$$$$$$")
+        Dim html As String = Editer(0, "101")
+        Assert.Contains("R IMP</TD><TD>1375<", html)
+        Assert.Contains("REV&nbsp;IMPOSABLE&nbsp;COM</TD><TD>2950<", html)
+    End Sub
+
     <Fact>
     Public Sub FicheBati_HoldsTheLocalsValues()
         Demarrer("CAD", "-s -l SERVICE")
