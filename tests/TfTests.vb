@@ -93,6 +93,7 @@ Public Class TfTests
         SurIU(Sub()
                   MDIDGI.CommandBar_Click(MDIDGI.CommandBar(2), EventArgs.Empty)
                   Assert.Contains("Vous devez effectuer une recherche", Messages)
+                  Assert.True(MDIDGI.Timer1.Enabled)
               End Sub)
         SurIU(Sub()
                   Chercher("DURAND")
@@ -103,6 +104,8 @@ Public Class TfTests
                   Assert.Contains("0012 &nbsp; RUE DES LILAS (Rivoli : 0010)", html)
                   Assert.Contains("0014 B RUE DES LILAS", html)
                   Assert.DoesNotContain("2399001000001", html)
+                  ' The six values of the non built Etat row, each in a cell of its own under its heading.
+                  Assert.Matches("TitreG"">Etat</TD>(<TD class=""Nb"">[^<]*</TD>){6}<TD COLSPAN=1 class=""TitreC"">Total non bâti", html)
               End Sub)
     End Sub
 
