@@ -7,8 +7,8 @@
 -- Records the IR entities and screens look up (fic/codenr, entity -> screen):
 --   IR/01 and IR/20 entiteIRRedevable -> frmIRRedevable (two pages; TypeFic "IR|BCONF")
 --   IR/31 .. IR/39 entiteIRPage1 .. entiteIRPage9 -> frmPage1IR .. frmPage9IR and frmPage1bIR ..
---   BCONF/XX: the tax office record read by ChargerBConf (Dorrorel_Util.10.vb) and
---   ChargerBConfNom (DORROREL_Util.9.vb) for frmIRRedevable.
+--   BCONF/XX: the tax office record read by ChargerBConf (DORROREL_Util.BConf.vb) and
+--   ChargerBConfNom (DORROREL_Util.RoleSheetIRTemplate.vb) for frmIRRedevable.
 --
 -- IR/31 .. IR/39 name every cell of the notice page, L<line>C<column>, lines 1 to 56 and
 -- columns 1 to 5 (frmPageNIR shows lines 1-41, frmPageNbIR lines 42-56; the notice sheet reads
