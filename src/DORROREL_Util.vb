@@ -162,18 +162,14 @@ Partial Module DORROREL_Util
             End If
         End If
 
-        Dim strEnregExp As String
-        strEnregExp = strEnregExport.ToString()
-        Return strEnregExp
+        Return strEnregExport.ToString()
 
 Fin_AnalyseChaine:
         ' After the message, whatever was built so far is returned. The caller gets partial
         ' output, not an error.
         MsgBox("Erreur AnalyseChaine : " & Err.Description)
 
-        Dim strEnExport As String
-        strEnExport = strEnregExport.ToString()
-        Return strEnExport
+        Return strEnregExport.ToString()
     End Function
 
     Public Function DORROREL_DecoderChaine(ByRef chaine As String) As String
