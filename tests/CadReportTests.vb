@@ -1,5 +1,5 @@
 ''' <summary>
-''' Cadastre reports (jobs 21-23) on the CAD sample (service database, recipient SERVICE): the
+''' Cadastre reports on the CAD sample (service database, recipient SERVICE): the
 ''' Relevé de propriété and the local sheet, HTML files handed to the browser stand-in, and the
 ''' 6034/6035 statistics written from MEMOPDF. Owner B00100 has the role numbers 101 and 102.
 ''' </summary>

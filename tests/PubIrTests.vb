@@ -1,7 +1,6 @@
 ''' <summary>
-''' PUB and income tax (IR): the search by name (jobs 9 and 12), frmPub with its +/- detail
-''' (job 30), the IR screens and notice pages with their second halves (job 31) and the notice
-''' sheet (job 32), on the PUB and IR samples.
+''' PUB and income tax (IR): the search by name, frmPub with its +/- detail, the IR screens and
+''' notice pages with their second halves and the notice sheet, on the PUB and IR samples.
 ''' </summary>
 Public Class PubIrTests
     Private Shared Sub Rechercher()

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The start on a sample delivery (job 1); the choice of a commune (job 2) is in ShellTests.
+''' The start on a sample delivery; the choice of a commune is in ShellTests.
 ''' </summary>
 Public Class StartTests
     <Fact>
