@@ -407,7 +407,7 @@ err_:
         Do While Not rs.EOF = True
             If Not IsDBNull(rs.Fields("memo").Value) Then
                 memo = DORROREL_DecoderChaine(CStr(rs.Fields("memo").Value))
-                RegularExp(colVoie, memo, exp1, exp2)
+                ExtraireLibelles(colVoie, memo, exp1, exp2)
             End If
             Call rs.MoveNext()
         Loop
@@ -487,9 +487,9 @@ err_:
     ''' added. A repeated label raises a duplicate-key error on Add, which Resume Next ignores,
     ''' so each label is kept once.
     ''' </summary>
-    Private Function RegularExp(ByRef col As Collection, ByRef chaine As String, ByRef exp1 As String, ByRef exp2 As String)
+    Private Function ExtraireLibelles(ByRef col As Collection, ByRef chaine As String, ByRef exp1 As String, ByRef exp2 As String)
         Dim ndx1, ndx2 As Integer
-        Dim Str2 As String
+        Dim Morceau As String
 
         ndx1 = 1
         ndx2 = 1
@@ -503,11 +503,11 @@ err_:
                 ' ndx2 is the position of exp1 and ndx1 the position of the following exp2.
                 ' Left then Right keeps ndx1 - ndx2 + 1 characters. In the example that is 8 -
                 ' 2 + 1 = 7, giving "{rue X}". The next search then starts from that exp2.
-                Str2 = Right(Left(chaine, ndx1), ndx1 - ndx2 + 1)
+                Morceau = Right(Left(chaine, ndx1), ndx1 - ndx2 + 1)
                 ' Removes every exp1 and exp2 in the piece, including any inside the label,
                 ' not only the two delimiters.
-                Str2 = Replace(Replace(Str2, exp2, ""), exp1, "")
-                col.Add(Str2, Str2)
+                Morceau = Replace(Replace(Morceau, exp2, ""), exp1, "")
+                col.Add(Morceau, Morceau)
             End If
         Loop
 
