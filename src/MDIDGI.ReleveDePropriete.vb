@@ -291,7 +291,7 @@ Partial Friend Class MDIDGI
         'TbParc est le tableau de références parc.
         ' On récup. dans TbLot tous les lots de la propriété
         RecupLotParc(TbParc, DnuPro, NumPlan) ' Provisoire tant que TbParc n'est pas supprimé
-        Dim Region As Integer
+        Dim iParc As Integer
         Dim iiIntParc As Integer
         iiIntParc = 0
 
@@ -302,50 +302,50 @@ Partial Friend Class MDIDGI
         ' Groups consecutive TbParc entries with the same prefix, section and number, and loads
         ' each group once with its PDL parcels added. For A, A, B: the A group is loaded on
         ' reaching B, then B is loaded alone as the last entry.
-        For Region = 1 To UBound(TbParc)
+        For iParc = 1 To UBound(TbParc)
             Dim Question As String
             If 1 = UBound(TbParc) Then
                 ReDim Preserve TbIntParc(0)
-                TbIntParc(iiIntParc) = TbParc(Region)
+                TbIntParc(iiIntParc) = TbParc(iParc)
 
                 ' An empty prefix is stored as null, so it must be matched with "is null".
                 Question = " (" & IIf(TbIntParc(iiIntParc).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbIntParc(iiIntParc).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbIntParc(iiIntParc).ccosec, "'", "''") & "' " & " And dnupla=" & TbIntParc(iiIntParc).dnupla & ")"
                 Sql = SqlParc & Question & genSelectOrEgal(TbIntParc(iiIntParc).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                 ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
             Else
-                If Region >= 1 Then
-                    If Region = UBound(TbParc) Then ' Derniere ligne
-                        If (TbParc(Region).ccopre & "" = TbParc(Region - 1).ccopre & "" And TbParc(Region).ccosec & "" = TbParc(Region - 1).ccosec & "" And TbParc(Region).dnupla & "" = TbParc(Region - 1).dnupla & "") Then
+                If iParc >= 1 Then
+                    If iParc = UBound(TbParc) Then ' Derniere ligne
+                        If (TbParc(iParc).ccopre & "" = TbParc(iParc - 1).ccopre & "" And TbParc(iParc).ccosec & "" = TbParc(iParc - 1).ccosec & "" And TbParc(iParc).dnupla & "" = TbParc(iParc - 1).dnupla & "") Then
                             ReDim Preserve TbIntParc(iiIntParc)
-                            TbIntParc(iiIntParc) = TbParc(Region)
+                            TbIntParc(iiIntParc) = TbParc(iParc)
                             iiIntParc = iiIntParc + 1
-                            Question = " (" & IIf(TbParc(Region - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(Region - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(Region - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(Region - 1).dnupla & ")"
-                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(Region).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
+                            Question = " (" & IIf(TbParc(iParc - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(iParc - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(iParc - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(iParc - 1).dnupla & ")"
+                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(iParc).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                             ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
                         Else
-                            Question = " (" & IIf(TbParc(Region - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(Region - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(Region - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(Region - 1).dnupla & ")"
-                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(Region - 1).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
+                            Question = " (" & IIf(TbParc(iParc - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(iParc - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(iParc - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(iParc - 1).dnupla & ")"
+                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(iParc - 1).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                             ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
                             ReDim TbIntParc(0)
                             iiIntParc = 0
-                            TbIntParc(iiIntParc) = TbParc(Region)
-                            Question = " (" & IIf(TbParc(Region).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(Region).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(Region).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(Region).dnupla & ")"
-                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(Region).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
+                            TbIntParc(iiIntParc) = TbParc(iParc)
+                            Question = " (" & IIf(TbParc(iParc).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(iParc).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(iParc).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(iParc).dnupla & ")"
+                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(iParc).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                             ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
                         End If
                     Else
                         ' Entry 1 always starts the first group, since element 0 is unused.
-                        If (TbParc(Region).ccopre & "" = TbParc(Region - 1).ccopre & "" And TbParc(Region).ccosec & "" = TbParc(Region - 1).ccosec & "" And TbParc(Region).dnupla & "" = TbParc(Region - 1).dnupla & "") Or Region = 1 Then
+                        If (TbParc(iParc).ccopre & "" = TbParc(iParc - 1).ccopre & "" And TbParc(iParc).ccosec & "" = TbParc(iParc - 1).ccosec & "" And TbParc(iParc).dnupla & "" = TbParc(iParc - 1).dnupla & "") Or iParc = 1 Then
                             ReDim Preserve TbIntParc(iiIntParc)
-                            TbIntParc(iiIntParc) = TbParc(Region)
+                            TbIntParc(iiIntParc) = TbParc(iParc)
                             iiIntParc = iiIntParc + 1
                         Else 'Changement de lot
-                            Question = " (" & IIf(TbParc(Region - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(Region - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(Region - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(Region - 1).dnupla & ")"
-                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(Region - 1).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
+                            Question = " (" & IIf(TbParc(iParc - 1).ccopre = "", "ccopre is null ", "ccopre='" & Replace(TbParc(iParc - 1).ccopre, "'", "''") & "' ") & " And ccosec='" & Replace(TbParc(iParc - 1).ccosec, "'", "''") & "' " & " And dnupla=" & TbParc(iParc - 1).dnupla & ")"
+                            Sql = SqlParc & Question & genSelectOrEgal(TbParc(iParc - 1).LstParcPdl, "ccopre&ccosec&dnupla", ",") & SqlTriLot
                             ChargerParcelleRP(DnuPro, Sql, iiParc, True, TbIntParc)
                             ReDim Preserve TbIntParc(0)
                             iiIntParc = 0
-                            TbIntParc(iiIntParc) = TbParc(Region)
+                            TbIntParc(iiIntParc) = TbParc(iParc)
                             iiIntParc = iiIntParc + 1
                         End If
                     End If
@@ -353,7 +353,7 @@ Partial Friend Class MDIDGI
             End If
 
 
-        Next Region
+        Next iParc
 
         ' Pas de parcelle sur les BI donc pas de risque d'erreur . . .
         Dim k As Integer = 1
