@@ -156,21 +156,21 @@ SuiteTHLVAgregat:
 		
         On Error GoTo Fin
         Dim TbMemo() As TypeTbMemo
-        Dim Index As Boolean
+        Dim trouve As Boolean
         Dim i As Short
 		
         TbMemo = CopyArray(MDIDGI.entiteTHRedevable.memo)
 		
-        Index = False
+        trouve = False
 		
         For i = 0 To UBound(TbMemo)
             If TbMemo(i).CodeEnreg = Cenr Then
-                Index = True
+                trouve = True
                 Exit For
             End If
         Next i
 		
-        If Index = True Then
+        If trouve = True Then
             ChercherTbEntite = i
         Else
             ChercherTbEntite = -1
@@ -189,21 +189,21 @@ Fin:
 		
         On Error GoTo Fin
         Dim TbMemo() As TypeTbMemo
-        Dim Index As Boolean
+        Dim trouve As Boolean
         Dim i As Short
 		
         TbMemo = CopyArray(MDIDGI.entiteTHCommune.memo)
 		
-        Index = False
+        trouve = False
 		
         For i = 0 To UBound(TbMemo)
             If TbMemo(i).CodeEnreg = Cenr Then
-                Index = True
+                trouve = True
                 Exit For
             End If
         Next i
 		
-        If Index = True Then
+        If trouve = True Then
             ChercherTbEntiteCommune = i
         Else
             ChercherTbEntiteCommune = -1
@@ -221,21 +221,21 @@ Fin:
 		
 		On Error GoTo Fin
         Dim TbMemo() As TypeTbMemo
-        Dim Index As Boolean
+        Dim trouve As Boolean
         Dim i As Short
 		
         TbMemo = CopyArray(MDIDGI.entiteTHCommuneAgregat.memo)
 		
-        Index = False
+        trouve = False
 		
         For i = 0 To UBound(TbMemo)
             If TbMemo(i).CodeEnreg = Cenr Then
-                Index = True
+                trouve = True
                 Exit For
             End If
         Next i
 		
-        If Index = True Then
+        If trouve = True Then
             ChercherTbEntiteTHLV = i
         Else
             ChercherTbEntiteTHLV = -1
