@@ -298,7 +298,7 @@ Partial Module DORROREL_Util
 
         i = i + 1
         'Exo Regional
-        If TypeRP = 0 Or TypeRP = 1 Then
+        If TypeRP = enumSelectionEtat.DA Or TypeRP = enumSelectionEtat.FA Then
 
             ' Totals appear only for TypeRP 0 or 1. Because i advances only inside this branch,
             ' the index of the paragraph line depends on TypeRP.
@@ -468,7 +468,7 @@ Partial Module DORROREL_Util
         ' TypeLigne is set before the branch because index 1 is written either way. With TypeRP 0
         ' or 1 it gets the totals. Otherwise the line after the branch reuses the same index.
         CADPiedNBat(i).TypeLigne = "1"
-        If TypeRP = 0 Or TypeRP = 1 Then
+        If TypeRP = enumSelectionEtat.DA Or TypeRP = enumSelectionEtat.FA Then
 
             ' Slots 3 and 8 sit inside HTML comments, so ParcExoReg and ParcImpReg are filled in
             ' but hidden. Slots 2 and 7 stay visible here, unlike the matching slots in the built

@@ -44,7 +44,7 @@ Partial Friend Class MDIDGI
                     ' statements) leave out the birth date and place.
                     Select Case TypeRP
 
-                        Case 0
+                        Case enumSelectionEtat.DA
 
                             L = Replace(L, "##1##", RenvoieVal(tbmemoPropRP(J).TypeDroit))
                             L = Replace(L, "##2##", RenvoieVal(tbmemoPropRP(J).DNUPER))
@@ -68,7 +68,7 @@ Partial Friend Class MDIDGI
 
                         ' These types write no birth date or birthplace, so ##4## and ##6## are
                         ' blanked rather than filled.
-                        Case 1, 2, 3, 4
+                        Case enumSelectionEtat.FA, enumSelectionEtat.DPC, enumSelectionEtat.BA, enumSelectionEtat.FPC
 
                             L = Replace(L, "##1##", RenvoieVal(tbmemoPropRP(J).TypeDroit))
                             L = Replace(L, "##2##", RenvoieVal(tbmemoPropRP(J).DNUPER))

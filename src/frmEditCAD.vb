@@ -24,9 +24,9 @@ Friend Class frmEditCAD
         ' Re-enabled before closing; nothing in between leaves early, because errors are resumed.
         Me.cmdEditer.Enabled = False
         'UPGRADE_WARNING: Couldn't resolve default property of object optEdition().Checked. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-        If Me.optEdition(0).Checked = True Then MDIDGI.EditerVueRP(0)
+        If Me.optEdition(0).Checked = True Then MDIDGI.EditerVueRP(enumSelectionEtat.DA)
         'UPGRADE_WARNING: Couldn't resolve default property of object optEdition().Checked. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-        If Me.optEdition(1).Checked = True Then MDIDGI.EditerVueRP(1)
+        If Me.optEdition(1).Checked = True Then MDIDGI.EditerVueRP(enumSelectionEtat.FA)
         'UPGRADE_WARNING: Couldn't resolve default property of object optEdition().Checked. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
         If Me.optEdition(2).Checked = True Then
             ' Only reachable when Load has shown this button: BdService is set and
@@ -39,18 +39,18 @@ Friend Class frmEditCAD
             ' code 3 is printed whatever scope is ticked. Scope codes do not follow button order:
             ' scope 0, 1 and 2 map to codes 3, 2 and 4.
             If MDIDGI.tbRech.SelectedTab Is MDIDGI.TabEntiteBati OrElse Me.LocalParcelle(0).Checked = True Then
-                MDIDGI.EditerVueRP(3)
+                MDIDGI.EditerVueRP(enumSelectionEtat.BA)
             Else
                 ' With the parcel tab open, code 2 is printed even if "parcel and its premises" is
                 ' ticked.
                 If MDIDGI.tbRech.SelectedTab Is MDIDGI.TabEntiteParc OrElse Me.LocalParcelle(1).Checked = True Then
-                    MDIDGI.EditerVueRP(2)
+                    MDIDGI.EditerVueRP(enumSelectionEtat.DPC)
                 Else
                     ' The parcel tab test here never holds, since the branch above already took
                     ' it. So this is reached only when LocalParcelle(2) is checked. If no tab
                     ' matches and no scope is checked, nothing is printed.
                     If MDIDGI.tbRech.SelectedTab Is MDIDGI.TabEntiteParc OrElse Me.LocalParcelle(2).Checked = True Then
-                        MDIDGI.EditerVueRP(4)
+                        MDIDGI.EditerVueRP(enumSelectionEtat.FPC)
                     End If
                 End If
             End If
