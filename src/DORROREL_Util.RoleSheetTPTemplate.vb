@@ -49,10 +49,10 @@ Fin:
         TPEntete(cpt).TypeLigne = "1"
         ' Only modes 1 and 2 set a title. Any other value leaves txtLigne of this row unset, and
         ' the same holds for the banner row further down.
-        If modeTPCFE = 1 Then
+        If modeTPCFE = AFFICHER_TP Then
             TPEntete(cpt).txtLigne = "<HTML><HEAD><Title>Fiche d'Article de rôle TAXES PROFESSIONNELLE</Title></HEAD>"
         Else
-            If modeTPCFE = 2 Then
+            If modeTPCFE = AFFICHER_CFE Then
                 TPEntete(cpt).txtLigne = "<HTML><HEAD><Title>Fiche d'Article de rôle COTISATION FONCIERE DES ENTREPRISES</Title></HEAD>"
             End If
         End If
@@ -101,10 +101,10 @@ Fin:
         cpt = cpt + 1
 
         TPEntete(cpt).TypeLigne = "1"
-        If modeTPCFE = 1 Then
+        If modeTPCFE = AFFICHER_TP Then
             TPEntete(cpt).txtLigne = "<TABLE WIDTH=""100%"" COLS=""1""><TR><TD class=""TitreC"">TAXE PROFESSIONNELLE - FICHE D'ARTICLE DE ROLE - ANNEE : ##1## - N° de rôle : 092 </TD></TR></TABLE>"
         Else
-            If modeTPCFE = 2 Then
+            If modeTPCFE = AFFICHER_CFE Then
                 TPEntete(cpt).txtLigne = "<TABLE WIDTH=""100%"" COLS=""1""><TR><TD class=""TitreC"">CFE / IFER - FICHE D'ARTICLE DE ROLE - ANNEE : ##1## - N° de rôle : 092 - Date de mise en recouvrement : ##2##</TD></TR></TABLE>"
             End If
         End If
@@ -257,14 +257,14 @@ Fin:
         TPBases(cpt).tbVal = Split("")
         cpt = cpt + 1
         ' Mode 1 adds no base rows, so TPBases holds only the three heading rows above.
-        If modeTPCFE = 1 Then
+        If modeTPCFE = AFFICHER_TP Then
             ''''''''''''''''''''
             '  Taxe professionnelle
             ''''''''''''''''''''
         Else
             ' Everything from here to the IFER rows, which is all of TPCotis except the final
             ' closing tags, is built only in CFE mode.
-            If modeTPCFE = 2 Then
+            If modeTPCFE = AFFICHER_CFE Then
                 ''''''''''''''''''''
                 '  CFE
                 ''''''''''''''''''''

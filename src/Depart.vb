@@ -69,10 +69,10 @@ Module Depart
 
         If BdService Then
             AfficherTPCFE = False
-            TPCFE = 2
+            TPCFE = AFFICHER_CFE
         Else
             AfficherTPCFE = False
-            TPCFE = 2
+            TPCFE = AFFICHER_CFE
         End If
 
         Select Case TypeCD

@@ -82,7 +82,7 @@ Partial Friend Class MDIDGI
           Exit Sub
         End If
         CommandBar.Item((2)).Enabled = False
-        EditerFicheRoleTP(2)
+        EditerFicheRoleTP(AFFICHER_CFE)
         CommandBar.Item((2)).Enabled = True
 		End If
 		
