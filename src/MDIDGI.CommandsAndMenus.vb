@@ -122,9 +122,8 @@ Partial Friend Class MDIDGI
 
     If Index = 4 Or Index = 3 Then
       ' Index 3 and 4 open the same manual, named after the tax type. For example, TypeCD "TF"
-      ' opens MU_ZALMETRA_TF.pdf in the application folder. The last argument 1 is the normal
-      ' show-window mode.
-      ShellExecute(Me.Handle.ToInt32, "open", My.Application.Info.DirectoryPath & "\MU_ZALMETRA_" & Var_globales.TypeCD & ".pdf", vbNullString, vbNullString, 1)
+      ' opens MU_ZALMETRA_TF.pdf in the application folder.
+      ShellExecute(Me.Handle.ToInt32, "open", My.Application.Info.DirectoryPath & "\MU_ZALMETRA_" & Var_globales.TypeCD & ".pdf", vbNullString, vbNullString, SW_SHOWNORMAL)
     End If
 		
 		' Command 6 is hidden after every command, as at load.

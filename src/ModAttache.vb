@@ -99,13 +99,11 @@ Module ModAttache
     End Sub
 
     Public Sub FormMaximize(ByRef handle As Integer)
-        ' 3 is the Win32 SW_MAXIMIZE command.
-        ShowWindow(handle, 3)
+        ShowWindow(handle, SW_SHOWMAXIMIZED)
     End Sub
 
     Public Sub FormMinimize(ByRef handle As Integer)
-        ' 2 is the Win32 SW_SHOWMINIMIZED command.
-        ShowWindow(handle, 2)
+        ShowWindow(handle, SW_SHOWMINIMIZED)
     End Sub
 
     Public Function byteToString(ByRef buff() As Byte) As String

@@ -296,9 +296,9 @@ L0:
         ChDoc = NomChemin & "\" & NomDocument
         ChExe = Nothing 'Nothing
         ChDefault = Nothing
-        ' A null verb runs the default action for the file type, and 1 shows the window
-        ' normally.
-        RetWindow = ShellExecute(hwndAppX, ChExe, ChDoc, ChOpt, ChDefault, 1)
+        ' A null verb runs the default action for the file type, and SW_SHOWNORMAL shows the
+        ' window normally.
+        RetWindow = ShellExecute(hwndAppX, ChExe, ChDoc, ChOpt, ChDefault, SW_SHOWNORMAL)
         ExecFichier = RetWindow
         If waitForIdle = True Then RetWindow = WaitForInputIdle(RetWindow, 15000)
 
