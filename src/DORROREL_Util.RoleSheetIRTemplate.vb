@@ -425,7 +425,7 @@ PBID:
         Dim rang As Short
         Dim champtrouve As Integer
         Dim ctr1 As Control
-        Dim Format As String
+        Dim Titval As String
         Dim nature As String
         Dim j As Integer
 
@@ -475,9 +475,9 @@ PBID:
         ctr1 = Nothing
         ctr1 = FindControl(frm, "LSCD")
 
-        Format = TbFormatChamps(rang).TbParam(j)
+        Titval = TbFormatChamps(rang).TbParam(j)
         nature = TbNatureChamps(rang).TbParam(j)
-        ChargerTypeCtrl(ctr1, LSCD, nature, Format, TbNomChamps(rang).CodeEnreg, TbNomChamps(rang).CodeFic)
+        ChargerTypeCtrl(ctr1, LSCD, nature, Titval, TbNomChamps(rang).CodeEnreg, TbNomChamps(rang).CodeFic)
 
         On Error Resume Next
         For j = 0 To UBound(TbNomChamps(champtrouve).TbParam)
@@ -489,9 +489,9 @@ PBID:
         ctr1 = Nothing
         ctr1 = FindControl(frm, "LSSA")
 
-        Format = TbFormatChamps(rang).TbParam(j)
+        Titval = TbFormatChamps(rang).TbParam(j)
         nature = TbNatureChamps(rang).TbParam(j)
-        ChargerTypeCtrl(ctr1, LSSA, nature, Format, TbNomChamps(rang).CodeEnreg, TbNomChamps(rang).CodeFic)
+        ChargerTypeCtrl(ctr1, LSSA, nature, Titval, TbNomChamps(rang).CodeEnreg, TbNomChamps(rang).CodeFic)
         Rbconf.Close()
         Exit Sub
 PB_:
