@@ -84,18 +84,17 @@ Module ModAttache
     Private Declare Function DestroyCursor Lib "user32" (ByVal hCursor As Integer) As Integer
     Private Declare Function CopyIcon Lib "user32" (ByVal hIcon As Integer) As Integer
     Sub FormOnTop(ByRef handle As Integer, ByRef OnTop As Boolean)
-        Dim swph_location As Integer, swp_Flags As Integer
+        Dim swph_location As Integer
         ' The flags add up to &H53. Position and size are kept, so the four zeros passed to
         ' SetWindowPos are ignored. The window is shown but not given focus.
         Const swp_sw As Short = SWP_NOMOVE Or SWP_NOSIZE Or SWP_SHOWWINDOW Or SWP_NOACTIVATE
-        swp_Flags = swp_sw
         Select Case OnTop
             Case False
                 swph_location = HWND_NOTOPMOST
             Case True
                 swph_location = HWND_TOPMOST
         End Select
-        SetWindowPos(handle, swph_location, 0, 0, 0, 0, swp_Flags)
+        SetWindowPos(handle, swph_location, 0, 0, 0, 0, swp_sw)
     End Sub
 
     Public Sub FormMaximize(ByRef handle As Integer)
