@@ -24,7 +24,7 @@ Module ModAttache
 
     Declare Function ExtraireFichierLib Lib "AttacheFichier" (ByRef s As Byte, ByRef fileLib As Byte, ByRef fileTemp As Byte, ByVal f As Integer) As Integer
     Declare Function ExtraireFichierNum Lib "AttacheFichier" (ByVal s As String, ByVal fileNumber As Integer, ByVal seekBefore As Integer, ByVal seekAfter As Integer, ByRef fileTemp As Byte, ByVal f As Integer) As Integer
-    Public Declare Function Schematique Lib "AttacheFichier" Alias "AttachementMDIetOuvrir" (ByVal s As String, ByVal hwnd As Integer, ByVal fileName As String, ByVal fileLib As String, ByVal FileCat As String, ByVal FileComment As String, ByVal f As Integer) As Integer
+    Public Declare Function AttachementMDIetOuvrir Lib "AttacheFichier" Alias "AttachementMDIetOuvrir" (ByVal s As String, ByVal hwnd As Integer, ByVal fileName As String, ByVal fileLib As String, ByVal FileCat As String, ByVal FileComment As String, ByVal f As Integer) As Integer
     Public Declare Sub ReleaseAttacheFichier Lib "AttacheFichier" Alias "Release" ()
     Declare Function ShellExecute Lib "SHELL32.DLL" Alias "ShellExecuteA" (ByVal hwnd As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpOperation As String, ByVal lpFile As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpParameters As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
