@@ -308,7 +308,7 @@ creationficheTP_Err:
     End Function
 
     Private Sub RecupLotBati(ByRef Lots() As typeLotRP, ByRef invar As String)
-        'BUG 186  : recupération des données sur les lots bâtis correspondant à l'invariant
+        'Récupération des données sur les lots bâtis correspondant à l'invariant
         'Entrées :
         ' invar : invariant recherché dans le mémo des lots
         'Sorties :

@@ -142,7 +142,7 @@ Partial Friend Class frmCotisIFER
                 ' skipped.
                 On Error GoTo 0
 
-                ' Controles blancs selon bug 120 : suppression des champs suivants dans cadre 4
+                ' Controles blancs : suppression des champs suivants dans cadre 4
                 bn10a.Text = "" '083
                 nbtpsn.Text = ""
                 txcng2.Text = ""
@@ -167,7 +167,7 @@ Partial Friend Class frmCotisIFER
                 bn10aap2.Text = ""
             Else
                 If DestinataireCD = "DEPARTEMENT" Then
-                    ' Controles blancs selon bug 116 : suppression des champs suivants dans cadre 4
+                    ' Controles blancs : suppression des champs suivants dans cadre 4
                     If modpg2.Text = "" Then
                         txcng2.Text = ""
                         qutpg2.Text = ""
