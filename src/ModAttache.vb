@@ -24,7 +24,7 @@ Module ModAttache
 
     Declare Function ExtraireFichierLib Lib "AttacheFichier" (ByRef s As Byte, ByRef fileLib As Byte, ByRef fileTemp As Byte, ByVal f As Integer) As Integer
     Declare Function ExtraireFichierNum Lib "AttacheFichier" (ByVal s As String, ByVal fileNumber As Integer, ByVal seekBefore As Integer, ByVal seekAfter As Integer, ByRef fileTemp As Byte, ByVal f As Integer) As Integer
-    Public Declare Function Schematique Lib "AttacheFichier" Alias "AttachementMDIetOuvrir" (ByVal s As String, ByVal hwnd As Integer, ByVal fileName As String, ByVal fileLib As String, ByVal FileCat As String, ByVal FileComment As String, ByVal f As Integer) As Integer
+    Public Declare Function AttachementMDIetOuvrir Lib "AttacheFichier" Alias "AttachementMDIetOuvrir" (ByVal s As String, ByVal hwnd As Integer, ByVal fileName As String, ByVal fileLib As String, ByVal FileCat As String, ByVal FileComment As String, ByVal f As Integer) As Integer
     Public Declare Sub ReleaseAttacheFichier Lib "AttacheFichier" Alias "Release" ()
     Declare Function ShellExecute Lib "SHELL32.DLL" Alias "ShellExecuteA" (ByVal hwnd As Integer, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpOperation As String, ByVal lpFile As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpParameters As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
@@ -82,29 +82,27 @@ Module ModAttache
     Private Declare Function SetSystemCursor Lib "user32" (ByVal hcur As Integer, ByVal id As Integer) As Integer
     Private Declare Function LoadCursor Lib "user32" Alias "LoadCursorA" (ByVal hInstance As Integer, ByVal lpCursorName As Integer) As Integer
     Private Declare Function DestroyCursor Lib "user32" (ByVal hCursor As Integer) As Integer
+    Private Declare Function CopyIcon Lib "user32" (ByVal hIcon As Integer) As Integer
     Sub FormOnTop(ByRef handle As Integer, ByRef OnTop As Boolean)
-        Dim swph_location As Integer, swp_Flags As Integer
+        Dim swph_location As Integer
         ' The flags add up to &H53. Position and size are kept, so the four zeros passed to
         ' SetWindowPos are ignored. The window is shown but not given focus.
         Const swp_sw As Short = SWP_NOMOVE Or SWP_NOSIZE Or SWP_SHOWWINDOW Or SWP_NOACTIVATE
-        swp_Flags = swp_sw
         Select Case OnTop
             Case False
                 swph_location = HWND_NOTOPMOST
             Case True
                 swph_location = HWND_TOPMOST
         End Select
-        SetWindowPos(handle, swph_location, 0, 0, 0, 0, swp_Flags)
+        SetWindowPos(handle, swph_location, 0, 0, 0, 0, swp_sw)
     End Sub
 
     Public Sub FormMaximize(ByRef handle As Integer)
-        ' 3 is the Win32 SW_MAXIMIZE command.
-        ShowWindow(handle, 3)
+        ShowWindow(handle, SW_SHOWMAXIMIZED)
     End Sub
 
     Public Sub FormMinimize(ByRef handle As Integer)
-        ' 2 is the Win32 SW_SHOWMINIMIZED command.
-        ShowWindow(handle, 2)
+        ShowWindow(handle, SW_SHOWMINIMIZED)
     End Sub
 
     Public Function byteToString(ByRef buff() As Byte) As String
@@ -140,10 +138,11 @@ Module ModAttache
         Dim handle As Integer
         ' With an instance of 0, LoadCursor loads a predefined system cursor by its id, such as
         ' IDC_WAIT.
-        handle = LoadCursor(0, CursorType)
+        handle = CopyIcon(LoadCursor(0, CursorType))
         ' This replaces the standard arrow for every application, not only this one.
-        SetSystemCursor(handle, OCR_NORMAL)
-        DestroyCursor(handle)
+        If SetSystemCursor(handle, OCR_NORMAL) = 0 Then
+            DestroyCursor(handle)
+        End If
     End Function
 
 End Module

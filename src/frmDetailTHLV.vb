@@ -156,21 +156,21 @@ SuiteTHLVAgregat:
 		
         On Error GoTo Fin
         Dim TbMemo() As TypeTbMemo
-        Dim Index As Boolean
+        Dim trouve As Boolean
         Dim i As Short
 		
         TbMemo = CopyArray(MDIDGI.entiteTHRedevable.memo)
 		
-        Index = False
+        trouve = False
 		
         For i = 0 To UBound(TbMemo)
             If TbMemo(i).CodeEnreg = Cenr Then
-                Index = True
+                trouve = True
                 Exit For
             End If
         Next i
 		
-        If Index = True Then
+        If trouve = True Then
             ChercherTbEntite = i
         Else
             ChercherTbEntite = -1
@@ -189,21 +189,21 @@ Fin:
 		
         On Error GoTo Fin
         Dim TbMemo() As TypeTbMemo
-        Dim Index As Boolean
+        Dim trouve As Boolean
         Dim i As Short
 		
         TbMemo = CopyArray(MDIDGI.entiteTHCommune.memo)
 		
-        Index = False
+        trouve = False
 		
         For i = 0 To UBound(TbMemo)
             If TbMemo(i).CodeEnreg = Cenr Then
-                Index = True
+                trouve = True
                 Exit For
             End If
         Next i
 		
-        If Index = True Then
+        If trouve = True Then
             ChercherTbEntiteCommune = i
         Else
             ChercherTbEntiteCommune = -1
@@ -221,21 +221,21 @@ Fin:
 		
 		On Error GoTo Fin
         Dim TbMemo() As TypeTbMemo
-        Dim Index As Boolean
+        Dim trouve As Boolean
         Dim i As Short
 		
         TbMemo = CopyArray(MDIDGI.entiteTHCommuneAgregat.memo)
 		
-        Index = False
+        trouve = False
 		
         For i = 0 To UBound(TbMemo)
             If TbMemo(i).CodeEnreg = Cenr Then
-                Index = True
+                trouve = True
                 Exit For
             End If
         Next i
 		
-        If Index = True Then
+        If trouve = True Then
             ChercherTbEntiteTHLV = i
         Else
             ChercherTbEntiteTHLV = -1
@@ -266,7 +266,7 @@ Fin:
     Public Function majAffichageTHLV(ByRef [Afficher] As Boolean) As Boolean
         Dim n As Integer
 		
-        ' The copy runs before the resets below, so vltse2 keeps the loaded vltse value.
+        ' The copy runs before the resets below.
         If TSEautresTHLV Then vltse2.Text = vltse.Text
 		
         'Remettre à 0 les champs des TH
@@ -284,7 +284,7 @@ Fin:
             vltse.Text = ""
             cotistse.Text = ""
             thtse.Text = ""
-            vltse.Text = ""
+            vltse2.Text = ""
             cotistsegp.Text = ""
             txgemapithlv.Text = ""
             vllocsec.Text = ""

@@ -38,6 +38,8 @@ Partial Friend Class MDIDGI
         ' lstEnreg is Nothing until a search has been run for this tax type.
         If entiteTFRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
+          If Not Me.DesignMode Then Timer1.Enabled = True
+          compteurTimer = 0
           Exit Sub
         End If
         ' Button 2 is disabled while a sheet is built so a second click cannot start another
@@ -50,6 +52,8 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "TH" Then
         If entiteTHRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
+          If Not Me.DesignMode Then Timer1.Enabled = True
+          compteurTimer = 0
           Exit Sub
         End If
         CommandBar.Item((2)).Enabled = False
@@ -73,10 +77,12 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "TP" Then
         If entiteTPContribuable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
+          If Not Me.DesignMode Then Timer1.Enabled = True
+          compteurTimer = 0
           Exit Sub
         End If
         CommandBar.Item((2)).Enabled = False
-        EditerFicheRoleTP(2)
+        EditerFicheRoleTP(AFFICHER_CFE)
         CommandBar.Item((2)).Enabled = True
 		End If
 		
@@ -92,6 +98,8 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "PUB" Then
         If entitePUBRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
+          If Not Me.DesignMode Then Timer1.Enabled = True
+          compteurTimer = 0
           Exit Sub
         End If
         CommandBar.Item((2)).Enabled = False
@@ -101,6 +109,8 @@ Partial Friend Class MDIDGI
     If Index = 2 And Var_globales.TypeCD = "IR" Then
       If entiteIRRedevable.lstEnreg Is Nothing Then
         MsgBox("Vous devez effectuer une recherche")
+        If Not Me.DesignMode Then Timer1.Enabled = True
+        compteurTimer = 0
         Exit Sub
       End If
       CommandBar.Item((2)).Enabled = False
@@ -112,9 +122,8 @@ Partial Friend Class MDIDGI
 
     If Index = 4 Or Index = 3 Then
       ' Index 3 and 4 open the same manual, named after the tax type. For example, TypeCD "TF"
-      ' opens MU_ZALMETRA_TF.pdf in the application folder. The last argument 1 is the normal
-      ' show-window mode.
-      ShellExecute(Me.Handle.ToInt32, "open", My.Application.Info.DirectoryPath & "\MU_ZALMETRA_" & Var_globales.TypeCD & ".pdf", vbNullString, vbNullString, 1)
+      ' opens MU_ZALMETRA_TF.pdf in the application folder.
+      ShellExecute(Me.Handle.ToInt32, "open", My.Application.Info.DirectoryPath & "\MU_ZALMETRA_" & Var_globales.TypeCD & ".pdf", vbNullString, vbNullString, SW_SHOWNORMAL)
     End If
 		
 		' Command 6 is hidden after every command, as at load.
@@ -129,6 +138,9 @@ L0:
 		System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Arrow
 		lblInfo.Text = ""
 		CommandBar.Item((2)).Enabled = True
+		MsgBox(Err.Description)
+		If Not Me.DesignMode Then Timer1.Enabled = True
+		compteurTimer = 0
 		
 	End Sub
 	

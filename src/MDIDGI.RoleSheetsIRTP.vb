@@ -158,6 +158,8 @@ Partial Friend Class MDIDGI
 
 CreationFicheIR_Err:
         System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Arrow
+        lblInfo.Text = ""
+        MsgBox("erreur lors de la création du rapport : " & Err.Description)
         On Error Resume Next : FileClose(IDFICIR)
     End Sub
 
@@ -273,6 +275,8 @@ CreationFicheIR_Err:
         Resume Next
 
 creationficheTP_Err:
+        lblInfo.Text = ""
+        MsgBox("erreur lors de la création du rapport : " & Err.Description)
         On Error Resume Next : System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Arrow
         FileClose(IDFICTP)
 
@@ -304,7 +308,7 @@ creationficheTP_Err:
     End Function
 
     Private Sub RecupLotBati(ByRef Lots() As typeLotRP, ByRef invar As String)
-        'BUG 186  : recupération des données sur les lots bâtis correspondant à l'invariant
+        'Récupération des données sur les lots bâtis correspondant à l'invariant
         'Entrées :
         ' invar : invariant recherché dans le mémo des lots
         'Sorties :
@@ -376,9 +380,11 @@ creationficheTP_Err:
             Next t
             rs.MoveNext()
         End While
+        rs.Close()
         Exit Sub
 RecuplotbatiErr:
         MsgBox("erreur lors de la recherche des lots non bâtis")
+        On Error Resume Next : rs.Close()
     End Sub
 
     Private Sub RecupLotProp(ByRef Lots() As typeLotRP, ByRef NumProp As String)
