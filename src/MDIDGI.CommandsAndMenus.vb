@@ -38,9 +38,7 @@ Partial Friend Class MDIDGI
         ' lstEnreg is Nothing until a search has been run for this tax type.
         If entiteTFRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
-          If Not Me.DesignMode Then Timer1.Enabled = True
-          compteurTimer = 0
-          Exit Sub
+          GoTo RelancerTimer
         End If
         ' Button 2 is disabled while a sheet is built so a second click cannot start another
         ' print. L0 re-enables it if an error occurs.
@@ -52,9 +50,7 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "TH" Then
         If entiteTHRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
-          If Not Me.DesignMode Then Timer1.Enabled = True
-          compteurTimer = 0
-          Exit Sub
+          GoTo RelancerTimer
         End If
         CommandBar.Item((2)).Enabled = False
         ' A result other than -1 means "P5" was found in the THLV table. The branch comments treat
@@ -77,9 +73,7 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "TP" Then
         If entiteTPContribuable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
-          If Not Me.DesignMode Then Timer1.Enabled = True
-          compteurTimer = 0
-          Exit Sub
+          GoTo RelancerTimer
         End If
         CommandBar.Item((2)).Enabled = False
         EditerFicheRoleTP(AFFICHER_CFE)
@@ -98,9 +92,7 @@ Partial Friend Class MDIDGI
 		If Index = 2 And Var_globales.TypeCD = "PUB" Then
         If entitePUBRedevable.lstEnreg Is Nothing Then
           MsgBox("Vous devez effectuer une recherche")
-          If Not Me.DesignMode Then Timer1.Enabled = True
-          compteurTimer = 0
-          Exit Sub
+          GoTo RelancerTimer
         End If
         CommandBar.Item((2)).Enabled = False
         CommandBar.Item((2)).Enabled = True
@@ -109,9 +101,7 @@ Partial Friend Class MDIDGI
     If Index = 2 And Var_globales.TypeCD = "IR" Then
       If entiteIRRedevable.lstEnreg Is Nothing Then
         MsgBox("Vous devez effectuer une recherche")
-        If Not Me.DesignMode Then Timer1.Enabled = True
-        compteurTimer = 0
-        Exit Sub
+        GoTo RelancerTimer
       End If
       CommandBar.Item((2)).Enabled = False
       EditerIR()
@@ -130,6 +120,7 @@ Partial Friend Class MDIDGI
 		CommandBar.Item((6)).Visible = False
     lblInfo.Text = ""
 		System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Arrow
+RelancerTimer:
 		If Not Me.DesignMode Then Timer1.Enabled = True
 		compteurTimer = 0
 		Exit Sub
