@@ -82,6 +82,11 @@ Namespace DAO
             End Using
         End Function
 
+        ' Only the temporary QueryDef (no name): it is not saved in the database.
+        Public Function CreateQueryDef(Optional ByVal Name As String = "", Optional ByVal SQLText As String = "") As QueryDef
+            Return New QueryDef(Me, SQLText)
+        End Function
+
         Public Sub Execute(ByVal Query As String, Optional ByVal Options As Object = Nothing)
             Using cmd As New SqliteCommand(JetSql.Traduire(Query), Connexion())
                 cmd.ExecuteNonQuery()
@@ -93,10 +98,100 @@ Namespace DAO
             m_Cnx = Nothing
         End Sub
 
-        Private Function Connexion() As SqliteConnection
+        Friend Function Connexion() As SqliteConnection
             If m_Cnx Is Nothing Then Throw ErreurDAO(3420, "Object invalid or no longer set.")
             Return m_Cnx
         End Function
+
+    End Class
+
+    ' Jet takes each name in the SQL that is no field for a parameter; here they are the names in
+    ' brackets ([Nom]), the program writing no field in brackets. Each is bound to SQLite.
+    Public Class QueryDef
+
+        Private m_Base As Database
+        Private m_Sql As String
+        Private m_Noms As List(Of String)
+        Private m_Parametres As New Parameters()
+
+        Friend Sub New(ByVal Base As Database, ByVal Sql As String)
+            m_Base = Base
+            m_Sql = Sql
+            m_Noms = JetSql.Parametres(Sql)
+            For Each nom As String In m_Noms
+                m_Parametres.Ajouter(nom)
+            Next
+        End Sub
+
+        Public ReadOnly Property Parameters() As Parameters
+            Get
+                Return m_Parametres
+            End Get
+        End Property
+
+        Public Function OpenRecordset(Optional ByVal Type As Object = Nothing, Optional ByVal Options As Object = Nothing, Optional ByVal LockEdit As Object = Nothing) As Recordset
+            Using cmd As New SqliteCommand(JetSql.Traduire(m_Sql, m_Noms), m_Base.Connexion())
+                For i As Integer = 0 To m_Parametres.Count - 1
+                    cmd.Parameters.AddWithValue("@p" & i, If(m_Parametres(i).Value, DBNull.Value))
+                Next
+                Using lecteur As SqliteDataReader = cmd.ExecuteReader()
+                    Return New Recordset(lecteur)
+                End Using
+            End Using
+        End Function
+
+    End Class
+
+    Public Class Parameters
+        Implements IEnumerable
+
+        Private m_Liste As New List(Of Parameter)
+
+        Friend Sub Ajouter(ByVal Nom As String)
+            m_Liste.Add(New Parameter(Nom))
+        End Sub
+
+        ' By name, ignoring case, or by 0-based position.
+        Default Public ReadOnly Property Item(ByVal Index As Object) As Parameter
+            Get
+                If TypeOf Index Is String Then
+                    For Each p As Parameter In m_Liste
+                        If String.Equals(p.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return p
+                    Next
+                ElseIf IsNumeric(Index) AndAlso CInt(Index) >= 0 AndAlso CInt(Index) < m_Liste.Count Then
+                    Return m_Liste(CInt(Index))
+                End If
+                Throw ErreurDAO(3265, "Item not found in this collection.")
+            End Get
+        End Property
+
+        Public ReadOnly Property Count() As Short
+            Get
+                Return CShort(m_Liste.Count)
+            End Get
+        End Property
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return m_Liste.GetEnumerator()
+        End Function
+
+    End Class
+
+    Public Class Parameter
+
+        Private m_Name As String
+
+        Friend Sub New(ByVal Name As String)
+            m_Name = Name
+        End Sub
+
+        Public ReadOnly Property Name() As String
+            Get
+                Return m_Name
+            End Get
+        End Property
+
+        Public Property Value() As Object
 
     End Class
 

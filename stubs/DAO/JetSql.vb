@@ -12,21 +12,33 @@ Namespace DAO
 
     Friend Module JetSql
 
-        ' A string literal ('..' or ".."), a (dotted) name, a number, a two-character operator, or
-        ' any other single character.
-        Private ReadOnly m_Jeton As New Regex("'(?:[^']|'')*'|""(?:[^""]|"""")*""|[A-Za-z_][\w$]*(?:\.(?:[A-Za-z_][\w$]*|\*))*|\d+(?:\.\d+)?|<>|<=|>=|\S")
+        ' A name in brackets, a string literal ('..' or ".."), a (dotted) name, a number, a
+        ' two-character operator, or any other single character.
+        Private ReadOnly m_Jeton As New Regex("\[[^\]]*\]|'(?:[^']|'')*'|""(?:[^""]|"""")*""|[A-Za-z_][\w$]*(?:\.(?:[A-Za-z_][\w$]*|\*))*|\d+(?:\.\d+)?|<>|<=|>=|\S")
 
         Private ReadOnly m_MotsCles As String() = {"AND", "OR", "NOT", "IN", "ON", "WHERE", "FROM", "SELECT", "JOIN", "AS", "BY", "HAVING", "EXISTS", "DISTINCT", "IS", "LIKE", "BETWEEN"}
 
         Private m_Enregistrees As Boolean
 
-        Friend Function Traduire(ByVal Requete As String) As String
+        ' Each [name] of Parametres becomes the SQLite parameter @p and its position.
+        Friend Function Traduire(ByVal Requete As String, Optional ByVal Parametres As List(Of String) = Nothing) As String
             Dim jetons As New List(Of String)
             For Each m As Match In m_Jeton.Matches(Requete)
-                jetons.Add(m.Value)
+                Dim k As Integer = If(Parametres Is Nothing, -1, Parametres.FindIndex(Function(n) String.Equals("[" & n & "]", m.Value, StringComparison.OrdinalIgnoreCase)))
+                jetons.Add(If(k < 0, m.Value, "@p" & k))
             Next
             Dim i As Integer = 0
             Return String.Join(" ", Niveau(jetons, i).ToArray())
+        End Function
+
+        ' The names in brackets, each once, in their order.
+        Friend Function Parametres(ByVal Requete As String) As List(Of String)
+            Dim noms As New List(Of String)
+            For Each m As Match In m_Jeton.Matches(Requete)
+                Dim nom As String = m.Value.Trim("["c, "]"c)
+                If m.Value.StartsWith("[") AndAlso Not noms.Exists(Function(n) String.Equals(n, nom, StringComparison.OrdinalIgnoreCase)) Then noms.Add(nom)
+            Next
+            Return noms
         End Function
 
         ' Reads the tokens up to the ")" that closes this level; a call or a bracketed group is one
@@ -84,9 +96,9 @@ Namespace DAO
             Return res
         End Function
 
-        ' Jet compares, sorts and sets apart text without regard to case: a literal compared with
-        ' = <> < >, every ORDER BY term and each plain column after SELECT DISTINCT take
-        ' COLLATE NOCASE.
+        ' Jet compares, sorts and sets apart text without regard to case: a literal or a parameter
+        ' compared with = <> < >, every ORDER BY term and each plain column after SELECT DISTINCT
+        ' take COLLATE NOCASE.
         Private Function SansCasse(ByVal Unites As List(Of String)) As List(Of String)
             Dim res As New List(Of String)
             Dim tri As Boolean = False
@@ -100,7 +112,7 @@ Namespace DAO
                 res.Add(u)
                 If distinct AndAlso EstNom(u) AndAlso (precedent = "DISTINCT" OrElse precedent = ",") AndAlso (suivant = "," OrElse suivant = "FROM") Then
                     res.Add("COLLATE NOCASE AS " & u.Substring(u.LastIndexOf("."c) + 1))
-                ElseIf u.StartsWith("'") AndAlso Array.IndexOf(New String() {"=", "<>", "<", ">", "<=", ">="}, precedent) >= 0 Then
+                ElseIf (u.StartsWith("'") OrElse u.StartsWith("@")) AndAlso Array.IndexOf(New String() {"=", "<>", "<", ">", "<=", ">="}, precedent) >= 0 Then
                     res.Add("COLLATE NOCASE")
                 ElseIf tri AndAlso Array.IndexOf(New String() {",", "ASC", "DESC"}, maj) < 0 AndAlso Array.IndexOf(New String() {",", "ASC", "DESC"}, suivant) >= 0 Then
                     res.Add("COLLATE NOCASE")
