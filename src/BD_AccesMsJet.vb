@@ -6,6 +6,8 @@ Imports DAO
 Module BD_AccesMsJet
 
     Public wrkJet As DAO.Workspace
+    'valeurs des critères sans guillemets de MajCritere, passées en paramètres [Crit0], [Crit1]... à MsJet_ExecReq
+    Private ValeursCritere As New List(Of Object)
 
 
     Function MsJet_OpenWorkSpace(Optional ByRef strErr As String = "") As Short
@@ -74,7 +76,15 @@ ErrClose:
             MsJet_ExecReq = Nothing
         Else
             Try
-                MsJet_ExecReq = nomBD.OpenRecordset(REQ, DAO.RecordsetTypeEnum.dbOpenDynaset, DAO.RecordsetOptionEnum.dbReadOnly, DAO.RecordsetOptionEnum.dbReadOnly)
+                If InStr(REQ, "[Crit") = 0 Then
+                    MsJet_ExecReq = nomBD.OpenRecordset(REQ, DAO.RecordsetTypeEnum.dbOpenDynaset, DAO.RecordsetOptionEnum.dbReadOnly, DAO.RecordsetOptionEnum.dbReadOnly)
+                Else
+                    Dim qd As QueryDef = nomBD.CreateQueryDef("", REQ)
+                    For Each p As Parameter In qd.Parameters
+                        p.Value = ValeursCritere(CInt(Mid(p.Name, 5)))
+                    Next
+                    MsJet_ExecReq = qd.OpenRecordset(DAO.RecordsetTypeEnum.dbOpenDynaset, DAO.RecordsetOptionEnum.dbReadOnly, DAO.RecordsetOptionEnum.dbReadOnly)
+                End If
             Catch e As Exception
                 MsJet_ExecReq = Nothing
             End Try
@@ -128,6 +138,7 @@ ErrExec:
         End If
 
         NumCrit = 0
+        ValeursCritere.Clear()
         If InStr(Requete, "?") > 0 Then
             For I = 0 To UBound(LstArgs) Step 2
                 Premier = ""
@@ -187,9 +198,9 @@ ErrExec:
                                 Dim valeur2 As String = Mid(LstArgs(I + 1), InStr(LstArgs(I + 1), " or ") + 4)
                                 If Premier = "memo" Then valeur = DORROREL_Util.AnalyseChaine(valeur)
                                 If second = "memo" Then valeur2 = DORROREL_Util.AnalyseChaine(valeur2)
-                                Requete = Replace(Requete, "?", " (" & Premier & "=" & valeur & " or " & second & "=" & valeur2 & ") ? ")
+                                Requete = Replace(Requete, "?", " (" & Premier & "=" & Parametre(valeur) & " or " & second & "=" & Parametre(valeur2) & ") ? ")
                             Else
-                                Requete = Replace(Requete, "?", " (" & Premier & "=" & LstArgs(I + 1) & " or " & second & "=" & LstArgs(I + 1) & ") ? ")
+                                Requete = Replace(Requete, "?", " (" & Premier & "=" & Parametre(LstArgs(I + 1)) & " or " & second & "=" & Parametre(LstArgs(I + 1)) & ") ? ")
                             End If
 
                         Else
@@ -203,7 +214,7 @@ ErrExec:
                                 End If
 
                             End If
-                            Requete = Replace(Requete, "?", LstArgs(I) & "=" & valeur & " ? ")
+                            Requete = Replace(Requete, "?", LstArgs(I) & "=" & Parametre(valeur) & " ? ")
                         End If
                     End If
                 Else
@@ -258,9 +269,9 @@ ErrExec:
                                 Dim valeur2 As String = Mid(LstArgs(I + 1), InStr(LstArgs(I + 1), " or ") + 4)
                                 If Premier = "memo" Then valeur = DORROREL_Util.AnalyseChaine(valeur)
                                 If second = "memo" Then valeur2 = DORROREL_Util.AnalyseChaine(valeur2)
-                                Requete = Replace(Requete, "?", " And (" & Premier & "=" & valeur & " or " & second & "=" & valeur2 & ") ? ")
+                                Requete = Replace(Requete, "?", " And (" & Premier & "=" & Parametre(valeur) & " or " & second & "=" & Parametre(valeur2) & ") ? ")
                             Else
-                                Requete = Replace(Requete, "?", " And (" & Premier & "=" & LstArgs(I + 1) & " or " & second & "=" & LstArgs(I + 1) & ") ? ")
+                                Requete = Replace(Requete, "?", " And (" & Premier & "=" & Parametre(LstArgs(I + 1)) & " or " & second & "=" & Parametre(LstArgs(I + 1)) & ") ? ")
                             End If
 
 
@@ -271,7 +282,7 @@ ErrExec:
                                 valeur = LstArgs(I + 1)
                             End If
 
-                            Requete = Replace(Requete, "?", " And " & LstArgs(I) & "=" & IIf(LstArgs(I + 1) = "", " Null ", valeur) & " ? ")
+                            Requete = Replace(Requete, "?", " And " & LstArgs(I) & "=" & Parametre(IIf(LstArgs(I + 1) = "", DBNull.Value, valeur)) & " ? ")
                         End If
 
                     End If
@@ -283,6 +294,12 @@ ErrExec:
         Requete = Replace(Requete, "?", "")
         Requete = Replace(Requete, "=""""", " is null ")
         MajCritere = Replace(Requete, "!!PTINTER!!", "?")
+    End Function
+
+    'garde la valeur d'un critère sans guillemets pour MsJet_ExecReq et rend le nom de son paramètre
+    Private Function Parametre(ByVal valeur As Object) As String
+        ValeursCritere.Add(valeur)
+        Return "[Crit" & ValeursCritere.Count - 1 & "]"
     End Function
 
     'double les guillemets d'une valeur placée entre guillemets dans un critère

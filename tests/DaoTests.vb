@@ -10,8 +10,8 @@ Public Class DaoTests
         Using p As Process = Process.Start(psi)
             p.StandardInput.Write("create table Prop (dnupro text, nom text, prenom text, num integer, memo text);" &
                 "insert into Prop values ('A1', 'Martin', 'Pierre', 1, 'p1'), ('A1', 'MARTIN', 'Anne', 2, NULL), ('B2', 'Durand', NULL, 3, 'p3');" &
-                "create table Parcelle (dnupro text, ccosec text, memo text);" &
-                "insert into Parcelle values ('A1', 'AB', 'parc');")
+                "create table Parcelle (dnupro text, ccosec text, memo text, dnvoiri text);" &
+                "insert into Parcelle values ('A1', 'AB', 'parc', '0012');")
             p.StandardInput.Close()
             p.WaitForExit()
         End Using
@@ -36,6 +36,22 @@ Public Class DaoTests
                   Assert.Equal(1, rs.AbsolutePosition)
                   rs.MoveFirst()
                   Assert.Equal(1L, CLng(rs.Fields(0).Value))
+              End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Criteria_WithoutQuotes_TakeTheValueAsTyped()
+        SurIU(Sub()
+                  Dim bd As DAO.Database = Base()
+                  ' The street number as the data holds it, later or first criterion.
+                  Dim rs As DAO.Recordset = MsJet_ExecReq(bd, MajCritere("Select ccosec from Parcelle where ?", {"'dnupro'", "A1", "dnvoiri", "0012"}))
+                  Assert.Equal("AB", rs.Fields(0).Value)
+                  rs = MsJet_ExecReq(bd, MajCritere("Select ccosec from Parcelle where ?", {"dnvoiri", "0012"}))
+                  Assert.Equal("AB", rs.Fields(0).Value)
+                  ' A number for an integer column; an empty value compares with Null.
+                  rs = MsJet_ExecReq(bd, MajCritere("Select prenom from Prop where ?", {"'dnupro'", "a1", "num", "2"}))
+                  Assert.Equal("Anne", rs.Fields(0).Value)
+                  Assert.True(MsJet_ExecReq(bd, MajCritere("Select prenom from Prop where ?", {"'dnupro'", "a1", "num", ""})).EOF)
               End Sub)
     End Sub
 
