@@ -135,9 +135,8 @@ Partial Module DORROREL_Util
 
 
     'rajout 28/04/06
-    For Each CCtrl As System.Windows.Forms.Control In C.Controls
-        MajCtrlTexte(CCtrl, Fic, Enreg, RAZCtrl, redimFait, True)
-    Next
+    ' Panels and the other containers are gone through above; a group box's children are here.
+    If TypeOf C Is System.Windows.Forms.GroupBox Then MajCtrlTexte(C, Fic, Enreg, RAZCtrl, redimFait, True)
 
 
         ' Gestion des labels associés

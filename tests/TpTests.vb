@@ -112,4 +112,20 @@ Public Class TpTests
                   Assert.Contains("IFER 1599 quater B</TD><TD class=""Nb"">&nbsp;</TD><TD class=""Nb"">&nbsp;", html)
               End Sub)
     End Sub
+
+    <Fact>
+    Public Sub MajCtrlTexte_ScalesTheFieldsOfANestedPanelAndOfAGroupBoxOnce()
+        SurIU(Sub()
+                  MODE_1024 = True
+                  Dim f As New Form, cadre As New Panel, sousCadre As New Panel, groupe As New GroupBox
+                  Dim t1 As New TextBox With {.Left = 100}, t2 As New TextBox With {.Left = 100}
+                  sousCadre.Controls.Add(t1) : cadre.Controls.Add(sousCadre) : groupe.Controls.Add(t2)
+                  f.Controls.Add(cadre) : f.Controls.Add(groupe)
+                  MajCtrlTexte(f, "TP", "P1")
+                  Assert.Equal(128, t1.Left)
+                  Assert.Equal(128, t2.Left)
+                  Assert.True(t2.ReadOnly)
+                  f.Dispose()
+              End Sub)
+    End Sub
 End Class
