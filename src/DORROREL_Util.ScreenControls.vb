@@ -509,7 +509,11 @@ pasdeTP:
     ' A failure while setting the orientation, for example when no printer is available, is
     ' ignored.
     On Error Resume Next
-    p.Orientation = Printing.Compatibility.VB6.PrinterObjectConstants.vbPRORLandscape
+    If Paysage Then
+      p.Orientation = Printing.Compatibility.VB6.PrinterObjectConstants.vbPRORLandscape
+    Else
+      p.Orientation = Printing.Compatibility.VB6.PrinterObjectConstants.vbPRORPortrait
+    End If
 
   End Sub
 End Module
