@@ -500,6 +500,8 @@ err_:
             ndx2 = InStr(ndx1, chaine, exp1, CompareMethod.Text)
             If ndx2 <> 0 Then
                 ndx1 = InStr(ndx2, chaine, exp2, CompareMethod.Text)
+                ' No exp2 after the last exp1: that piece is not closed and the scan ends.
+                If ndx1 = 0 Then Exit Do
                 ' ndx2 is the position of exp1 and ndx1 the position of the following exp2.
                 ' Left then Right keeps ndx1 - ndx2 + 1 characters. In the example that is 8 -
                 ' 2 + 1 = 7, giving "{rue X}". The next search then starts from that exp2.

@@ -60,6 +60,24 @@ Public Class TfTests
               End Sub)
     End Sub
 
+    ' Adds an article to SAINT-EXEMPLE, its memo packed as the delivery packs memos.
+    Private Shared Sub AjouterArticle(ByVal memo As String)
+        Dim bd As DAO.Database = MsJet_OpenDatabase(CheminBd & "BD99001", False, False, "")
+        bd.Execute("INSERT INTO TF (numtax, ifp, premzone, memo) VALUES (9, '001', 'PETIT JEAN', '" & Replace(AnalyseChaine(memo), "'", "''") & "')")
+        bd.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AddressListOnEnter_AMemoWhoseLastStreetIsNotClosed_StillListsItsStreets()
+        Demarrer("TF")
+        AjouterArticle("C1$premzone{PETIT JEAN}@P1$libvoie{RUE DES LILAS}$ccoriv{0010}@P1$libvoie{RUE DES ROSES")
+        SurIU(Sub()
+                  MDIDGI.TFadrtaxation.Text = "lilas"
+                  Depart.ChargeListeVoieCommuneTF(MDIDGI.TFadrtaxation, "libvoie{", "}")
+                  Assert.Equal({"RUE DES LILAS"}, MDIDGI.TFadrtaxation.Items.Cast(Of String)())
+              End Sub)
+    End Sub
+
     <Fact>
     Public Sub ChargeEcran_FillsTheArticleAndTheBuiltAddress()
         Demarrer("TF")
