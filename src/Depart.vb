@@ -398,9 +398,10 @@ err_:
 
         ' The LIKE test uses Jet's '*' wildcard and runs on the stored memo, before
         ' DORROREL_DecoderChaine. A row matches only when exp1, then the typed text, then a
-        ' "}" appear in that order. Single quotes are doubled so the typed text stays inside
-        ' the literal.
-        req = "Select * From TF Where numtax <> 0 and numtax <> 999999 and memo like '*" & Replace(exp1, "'", "''") & "*" & Replace(ch, "'", "''") & "*}*' "
+        ' "}" appear in that order. The typed text is packed as the memo is (AnalyseChaine), so
+        ' "2000" matches a stored "2" & Chr(235). Single quotes are doubled so the typed text
+        ' stays inside the literal.
+        req = "Select * From TF Where numtax <> 0 and numtax <> 999999 and memo like '*" & Replace(exp1, "'", "''") & "*" & Replace(AnalyseChaine(ch), "'", "''") & "*}*' "
         rs = MsJet_ExecReq(MDIDGI.Navigateur.BD, req)
         combo.Items.Clear()
 

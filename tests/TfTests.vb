@@ -79,6 +79,17 @@ Public Class TfTests
     End Sub
 
     <Fact>
+    Public Sub AddressListOnEnter_FindsAStreetWhoseNameHoldsZeros()
+        Demarrer("TF")
+        AjouterArticle("C1$premzone{PETIT JEAN}@P1$libvoie{RUE DE L'AN 2000}$ccoriv{0030}")
+        SurIU(Sub()
+                  MDIDGI.TFadrtaxation.Text = "AN 2000"
+                  Depart.ChargeListeVoieCommuneTF(MDIDGI.TFadrtaxation, "libvoie{", "}")
+                  Assert.Equal({"RUE DE L'AN 2000"}, MDIDGI.TFadrtaxation.Items.Cast(Of String)())
+              End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ChargeEcran_FillsTheArticleAndTheBuiltAddress()
         Demarrer("TF")
         SurIU(Sub()
