@@ -523,7 +523,7 @@ err_:
     Public Function EstDansColl(ByRef coll As Collection, ByRef cle As String) As Boolean
 
         On Error GoTo err_
-        Dim obj As Boolean
+        Dim obj As Object
 
         obj = coll.Item(cle)
         EstDansColl = True

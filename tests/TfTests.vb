@@ -89,6 +89,14 @@ Public Class TfTests
               End Sub)
     End Sub
 
+    ' The street labels are gathered in a Collection keyed by themselves.
+    <Fact>
+    Public Sub EstDansColl_FindsAStreetLabelOfTheCollection()
+        Dim col As New Collection From {{"RUE DES LILAS", "RUE DES LILAS"}}
+        Assert.True(Depart.EstDansColl(col, "RUE DES LILAS"))
+        Assert.False(Depart.EstDansColl(col, "RUE DES ROSES"))
+    End Sub
+
     <Fact>
     Public Sub ChargeEcran_FillsTheArticleAndTheBuiltAddress()
         Demarrer("TF")
