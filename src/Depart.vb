@@ -109,8 +109,8 @@ Module Depart
         'MAJ LOGO
         MDIDGI.pctCacher.Width = Form_Width
         MDIDGI.pctCacher.Height = Form_Height
-        MDIDGI.Width = MDIDGI_Width
-        MDIDGI.Height = MDIDGI_Height
+        MDIDGI.Width = VB6.TwipsToPixelsX(MDIDGI_Width)
+        MDIDGI.Height = VB6.TwipsToPixelsY(MDIDGI_Height)
         MDIDGI.MajTousCtrlRecherche()
 
         ' Blocks until MDIDGI closes. All setup must be finished before this call.
