@@ -109,8 +109,8 @@ Module Depart
         'MAJ LOGO
         MDIDGI.pctCacher.Width = Form_Width
         MDIDGI.pctCacher.Height = Form_Height
-        MDIDGI.Width = MDIDGI_Width
-        MDIDGI.Height = MDIDGI_Height
+        MDIDGI.Width = VB6.TwipsToPixelsX(MDIDGI_Width)
+        MDIDGI.Height = VB6.TwipsToPixelsY(MDIDGI_Height)
         MDIDGI.MajTousCtrlRecherche()
 
         ' Blocks until MDIDGI closes. All setup must be finished before this call.
@@ -398,9 +398,10 @@ err_:
 
         ' The LIKE test uses Jet's '*' wildcard and runs on the stored memo, before
         ' DORROREL_DecoderChaine. A row matches only when exp1, then the typed text, then a
-        ' "}" appear in that order. Single quotes are doubled so the typed text stays inside
-        ' the literal.
-        req = "Select * From TF Where numtax <> 0 and numtax <> 999999 and memo like '*" & Replace(exp1, "'", "''") & "*" & Replace(ch, "'", "''") & "*}*' "
+        ' "}" appear in that order. The typed text is packed as the memo is (AnalyseChaine), so
+        ' "2000" matches a stored "2" & Chr(235). Single quotes are doubled so the typed text
+        ' stays inside the literal.
+        req = "Select * From TF Where numtax <> 0 and numtax <> 999999 and memo like '*" & Replace(exp1, "'", "''") & "*" & Replace(AnalyseChaine(ch), "'", "''") & "*}*' "
         rs = MsJet_ExecReq(MDIDGI.Navigateur.BD, req)
         combo.Items.Clear()
 
@@ -500,6 +501,8 @@ err_:
             ndx2 = InStr(ndx1, chaine, exp1, CompareMethod.Text)
             If ndx2 <> 0 Then
                 ndx1 = InStr(ndx2, chaine, exp2, CompareMethod.Text)
+                ' No exp2 after the last exp1: that piece is not closed and the scan ends.
+                If ndx1 = 0 Then Exit Do
                 ' ndx2 is the position of exp1 and ndx1 the position of the following exp2.
                 ' Left then Right keeps ndx1 - ndx2 + 1 characters. In the example that is 8 -
                 ' 2 + 1 = 7, giving "{rue X}". The next search then starts from that exp2.
@@ -520,7 +523,7 @@ err_:
     Public Function EstDansColl(ByRef coll As Collection, ByRef cle As String) As Boolean
 
         On Error GoTo err_
-        Dim obj As Boolean
+        Dim obj As Object
 
         obj = coll.Item(cle)
         EstDansColl = True
