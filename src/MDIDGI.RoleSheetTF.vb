@@ -224,7 +224,7 @@ Partial Friend Class MDIDGI
             Dim debut As Integer
             debut = CInt(IIf(j = 1, 0, 1))
             'Ecriture des informations indépendantes du nombre de bien
-            For i = debut To UBound(TFNonBati) - 1
+            For i = debut To UBound(TFBati) - 1
                 txtValeur = TFBati(i).txtLigne
                 If txtValeur <> "" Then
                     For k = 0 To UBound(TFBati(i).tbVal)
