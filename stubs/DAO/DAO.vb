@@ -151,17 +151,10 @@ Namespace DAO
             m_Liste.Add(New Parameter(Nom))
         End Sub
 
-        ' By name, ignoring case, or by 0-based position.
-        Default Public ReadOnly Property Item(ByVal Index As Object) As Parameter
+        ' By 0-based position.
+        Default Public ReadOnly Property Item(ByVal Index As Integer) As Parameter
             Get
-                If TypeOf Index Is String Then
-                    For Each p As Parameter In m_Liste
-                        If String.Equals(p.Name, CStr(Index), StringComparison.OrdinalIgnoreCase) Then Return p
-                    Next
-                ElseIf IsNumeric(Index) AndAlso CInt(Index) >= 0 AndAlso CInt(Index) < m_Liste.Count Then
-                    Return m_Liste(CInt(Index))
-                End If
-                Throw ErreurDAO(3265, "Item not found in this collection.")
+                Return m_Liste(Index)
             End Get
         End Property
 
