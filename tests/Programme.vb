@@ -72,8 +72,8 @@ Friend Module Programme
                   End Select
                   MDIDGI.pctCacher.Width = Form_Width
                   MDIDGI.pctCacher.Height = Form_Height
-                  MDIDGI.Width = MDIDGI_Width
-                  MDIDGI.Height = MDIDGI_Height
+                  MDIDGI.Width = Microsoft.VisualBasic.Compatibility.VB6.TwipsToPixelsX(MDIDGI_Width)
+                  MDIDGI.Height = Microsoft.VisualBasic.Compatibility.VB6.TwipsToPixelsY(MDIDGI_Height)
                   MDIDGI.MajTousCtrlRecherche()
               End Sub)
     End Sub
