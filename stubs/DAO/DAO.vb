@@ -131,7 +131,7 @@ Namespace DAO
 
         Public Function OpenRecordset(Optional ByVal Type As Object = Nothing, Optional ByVal Options As Object = Nothing, Optional ByVal LockEdit As Object = Nothing) As Recordset
             Using cmd As New SqliteCommand(JetSql.Traduire(m_Sql, m_Noms), m_Base.Connexion())
-                For i As Integer = 0 To m_Parametres.Count - 1
+                For i As Integer = 0 To m_Noms.Count - 1
                     cmd.Parameters.AddWithValue("@p" & i, If(m_Parametres(i).Value, DBNull.Value))
                 Next
                 Using lecteur As SqliteDataReader = cmd.ExecuteReader()
@@ -155,12 +155,6 @@ Namespace DAO
         Default Public ReadOnly Property Item(ByVal Index As Integer) As Parameter
             Get
                 Return m_Liste(Index)
-            End Get
-        End Property
-
-        Public ReadOnly Property Count() As Short
-            Get
-                Return CShort(m_Liste.Count)
             End Get
         End Property
 
